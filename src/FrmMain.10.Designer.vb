@@ -1,0 +1,56 @@
+Partial Class FrmMain
+    Inherits System.Windows.Forms.Form
+
+    Public WithEvents Option14_4 As System.Windows.Forms.RadioButton
+    Public WithEvents Option14_3 As System.Windows.Forms.RadioButton
+    Public WithEvents Option14_2 As System.Windows.Forms.RadioButton
+    Public WithEvents Option14_0 As System.Windows.Forms.RadioButton
+    Public WithEvents LabelSimple1_14 As System.Windows.Forms.Label
+    Public WithEvents frmPort_14 As System.Windows.Forms.GroupBox
+    Public WithEvents TrainInf_13 As System.Windows.Forms.CheckBox
+    Public WithEvents DIR_13 As System.Windows.Forms.CheckBox
+    Public WithEvents RCDbox_19 As System.Windows.Forms.TextBox
+    Public WithEvents RCDbox_20 As System.Windows.Forms.TextBox
+    Public WithEvents RCDbox_21 As System.Windows.Forms.TextBox
+    Public WithEvents RCD2_13 As System.Windows.Forms.Panel
+    Public WithEvents TrainAdres_13 As System.Windows.Forms.TextBox
+    Public WithEvents Option20_38 As System.Windows.Forms.RadioButton
+    Public WithEvents Option19_38 As System.Windows.Forms.RadioButton
+    Public WithEvents Option19_37 As System.Windows.Forms.RadioButton
+    Public WithEvents Option19_36 As System.Windows.Forms.RadioButton
+    Public WithEvents Frame5_28 As System.Windows.Forms.GroupBox
+    Public WithEvents Option20_37 As System.Windows.Forms.RadioButton
+    Public WithEvents Option20_36 As System.Windows.Forms.RadioButton
+    Public WithEvents Addres3_13 As System.Windows.Forms.TextBox
+    Public WithEvents txtSV_164 As System.Windows.Forms.TextBox
+    Public WithEvents txtSV_165 As System.Windows.Forms.TextBox
+    Public WithEvents txtSV_166 As System.Windows.Forms.TextBox
+    Public WithEvents LabelSimple3_13 As System.Windows.Forms.Label
+    Public WithEvents Extra2A_13 As System.Windows.Forms.Panel
+    Public WithEvents BlockDelay_13 As System.Windows.Forms.CheckBox
+    Public WithEvents Feedback_13 As System.Windows.Forms.PictureBox
+    Public WithEvents Option18_38 As System.Windows.Forms.RadioButton
+    Public WithEvents txtSV_89 As System.Windows.Forms.TextBox
+    Public WithEvents txtSV_88 As System.Windows.Forms.TextBox
+    Public WithEvents txtSV_87 As System.Windows.Forms.TextBox
+    Public WithEvents Addres2_13 As System.Windows.Forms.TextBox
+    Public WithEvents Option18_36 As System.Windows.Forms.RadioButton
+    Public WithEvents Option18_37 As System.Windows.Forms.RadioButton
+    Public WithEvents Option17_36 As System.Windows.Forms.RadioButton
+    Public WithEvents Option17_37 As System.Windows.Forms.RadioButton
+    Public WithEvents Option17_38 As System.Windows.Forms.RadioButton
+    Public WithEvents Frame5_12 As System.Windows.Forms.GroupBox
+    Public WithEvents LabelSimple2_13 As System.Windows.Forms.Label
+    Public WithEvents Extra1A_13 As System.Windows.Forms.Panel
+    Public WithEvents Label5_13 As System.Windows.Forms.Label
+    Public WithEvents Extra1B_13 As System.Windows.Forms.Panel
+    Public WithEvents Testbutton2_13 As System.Windows.Forms.Button
+    Public WithEvents Option13_16 As System.Windows.Forms.RadioButton
+    Public WithEvents Option13_15 As System.Windows.Forms.RadioButton
+    Public WithEvents Option13_14 As System.Windows.Forms.RadioButton
+    Public WithEvents PulsCode_13 As System.Windows.Forms.CheckBox
+    Public WithEvents Option13_13 As System.Windows.Forms.RadioButton
+    Public WithEvents Option13_12 As System.Windows.Forms.RadioButton
+    Public WithEvents Option13_1 As System.Windows.Forms.RadioButton
+    Public WithEvents Multi_13 As System.Windows.Forms.CheckBox
+End Class

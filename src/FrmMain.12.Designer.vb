@@ -1,0 +1,55 @@
+Partial Class FrmMain
+    Inherits System.Windows.Forms.Form
+
+    Public WithEvents LabelSimple2_12 As System.Windows.Forms.Label
+    Public WithEvents Extra1A_12 As System.Windows.Forms.Panel
+    Public WithEvents Label5_12 As System.Windows.Forms.Label
+    Public WithEvents Extra1B_12 As System.Windows.Forms.Panel
+    Public WithEvents Testbutton2_12 As System.Windows.Forms.Button
+    Public WithEvents Option12_16 As System.Windows.Forms.RadioButton
+    Public WithEvents Option12_15 As System.Windows.Forms.RadioButton
+    Public WithEvents Option12_14 As System.Windows.Forms.RadioButton
+    Public WithEvents PulsCode_12 As System.Windows.Forms.CheckBox
+    Public WithEvents Option12_13 As System.Windows.Forms.RadioButton
+    Public WithEvents Option12_12 As System.Windows.Forms.RadioButton
+    Public WithEvents Option12_1 As System.Windows.Forms.RadioButton
+    Public WithEvents Multi_12 As System.Windows.Forms.CheckBox
+    Public WithEvents Blink_12 As System.Windows.Forms.CheckBox
+    Public WithEvents Option12_9 As System.Windows.Forms.RadioButton
+    Public WithEvents Option12_8 As System.Windows.Forms.RadioButton
+    Public WithEvents Option12_11 As System.Windows.Forms.RadioButton
+    Public WithEvents Option12_10 As System.Windows.Forms.RadioButton
+    Public WithEvents Option12_7 As System.Windows.Forms.RadioButton
+    Public WithEvents Option12_6 As System.Windows.Forms.RadioButton
+    Public WithEvents Option12_5 As System.Windows.Forms.RadioButton
+    Public WithEvents Option12_4 As System.Windows.Forms.RadioButton
+    Public WithEvents Option12_3 As System.Windows.Forms.RadioButton
+    Public WithEvents Option12_2 As System.Windows.Forms.RadioButton
+    Public WithEvents Option12_0 As System.Windows.Forms.RadioButton
+    Public WithEvents Option12_17 As System.Windows.Forms.RadioButton
+    Public WithEvents SingleWrite_12 As System.Windows.Forms.Button
+    Public WithEvents SingleRead_12 As System.Windows.Forms.Button
+    Public WithEvents txtSV_38 As System.Windows.Forms.TextBox
+    Public WithEvents txtSV_37 As System.Windows.Forms.TextBox
+    Public WithEvents txtSV_36 As System.Windows.Forms.TextBox
+    Public WithEvents Addres1_12 As System.Windows.Forms.TextBox
+    Public WithEvents LabelSimple1_12 As System.Windows.Forms.Label
+    Public WithEvents frmPort_12 As System.Windows.Forms.GroupBox
+    Public WithEvents TrainInf_11 As System.Windows.Forms.CheckBox
+    Public WithEvents DIR_11 As System.Windows.Forms.CheckBox
+    Public WithEvents RCDbox_16 As System.Windows.Forms.TextBox
+    Public WithEvents RCDbox_17 As System.Windows.Forms.TextBox
+    Public WithEvents RCDbox_18 As System.Windows.Forms.TextBox
+    Public WithEvents RCD2_11 As System.Windows.Forms.Panel
+    Public WithEvents TrainAdres_11 As System.Windows.Forms.TextBox
+    Public WithEvents Option20_32 As System.Windows.Forms.RadioButton
+    Public WithEvents Option19_32 As System.Windows.Forms.RadioButton
+    Public WithEvents Option19_31 As System.Windows.Forms.RadioButton
+    Public WithEvents Option19_30 As System.Windows.Forms.RadioButton
+    Public WithEvents Frame5_26 As System.Windows.Forms.GroupBox
+    Public WithEvents Option20_31 As System.Windows.Forms.RadioButton
+    Public WithEvents Option20_30 As System.Windows.Forms.RadioButton
+    Public WithEvents Addres3_11 As System.Windows.Forms.TextBox
+    Public WithEvents txtSV_158 As System.Windows.Forms.TextBox
+    Public WithEvents txtSV_159 As System.Windows.Forms.TextBox
+End Class

@@ -1,0 +1,55 @@
+Partial Class FrmMain
+	Inherits System.Windows.Forms.Form
+	
+	Public WithEvents Option10_18 As System.Windows.Forms.RadioButton
+	Public WithEvents Option20_29 As System.Windows.Forms.RadioButton
+	Public WithEvents Option19_29 As System.Windows.Forms.RadioButton
+	Public WithEvents Option19_28 As System.Windows.Forms.RadioButton
+	Public WithEvents Option19_27 As System.Windows.Forms.RadioButton
+	Public WithEvents Frame5_25 As System.Windows.Forms.GroupBox
+	Public WithEvents Option20_28 As System.Windows.Forms.RadioButton
+	Public WithEvents Option20_27 As System.Windows.Forms.RadioButton
+	Public WithEvents Addres3_10 As System.Windows.Forms.TextBox
+	Public WithEvents txtSV_155 As System.Windows.Forms.TextBox
+	Public WithEvents txtSV_156 As System.Windows.Forms.TextBox
+	Public WithEvents txtSV_157 As System.Windows.Forms.TextBox
+	Public WithEvents LabelSimple3_10 As System.Windows.Forms.Label
+	Public WithEvents Extra2A_10 As System.Windows.Forms.Panel
+	Public WithEvents BlockDelay_10 As System.Windows.Forms.CheckBox
+	Public WithEvents Feedback_10 As System.Windows.Forms.PictureBox
+	Public WithEvents Option18_29 As System.Windows.Forms.RadioButton
+	Public WithEvents txtSV_80 As System.Windows.Forms.TextBox
+	Public WithEvents txtSV_79 As System.Windows.Forms.TextBox
+	Public WithEvents txtSV_78 As System.Windows.Forms.TextBox
+	Public WithEvents Addres2_10 As System.Windows.Forms.TextBox
+	Public WithEvents Option18_27 As System.Windows.Forms.RadioButton
+	Public WithEvents Option18_28 As System.Windows.Forms.RadioButton
+	Public WithEvents Option17_27 As System.Windows.Forms.RadioButton
+	Public WithEvents Option17_28 As System.Windows.Forms.RadioButton
+	Public WithEvents Option17_29 As System.Windows.Forms.RadioButton
+	Public WithEvents Frame5_9 As System.Windows.Forms.GroupBox
+	Public WithEvents LabelSimple2_10 As System.Windows.Forms.Label
+	Public WithEvents Extra1A_10 As System.Windows.Forms.Panel
+	Public WithEvents Label5_10 As System.Windows.Forms.Label
+	Public WithEvents Extra1B_10 As System.Windows.Forms.Panel
+	Public WithEvents Testbutton2_10 As System.Windows.Forms.Button
+	Public WithEvents Option10_16 As System.Windows.Forms.RadioButton
+	Public WithEvents Option10_15 As System.Windows.Forms.RadioButton
+	Public WithEvents Option10_14 As System.Windows.Forms.RadioButton
+	Public WithEvents PulsCode_10 As System.Windows.Forms.CheckBox
+	Public WithEvents Option10_13 As System.Windows.Forms.RadioButton
+	Public WithEvents Option10_12 As System.Windows.Forms.RadioButton
+	Public WithEvents Option10_1 As System.Windows.Forms.RadioButton
+	Public WithEvents Multi_10 As System.Windows.Forms.CheckBox
+	Public WithEvents Blink_10 As System.Windows.Forms.CheckBox
+	Public WithEvents Option10_9 As System.Windows.Forms.RadioButton
+	Public WithEvents Option10_8 As System.Windows.Forms.RadioButton
+	Public WithEvents Option10_11 As System.Windows.Forms.RadioButton
+	Public WithEvents Option10_10 As System.Windows.Forms.RadioButton
+	Public WithEvents Option10_7 As System.Windows.Forms.RadioButton
+	Public WithEvents Option10_17 As System.Windows.Forms.RadioButton
+	Public WithEvents SingleWrite_10 As System.Windows.Forms.Button
+	Public WithEvents SingleRead_10 As System.Windows.Forms.Button
+	Public WithEvents txtSV_32 As System.Windows.Forms.TextBox
+	Public WithEvents txtSV_31 As System.Windows.Forms.TextBox
+End Class

@@ -1,0 +1,54 @@
+Partial Class FrmMain
+	Inherits System.Windows.Forms.Form
+
+	Public WithEvents Option18_22 As System.Windows.Forms.RadioButton
+	Public WithEvents Option17_21 As System.Windows.Forms.RadioButton
+	Public WithEvents Option17_22 As System.Windows.Forms.RadioButton
+	Public WithEvents Option17_23 As System.Windows.Forms.RadioButton
+	Public WithEvents Frame5_7 As System.Windows.Forms.GroupBox
+	Public WithEvents LabelSimple2_8 As System.Windows.Forms.Label
+	Public WithEvents Extra1A_8 As System.Windows.Forms.Panel
+	Public WithEvents Label5_8 As System.Windows.Forms.Label
+	Public WithEvents Extra1B_8 As System.Windows.Forms.Panel
+	Public WithEvents Testbutton2_8 As System.Windows.Forms.Button
+	Public WithEvents Option8_16 As System.Windows.Forms.RadioButton
+	Public WithEvents Option8_15 As System.Windows.Forms.RadioButton
+	Public WithEvents Option8_14 As System.Windows.Forms.RadioButton
+	Public WithEvents PulsCode_8 As System.Windows.Forms.CheckBox
+	Public WithEvents Option8_13 As System.Windows.Forms.RadioButton
+	Public WithEvents Option8_12 As System.Windows.Forms.RadioButton
+	Public WithEvents Option8_1 As System.Windows.Forms.RadioButton
+	Public WithEvents Multi_8 As System.Windows.Forms.CheckBox
+	Public WithEvents Blink_8 As System.Windows.Forms.CheckBox
+	Public WithEvents Option8_9 As System.Windows.Forms.RadioButton
+	Public WithEvents Option8_8 As System.Windows.Forms.RadioButton
+	Public WithEvents Option8_11 As System.Windows.Forms.RadioButton
+	Public WithEvents Option8_10 As System.Windows.Forms.RadioButton
+	Public WithEvents Option8_7 As System.Windows.Forms.RadioButton
+	Public WithEvents Option8_17 As System.Windows.Forms.RadioButton
+	Public WithEvents SingleWrite_8 As System.Windows.Forms.Button
+	Public WithEvents SingleRead_8 As System.Windows.Forms.Button
+	Public WithEvents txtSV_26 As System.Windows.Forms.TextBox
+	Public WithEvents txtSV_25 As System.Windows.Forms.TextBox
+	Public WithEvents txtSV_24 As System.Windows.Forms.TextBox
+	Public WithEvents Addres1_8 As System.Windows.Forms.TextBox
+	Public WithEvents Option8_6 As System.Windows.Forms.RadioButton
+	Public WithEvents Option8_5 As System.Windows.Forms.RadioButton
+	Public WithEvents Option8_4 As System.Windows.Forms.RadioButton
+	Public WithEvents Option8_3 As System.Windows.Forms.RadioButton
+	Public WithEvents Option8_2 As System.Windows.Forms.RadioButton
+	Public WithEvents Option8_0 As System.Windows.Forms.RadioButton
+	Public WithEvents LabelSimple1_8 As System.Windows.Forms.Label
+	Public WithEvents frmPort_8 As System.Windows.Forms.GroupBox
+	Public WithEvents TrainInf_7 As System.Windows.Forms.CheckBox
+	Public WithEvents DIR_7 As System.Windows.Forms.CheckBox
+	Public WithEvents RCDbox_10 As System.Windows.Forms.TextBox
+	Public WithEvents RCDbox_11 As System.Windows.Forms.TextBox
+	Public WithEvents RCDbox_12 As System.Windows.Forms.TextBox
+	Public WithEvents RCD2_7 As System.Windows.Forms.Panel
+	Public WithEvents TrainAdres_7 As System.Windows.Forms.TextBox
+	Public WithEvents Option20_20 As System.Windows.Forms.RadioButton
+	Public WithEvents Option19_20 As System.Windows.Forms.RadioButton
+	Public WithEvents Option19_19 As System.Windows.Forms.RadioButton
+	Public WithEvents Option19_18 As System.Windows.Forms.RadioButton
+End Class

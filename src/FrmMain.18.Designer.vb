@@ -1,0 +1,55 @@
+Partial Class FrmMain
+    Inherits System.Windows.Forms.Form
+
+    Public WithEvents Frame5_22 As System.Windows.Forms.GroupBox
+    Public WithEvents Option20_19 As System.Windows.Forms.RadioButton
+    Public WithEvents Option20_18 As System.Windows.Forms.RadioButton
+    Public WithEvents Addres3_7 As System.Windows.Forms.TextBox
+    Public WithEvents txtSV_146 As System.Windows.Forms.TextBox
+    Public WithEvents txtSV_147 As System.Windows.Forms.TextBox
+    Public WithEvents txtSV_148 As System.Windows.Forms.TextBox
+    Public WithEvents LabelSimple3_7 As System.Windows.Forms.Label
+    Public WithEvents Extra2A_7 As System.Windows.Forms.Panel
+    Public WithEvents BlockDelay_7 As System.Windows.Forms.CheckBox
+    Public WithEvents Feedback_7 As System.Windows.Forms.PictureBox
+    Public WithEvents Option18_20 As System.Windows.Forms.RadioButton
+    Public WithEvents txtSV_71 As System.Windows.Forms.TextBox
+    Public WithEvents txtSV_70 As System.Windows.Forms.TextBox
+    Public WithEvents txtSV_69 As System.Windows.Forms.TextBox
+    Public WithEvents Addres2_7 As System.Windows.Forms.TextBox
+    Public WithEvents Option18_18 As System.Windows.Forms.RadioButton
+    Public WithEvents Option18_19 As System.Windows.Forms.RadioButton
+    Public WithEvents Option17_18 As System.Windows.Forms.RadioButton
+    Public WithEvents Option17_19 As System.Windows.Forms.RadioButton
+    Public WithEvents Option17_20 As System.Windows.Forms.RadioButton
+    Public WithEvents Frame5_6 As System.Windows.Forms.GroupBox
+    Public WithEvents LabelSimple2_7 As System.Windows.Forms.Label
+    Public WithEvents Extra1A_7 As System.Windows.Forms.Panel
+    Public WithEvents Label5_7 As System.Windows.Forms.Label
+    Public WithEvents Extra1B_7 As System.Windows.Forms.Panel
+    Public WithEvents Testbutton2_7 As System.Windows.Forms.Button
+    Public WithEvents Option7_16 As System.Windows.Forms.RadioButton
+    Public WithEvents Option7_15 As System.Windows.Forms.RadioButton
+    Public WithEvents Option7_14 As System.Windows.Forms.RadioButton
+    Public WithEvents PulsCode_7 As System.Windows.Forms.CheckBox
+    Public WithEvents Option7_13 As System.Windows.Forms.RadioButton
+    Public WithEvents Option7_12 As System.Windows.Forms.RadioButton
+    Public WithEvents Option7_1 As System.Windows.Forms.RadioButton
+    Public WithEvents Multi_7 As System.Windows.Forms.CheckBox
+    Public WithEvents Blink_7 As System.Windows.Forms.CheckBox
+    Public WithEvents Option7_9 As System.Windows.Forms.RadioButton
+    Public WithEvents Option7_8 As System.Windows.Forms.RadioButton
+    Public WithEvents Option7_11 As System.Windows.Forms.RadioButton
+    Public WithEvents Option7_10 As System.Windows.Forms.RadioButton
+    Public WithEvents Option7_7 As System.Windows.Forms.RadioButton
+    Public WithEvents Option7_17 As System.Windows.Forms.RadioButton
+    Public WithEvents SingleWrite_7 As System.Windows.Forms.Button
+    Public WithEvents SingleRead_7 As System.Windows.Forms.Button
+    Public WithEvents txtSV_23 As System.Windows.Forms.TextBox
+    Public WithEvents txtSV_22 As System.Windows.Forms.TextBox
+    Public WithEvents txtSV_21 As System.Windows.Forms.TextBox
+    Public WithEvents Addres1_7 As System.Windows.Forms.TextBox
+    Public WithEvents Option7_6 As System.Windows.Forms.RadioButton
+    Public WithEvents Option7_5 As System.Windows.Forms.RadioButton
+    Public WithEvents Option7_4 As System.Windows.Forms.RadioButton
+End Class

@@ -1,0 +1,57 @@
+Partial Class FrmMain
+    Inherits System.Windows.Forms.Form
+
+    Public WithEvents Option6_7 As System.Windows.Forms.RadioButton
+    Public WithEvents Option6_17 As System.Windows.Forms.RadioButton
+    Public WithEvents SingleWrite_6 As System.Windows.Forms.Button
+    Public WithEvents SingleRead_6 As System.Windows.Forms.Button
+    Public WithEvents txtSV_20 As System.Windows.Forms.TextBox
+    Public WithEvents txtSV_19 As System.Windows.Forms.TextBox
+    Public WithEvents txtSV_18 As System.Windows.Forms.TextBox
+    Public WithEvents Addres1_6 As System.Windows.Forms.TextBox
+    Public WithEvents Option6_6 As System.Windows.Forms.RadioButton
+    Public WithEvents Option6_5 As System.Windows.Forms.RadioButton
+    Public WithEvents Option6_4 As System.Windows.Forms.RadioButton
+    Public WithEvents Option6_3 As System.Windows.Forms.RadioButton
+    Public WithEvents Option6_2 As System.Windows.Forms.RadioButton
+    Public WithEvents Option6_0 As System.Windows.Forms.RadioButton
+    Public WithEvents LabelSimple1_6 As System.Windows.Forms.Label
+    Public WithEvents frmPort_6 As System.Windows.Forms.GroupBox
+    Public WithEvents TrainInf_5 As System.Windows.Forms.CheckBox
+    Public WithEvents DIR_5 As System.Windows.Forms.CheckBox
+    Public WithEvents RCDbox_7 As System.Windows.Forms.TextBox
+    Public WithEvents RCDbox_8 As System.Windows.Forms.TextBox
+    Public WithEvents RCDbox_9 As System.Windows.Forms.TextBox
+    Public WithEvents RCD2_5 As System.Windows.Forms.Panel
+    Public WithEvents TrainAdres_5 As System.Windows.Forms.TextBox
+    Public WithEvents Option20_14 As System.Windows.Forms.RadioButton
+    Public WithEvents Option19_14 As System.Windows.Forms.RadioButton
+    Public WithEvents Option19_13 As System.Windows.Forms.RadioButton
+    Public WithEvents Option19_12 As System.Windows.Forms.RadioButton
+    Public WithEvents Frame5_20 As System.Windows.Forms.GroupBox
+    Public WithEvents Option20_13 As System.Windows.Forms.RadioButton
+    Public WithEvents Option20_12 As System.Windows.Forms.RadioButton
+    Public WithEvents Addres3_5 As System.Windows.Forms.TextBox
+    Public WithEvents txtSV_140 As System.Windows.Forms.TextBox
+    Public WithEvents txtSV_141 As System.Windows.Forms.TextBox
+    Public WithEvents txtSV_142 As System.Windows.Forms.TextBox
+    Public WithEvents LabelSimple3_5 As System.Windows.Forms.Label
+    Public WithEvents Extra2A_5 As System.Windows.Forms.Panel
+    Public WithEvents BlockDelay_5 As System.Windows.Forms.CheckBox
+    Public WithEvents Feedback_5 As System.Windows.Forms.PictureBox
+    Public WithEvents Option18_14 As System.Windows.Forms.RadioButton
+    Public WithEvents txtSV_65 As System.Windows.Forms.TextBox
+    Public WithEvents txtSV_64 As System.Windows.Forms.TextBox
+    Public WithEvents txtSV_63 As System.Windows.Forms.TextBox
+    Public WithEvents Addres2_5 As System.Windows.Forms.TextBox
+    Public WithEvents Option18_12 As System.Windows.Forms.RadioButton
+    Public WithEvents Option18_13 As System.Windows.Forms.RadioButton
+    Public WithEvents Option17_12 As System.Windows.Forms.RadioButton
+    Public WithEvents Option17_13 As System.Windows.Forms.RadioButton
+    Public WithEvents Option17_14 As System.Windows.Forms.RadioButton
+    Public WithEvents Frame5_4 As System.Windows.Forms.GroupBox
+    Public WithEvents LabelSimple2_5 As System.Windows.Forms.Label
+    Public WithEvents Extra1A_5 As System.Windows.Forms.Panel
+    Public WithEvents Label5_5 As System.Windows.Forms.Label
+    Public WithEvents Extra1B_5 As System.Windows.Forms.Panel
+End Class

@@ -1,0 +1,54 @@
+Partial Class FrmMain
+    Inherits System.Windows.Forms.Form
+
+    Public WithEvents TrainInf_1 As System.Windows.Forms.CheckBox
+    Public WithEvents RCD2_1 As System.Windows.Forms.Panel
+    Public WithEvents TrainAdres_1 As System.Windows.Forms.TextBox
+    Public WithEvents BlockDelay_1 As System.Windows.Forms.CheckBox
+    Public WithEvents Feedback_1 As System.Windows.Forms.PictureBox
+    Public WithEvents Option18_2 As System.Windows.Forms.RadioButton
+    Public WithEvents Option17_2 As System.Windows.Forms.RadioButton
+    Public WithEvents Option17_1 As System.Windows.Forms.RadioButton
+    Public WithEvents Option17_0 As System.Windows.Forms.RadioButton
+    Public WithEvents Frame5_1 As System.Windows.Forms.GroupBox
+    Public WithEvents Option18_1 As System.Windows.Forms.RadioButton
+    Public WithEvents Option18_0 As System.Windows.Forms.RadioButton
+    Public WithEvents Addres2_1 As System.Windows.Forms.TextBox
+    Public WithEvents txtSV_51 As System.Windows.Forms.TextBox
+    Public WithEvents txtSV_52 As System.Windows.Forms.TextBox
+    Public WithEvents txtSV_53 As System.Windows.Forms.TextBox
+    Public WithEvents LabelSimple2_1 As System.Windows.Forms.Label
+    Public WithEvents Extra1A_1 As System.Windows.Forms.Panel
+    Public WithEvents Label5_1 As System.Windows.Forms.Label
+    Public WithEvents Extra1B_1 As System.Windows.Forms.Panel
+    Public WithEvents Testbutton2_1 As System.Windows.Forms.Button
+    Public WithEvents Option1_16 As System.Windows.Forms.RadioButton
+    Public WithEvents Option1_15 As System.Windows.Forms.RadioButton
+    Public WithEvents Option1_14 As System.Windows.Forms.RadioButton
+    Public WithEvents PulsCode_1 As System.Windows.Forms.CheckBox
+    Public WithEvents Option1_13 As System.Windows.Forms.RadioButton
+    Public WithEvents Option1_12 As System.Windows.Forms.RadioButton
+    Public WithEvents SingleWrite_1 As System.Windows.Forms.Button
+    Public WithEvents Option1_1 As System.Windows.Forms.RadioButton
+    Public WithEvents Multi_1 As System.Windows.Forms.CheckBox
+    Public WithEvents Blink_1 As System.Windows.Forms.CheckBox
+    Public WithEvents Option1_9 As System.Windows.Forms.RadioButton
+    Public WithEvents Option1_8 As System.Windows.Forms.RadioButton
+    Public WithEvents Option1_11 As System.Windows.Forms.RadioButton
+    Public WithEvents Option1_10 As System.Windows.Forms.RadioButton
+    Public WithEvents Option1_7 As System.Windows.Forms.RadioButton
+    Public WithEvents Option1_17 As System.Windows.Forms.RadioButton
+    Public WithEvents txtSV_3 As System.Windows.Forms.TextBox
+    Public WithEvents SingleRead_1 As System.Windows.Forms.Button
+    Public WithEvents txtSV_5 As System.Windows.Forms.TextBox
+    Public WithEvents txtSV_4 As System.Windows.Forms.TextBox
+    Public WithEvents Addres1_1 As System.Windows.Forms.TextBox
+    Public WithEvents Option1_6 As System.Windows.Forms.RadioButton
+    Public WithEvents Option1_5 As System.Windows.Forms.RadioButton
+    Public WithEvents Option1_4 As System.Windows.Forms.RadioButton
+    Public WithEvents Option1_3 As System.Windows.Forms.RadioButton
+    Public WithEvents Option1_2 As System.Windows.Forms.RadioButton
+    Public WithEvents Option1_0 As System.Windows.Forms.RadioButton
+    Public WithEvents BlockDisplay_1 As System.Windows.Forms.CheckBox
+    Public WithEvents txtSV_130 As System.Windows.Forms.TextBox
+End Class

@@ -1,0 +1,56 @@
+Partial Class FrmMain
+    Inherits System.Windows.Forms.Form
+
+    Public WithEvents SlotActivity_22 As System.Windows.Forms.PictureBox
+    Public WithEvents SlotActivity_29 As System.Windows.Forms.PictureBox
+    Public WithEvents SlotActivity_21 As System.Windows.Forms.PictureBox
+    Public WithEvents SlotActivity_28 As System.Windows.Forms.PictureBox
+    Public WithEvents SlotActivity_20 As System.Windows.Forms.PictureBox
+    Public WithEvents SlotActivity_27 As System.Windows.Forms.PictureBox
+    Public WithEvents SlotActivity_19 As System.Windows.Forms.PictureBox
+    Public WithEvents SlotActivity_26 As System.Windows.Forms.PictureBox
+    Public WithEvents SlotActivity_18 As System.Windows.Forms.PictureBox
+    Public WithEvents SlotActivity_25 As System.Windows.Forms.PictureBox
+    Public WithEvents SlotActivity_17 As System.Windows.Forms.PictureBox
+    Public WithEvents TakeTrainNr_28 As System.Windows.Forms.Button
+    Public WithEvents TakeTrainNr_29 As System.Windows.Forms.Button
+    Public WithEvents TakeTrainNr_30 As System.Windows.Forms.Button
+    Public WithEvents TakeTrainNr_31 As System.Windows.Forms.Button
+    Public WithEvents TakeTrainNr_32 As System.Windows.Forms.Button
+    Public WithEvents TakeTrainNr_24 As System.Windows.Forms.Button
+    Public WithEvents TakeTrainNr_23 As System.Windows.Forms.Button
+    Public WithEvents TakeTrainNr_22 As System.Windows.Forms.Button
+    Public WithEvents TakeTrainNr_21 As System.Windows.Forms.Button
+    Public WithEvents TakeTrainNr_20 As System.Windows.Forms.Button
+    Public WithEvents TakeTrainNr_27 As System.Windows.Forms.Button
+    Public WithEvents TakeTrainNr_19 As System.Windows.Forms.Button
+    Public WithEvents TakeTrainNr_26 As System.Windows.Forms.Button
+    Public WithEvents TakeTrainNr_18 As System.Windows.Forms.Button
+    Public WithEvents TakeTrainNr_25 As System.Windows.Forms.Button
+    Public WithEvents TakeTrainNr_17 As System.Windows.Forms.Button
+    Public WithEvents ClearTrainNr_32 As System.Windows.Forms.Button
+    Public WithEvents ClearTrainNr_31 As System.Windows.Forms.Button
+    Public WithEvents ClearTrainNr_30 As System.Windows.Forms.Button
+    Public WithEvents ClearTrainNr_29 As System.Windows.Forms.Button
+    Public WithEvents ClearTrainNr_28 As System.Windows.Forms.Button
+    Public WithEvents ClearTrainNr_27 As System.Windows.Forms.Button
+    Public WithEvents ClearTrainNr_26 As System.Windows.Forms.Button
+    Public WithEvents ClearTrainNr_25 As System.Windows.Forms.Button
+    Public WithEvents ClearTrainNr_24 As System.Windows.Forms.Button
+    Public WithEvents ClearTrainNr_23 As System.Windows.Forms.Button
+    Public WithEvents ClearTrainNr_22 As System.Windows.Forms.Button
+    Public WithEvents ClearTrainNr_21 As System.Windows.Forms.Button
+    Public WithEvents ClearTrainNr_20 As System.Windows.Forms.Button
+    Public WithEvents ClearTrainNr_19 As System.Windows.Forms.Button
+    Public WithEvents ClearTrainNr_18 As System.Windows.Forms.Button
+    Public WithEvents ClearTrainNr_17 As System.Windows.Forms.Button
+    Public WithEvents SlotOnDisplay_0 As System.Windows.Forms.RadioButton
+    Public WithEvents Slot17to32overlap As System.Windows.Forms.Panel
+    Public WithEvents SlotFrame As System.Windows.Forms.GroupBox
+    Public WithEvents F9toF28overlap As System.Windows.Forms.Panel
+    Friend WithEvents DirectionFrame As System.Windows.Forms.GroupBox
+    Public WithEvents RB_Direction_1 As System.Windows.Forms.RadioButton
+    Public WithEvents RB_Direction_0 As System.Windows.Forms.RadioButton
+    Public WithEvents CB_CheckF27 As System.Windows.Forms.CheckBox
+    Public WithEvents CB_CheckF26 As System.Windows.Forms.CheckBox
+End Class

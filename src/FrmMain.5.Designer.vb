@@ -1,0 +1,57 @@
+Partial Class FrmMain
+    Inherits System.Windows.Forms.Form
+
+    Public WithEvents VScroll2_12 As System.Windows.Forms.VScrollBar
+    Public WithEvents VScroll3_11 As System.Windows.Forms.VScrollBar
+    Public WithEvents VScroll2_11 As System.Windows.Forms.VScrollBar
+    Public WithEvents VScroll3_10 As System.Windows.Forms.VScrollBar
+    Public WithEvents VScroll2_10 As System.Windows.Forms.VScrollBar
+    Public WithEvents VScroll3_9 As System.Windows.Forms.VScrollBar
+    Public WithEvents VScroll2_9 As System.Windows.Forms.VScrollBar
+    Public WithEvents VScroll3_8 As System.Windows.Forms.VScrollBar
+    Public WithEvents VScroll2_8 As System.Windows.Forms.VScrollBar
+    Public WithEvents VScroll3_7 As System.Windows.Forms.VScrollBar
+    Public WithEvents VScroll2_7 As System.Windows.Forms.VScrollBar
+    Public WithEvents VScroll3_6 As System.Windows.Forms.VScrollBar
+    Public WithEvents VScroll2_6 As System.Windows.Forms.VScrollBar
+    Public WithEvents VScroll2_5 As System.Windows.Forms.VScrollBar
+    Public WithEvents VScroll3_5 As System.Windows.Forms.VScrollBar
+    Public WithEvents txtSV_123 As System.Windows.Forms.TextBox
+    Public WithEvents txtSV_122 As System.Windows.Forms.TextBox
+    Public WithEvents txtSV_120 As System.Windows.Forms.TextBox
+    Public WithEvents txtSV_119 As System.Windows.Forms.TextBox
+    Public WithEvents txtSV_117 As System.Windows.Forms.TextBox
+    Public WithEvents txtSV_116 As System.Windows.Forms.TextBox
+    Public WithEvents txtSV_114 As System.Windows.Forms.TextBox
+    Public WithEvents txtSV_113 As System.Windows.Forms.TextBox
+    Public WithEvents txtSV_111 As System.Windows.Forms.TextBox
+    Public WithEvents txtSV_110 As System.Windows.Forms.TextBox
+    Public WithEvents txtSV_108 As System.Windows.Forms.TextBox
+    Public WithEvents txtSV_107 As System.Windows.Forms.TextBox
+    Public WithEvents txtSV_105 As System.Windows.Forms.TextBox
+    Public WithEvents txtSV_104 As System.Windows.Forms.TextBox
+    Public WithEvents txtSV_102 As System.Windows.Forms.TextBox
+    Public WithEvents txtSV_101 As System.Windows.Forms.TextBox
+    Public WithEvents Label7_5 As System.Windows.Forms.Label
+    Public WithEvents Label7_4 As System.Windows.Forms.Label
+    Public WithEvents Label7_3 As System.Windows.Forms.Label
+    Public WithEvents Label7_2 As System.Windows.Forms.Label
+    Public WithEvents Label7_1 As System.Windows.Forms.Label
+    Public WithEvents Label7_0 As System.Windows.Forms.Label
+    Public WithEvents frmServo As System.Windows.Forms.GroupBox
+    Public WithEvents GPcmd_3 As System.Windows.Forms.Button
+    Public WithEvents GPcmd_2 As System.Windows.Forms.Button
+    Public WithEvents Label17 As System.Windows.Forms.Label
+    Public WithEvents Label6_5 As System.Windows.Forms.Label
+    Public WithEvents Label6_4 As System.Windows.Forms.Label
+    Public WithEvents Label6_3 As System.Windows.Forms.Label
+    Public WithEvents Label6_2 As System.Windows.Forms.Label
+    Public WithEvents Label6_1 As System.Windows.Forms.Label
+    Public WithEvents Label6_0 As System.Windows.Forms.Label
+    Public WithEvents frmBooster As System.Windows.Forms.GroupBox
+    Public WithEvents Timer6 As System.Windows.Forms.Timer
+    Public WithEvents Timer5 As System.Windows.Forms.Timer
+    Public WithEvents Timer4 As System.Windows.Forms.Timer
+    Public WithEvents Timer3 As System.Windows.Forms.Timer
+    Public WithEvents Timer2 As System.Windows.Forms.Timer
+End Class

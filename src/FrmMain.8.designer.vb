@@ -1,0 +1,55 @@
+Partial Class FrmMain
+    Inherits System.Windows.Forms.Form
+
+    Public WithEvents Option18_44 As System.Windows.Forms.RadioButton
+    Public WithEvents txtSV_95 As System.Windows.Forms.TextBox
+    Public WithEvents txtSV_94 As System.Windows.Forms.TextBox
+    Public WithEvents txtSV_93 As System.Windows.Forms.TextBox
+    Public WithEvents Addres2_15 As System.Windows.Forms.TextBox
+    Public WithEvents Option18_42 As System.Windows.Forms.RadioButton
+    Public WithEvents Option18_43 As System.Windows.Forms.RadioButton
+    Public WithEvents Option17_42 As System.Windows.Forms.RadioButton
+    Public WithEvents Option17_43 As System.Windows.Forms.RadioButton
+    Public WithEvents Option17_44 As System.Windows.Forms.RadioButton
+    Public WithEvents Frame5_14 As System.Windows.Forms.GroupBox
+    Public WithEvents LabelSimple2_15 As System.Windows.Forms.Label
+    Public WithEvents Extra1A_15 As System.Windows.Forms.Panel
+    Public WithEvents Label5_15 As System.Windows.Forms.Label
+    Public WithEvents Extra1B_15 As System.Windows.Forms.Panel
+    Public WithEvents Testbutton2_15 As System.Windows.Forms.Button
+    Public WithEvents Option15_16 As System.Windows.Forms.RadioButton
+    Public WithEvents Option15_15 As System.Windows.Forms.RadioButton
+    Public WithEvents Option15_14 As System.Windows.Forms.RadioButton
+    Public WithEvents PulsCode_15 As System.Windows.Forms.CheckBox
+    Public WithEvents Option15_13 As System.Windows.Forms.RadioButton
+    Public WithEvents Option15_12 As System.Windows.Forms.RadioButton
+    Public WithEvents Option15_1 As System.Windows.Forms.RadioButton
+    Public WithEvents Multi_15 As System.Windows.Forms.CheckBox
+    Public WithEvents Blink_15 As System.Windows.Forms.CheckBox
+    Public WithEvents Option15_9 As System.Windows.Forms.RadioButton
+    Public WithEvents Option15_8 As System.Windows.Forms.RadioButton
+    Public WithEvents Option15_11 As System.Windows.Forms.RadioButton
+    Public WithEvents Option15_10 As System.Windows.Forms.RadioButton
+    Public WithEvents Option15_7 As System.Windows.Forms.RadioButton
+    Public WithEvents Option15_17 As System.Windows.Forms.RadioButton
+    Public WithEvents SingleWrite_15 As System.Windows.Forms.Button
+    Public WithEvents SingleRead_15 As System.Windows.Forms.Button
+    Public WithEvents txtSV_47 As System.Windows.Forms.TextBox
+    Public WithEvents txtSV_46 As System.Windows.Forms.TextBox
+    Public WithEvents txtSV_45 As System.Windows.Forms.TextBox
+    Public WithEvents Addres1_15 As System.Windows.Forms.TextBox
+    Public WithEvents Option15_6 As System.Windows.Forms.RadioButton
+    Public WithEvents Option15_5 As System.Windows.Forms.RadioButton
+    Public WithEvents Option15_4 As System.Windows.Forms.RadioButton
+    Public WithEvents Option15_3 As System.Windows.Forms.RadioButton
+    Public WithEvents Option15_2 As System.Windows.Forms.RadioButton
+    Public WithEvents Option15_0 As System.Windows.Forms.RadioButton
+    Public WithEvents LabelSimple1_15 As System.Windows.Forms.Label
+    Public WithEvents frmPort_15 As System.Windows.Forms.GroupBox
+    Public WithEvents RCD2_14 As System.Windows.Forms.Panel
+    Public WithEvents TrainAdres_14 As System.Windows.Forms.TextBox
+    Public WithEvents Option14_18 As System.Windows.Forms.RadioButton
+    Public WithEvents Option20_41 As System.Windows.Forms.RadioButton
+    Public WithEvents Option19_41 As System.Windows.Forms.RadioButton
+    Public WithEvents Option19_40 As System.Windows.Forms.RadioButton
+End Class

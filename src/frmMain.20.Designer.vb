@@ -1,0 +1,54 @@
+Partial Class FrmMain
+    Inherits System.Windows.Forms.Form
+
+    Public WithEvents Testbutton2_5 As System.Windows.Forms.Button
+    Public WithEvents Option5_16 As System.Windows.Forms.RadioButton
+    Public WithEvents Option5_15 As System.Windows.Forms.RadioButton
+    Public WithEvents Option5_14 As System.Windows.Forms.RadioButton
+    Public WithEvents PulsCode_5 As System.Windows.Forms.CheckBox
+    Public WithEvents Option5_13 As System.Windows.Forms.RadioButton
+    Public WithEvents Option5_12 As System.Windows.Forms.RadioButton
+    Public WithEvents Option5_1 As System.Windows.Forms.RadioButton
+    Public WithEvents Multi_5 As System.Windows.Forms.CheckBox
+    Public WithEvents Blink_5 As System.Windows.Forms.CheckBox
+    Public WithEvents Option5_9 As System.Windows.Forms.RadioButton
+    Public WithEvents Option5_8 As System.Windows.Forms.RadioButton
+    Public WithEvents Option5_11 As System.Windows.Forms.RadioButton
+    Public WithEvents Option5_10 As System.Windows.Forms.RadioButton
+    Public WithEvents Option5_7 As System.Windows.Forms.RadioButton
+    Public WithEvents Option5_17 As System.Windows.Forms.RadioButton
+    Public WithEvents SingleWrite_5 As System.Windows.Forms.Button
+    Public WithEvents SingleRead_5 As System.Windows.Forms.Button
+    Public WithEvents txtSV_17 As System.Windows.Forms.TextBox
+    Public WithEvents txtSV_16 As System.Windows.Forms.TextBox
+    Public WithEvents txtSV_15 As System.Windows.Forms.TextBox
+    Public WithEvents Addres1_5 As System.Windows.Forms.TextBox
+    Public WithEvents Option5_6 As System.Windows.Forms.RadioButton
+    Public WithEvents Option5_5 As System.Windows.Forms.RadioButton
+    Public WithEvents Option5_4 As System.Windows.Forms.RadioButton
+    Public WithEvents Option5_3 As System.Windows.Forms.RadioButton
+    Public WithEvents Option5_2 As System.Windows.Forms.RadioButton
+    Public WithEvents Option5_0 As System.Windows.Forms.RadioButton
+    Public WithEvents BlockDisplay_5 As System.Windows.Forms.CheckBox
+    Public WithEvents LabelSimple1_5 As System.Windows.Forms.Label
+    Public WithEvents frmPort_5 As System.Windows.Forms.GroupBox
+    Public WithEvents RCD2_4 As System.Windows.Forms.Panel
+    Public WithEvents TrainAdres_4 As System.Windows.Forms.TextBox
+    Public WithEvents Option4_18 As System.Windows.Forms.RadioButton
+    Public WithEvents Option20_11 As System.Windows.Forms.RadioButton
+    Public WithEvents Option19_11 As System.Windows.Forms.RadioButton
+    Public WithEvents Option19_10 As System.Windows.Forms.RadioButton
+    Public WithEvents Option19_9 As System.Windows.Forms.RadioButton
+    Public WithEvents Frame5_19 As System.Windows.Forms.GroupBox
+    Public WithEvents Option20_10 As System.Windows.Forms.RadioButton
+    Public WithEvents Option20_9 As System.Windows.Forms.RadioButton
+    Public WithEvents Addres3_4 As System.Windows.Forms.TextBox
+    Public WithEvents txtSV_137 As System.Windows.Forms.TextBox
+    Public WithEvents txtSV_138 As System.Windows.Forms.TextBox
+    Public WithEvents txtSV_139 As System.Windows.Forms.TextBox
+    Public WithEvents LabelSimple3_4 As System.Windows.Forms.Label
+    Public WithEvents Extra2A_4 As System.Windows.Forms.Panel
+    Public WithEvents BlockDelay_4 As System.Windows.Forms.CheckBox
+    Public WithEvents Feedback_4 As System.Windows.Forms.PictureBox
+    Public WithEvents Option18_11 As System.Windows.Forms.RadioButton
+End Class
