@@ -252,7 +252,7 @@ Partial Class FrmMain
         '
         Me.SerialPort1.BaudRate = 19200
         Me.SerialPort1.DtrEnable = True
-        Me.SerialPort1.ParityReplace = CType(0, Byte)
+        ' ParityReplace is left at its default: Mono does not implement its setter, and Parity None never uses it.
         Me.SerialPort1.RtsEnable = True
         '
         'Timer9
