@@ -1,0 +1,133 @@
+''' <summary>
+''' The main menu's own jobs: Save/Load SV's, Print preview, Language and Mode.
+''' </summary>
+Public Class MenuTests
+
+    <Fact>
+    Public Sub SaveThenLoadGivesTheSameSVs()
+        Dim Form As FrmMain = StartTests.MainForm()
+        Dim FileName As String = System.IO.Path.GetTempFileName()
+        Dim Saved(177) As String
+        Dim Values() As Integer = Nothing
+        Dim i As Short
+        Try
+            Form.PicVer.Text = "149"
+            txtSV(3).Text = "15"
+            txtSV(4).Text = "10"
+            For i = 0 To 177
+                Saved(i) = txtSV(i).Text
+            Next
+            Form.SaveSVs(FileName)
+            ' SV 3 keeps its text, so only the load's own painting colours it.
+            For i = 4 To 177
+                txtSV(i).Text = "7"
+            Next
+            Form.PicVer.Text = "0"
+            Form.LoadSVs(FileName)
+            For i = 0 To 177
+                Assert.Equal(Saved(i), txtSV(i).Text)
+            Next
+            Assert.Equal("149", Form.PicVer.Text)
+            Assert.Equal(&HFFC0FF, System.Drawing.ColorTranslator.ToOle(txtSV(3).BackColor))
+            Assert.Equal(&HFFC0FF, System.Drawing.ColorTranslator.ToOle(txtSV(4).BackColor))
+
+            ' A value no SV can hold is loaded with the "wrong from file" colour.
+            Dim Lines() As String = System.IO.File.ReadAllLines(FileName)
+            Lines(5) = "300"
+            System.IO.File.WriteAllLines(FileName, Lines)
+            Form.LoadSVs(FileName)
+            Assert.Equal("300", txtSV(4).Text)
+            Assert.Equal(&H80C0FF, System.Drawing.ColorTranslator.ToOle(txtSV(4).BackColor))
+
+            ' Files of another layout are refused.
+            Lines(5) = "ten"
+            System.IO.File.WriteAllLines(FileName, Lines)
+            Assert.False(Form.ReadSVFile(FileName, Values))
+            System.IO.File.WriteAllLines(FileName, New String() {"149", "0", "81"})
+            Assert.False(Form.ReadSVFile(FileName, Values))
+        Finally
+            System.IO.File.Delete(FileName)
+            Form.PicVer.Text = "0"
+            For i = 3 To 98
+                txtSV(i).Text = "0"
+            Next
+            For i = 128 To 175
+                txtSV(i).Text = "0"
+            Next
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub LanguageMenuSwitchesTheTexts()
+        Dim Form As FrmMain = StartTests.MainForm()
+        Try
+            Form.mnuDE.PerformClick()
+            Assert.Equal(CByte(2), Taal)
+            Assert.Equal("SV's laden", Form.mnuLoad.Text)
+            Assert.Equal("Module Einstellungen", Form.frmModule.Text)
+            Assert.True(Form.mnuDE.Checked)
+            Assert.False(Form.mnuEN.Checked)
+            Form.mnuEN.PerformClick()
+            Assert.Equal("Load SV's", Form.mnuLoad.Text)
+            Assert.True(Form.mnuEN.Checked)
+            Assert.False(Form.mnuDE.Checked)
+        Finally
+            Taal = 0
+            Language_Main()
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub PrintPreviewShowsThePortsOfTheModule()
+        Dim Form As FrmMain = StartTests.MainForm()
+        Dim Print As FrmPrint = Global.BriraTra.My.MyProject.Forms.FrmPrint
+        Dim Closer As New Timer With {.Interval = 1000}
+        AddHandler Closer.Tick, Sub() Print.PrintPreviewDialog1.Close()
+        Try
+            Form.PicVer.Text = "149"
+            txtSV(3).Text = "15"
+            Addres1(1).Text = "5"
+            Closer.Start()
+            Form.PrintPeviewToolStripMenuItem.PerformClick()
+            Assert.Equal("LocoIO", Print.PrintingTitel.Text.Trim())
+            Assert.Contains("01 -> Input - Toggle Switch - Address: 05 - Direct - Code", Print.RichTextBox1.Text)
+            Assert.Contains("16 -> Port not used", Print.RichTextBox1.Text)
+        Finally
+            Closer.Stop()
+            Form.PicVer.Text = "0"
+            txtSV(3).Text = "0"
+            Addres1(1).Text = "1"
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub ModeAndInterfaceChangeWhatIsShown()
+        Dim Form As FrmMain = StartTests.MainForm()
+        Try
+            Form.mnuExpert.PerformClick()
+            Assert.Equal(CByte(1), Mode)
+            Assert.True(txtSV(4).Visible)
+            Assert.False(LabelSimple1(1).Visible)
+            Assert.True(Form.Init.Visible)
+            Assert.True(Form.mnuExpert.Checked)
+            Form.mnuSimple.PerformClick()
+            Assert.Equal(CByte(0), Mode)
+            Assert.False(txtSV(4).Visible)
+            Assert.True(LabelSimple1(1).Visible)
+            Assert.False(Form.Init.Visible)
+            Assert.True(Form.mnuSimple.Checked)
+            Assert.False(Form.mnuExpert.Checked)
+
+            Assert.False(Form.mnuDebug.Enabled)
+            Form.LBversion_0.Visible = True
+            Form.BriraTraconf()
+            Assert.True(Form.mnuDebug.Enabled)
+            Assert.True(Form.mnuCentral.Enabled)
+        Finally
+            Mode = 0
+            Form.LBversion_0.Visible = False
+            Form.BriraTraconf()
+        End Try
+    End Sub
+
+End Class
