@@ -249,7 +249,10 @@ Partial Friend Class FrmMain
 			outarray(RxCount) = Bytes(i)
 			RxCount = RxCount + 1
 			If RxLength = 0 And RxCount = 2 Then RxLength = outarray(1)
-			If RxLength > 1 And RxCount >= RxLength Then
+			If RxCount = 2 And RxLength < 2 Then
+				BadFrameCounter = BadFrameCounter + 1
+				RxCount = 0
+			ElseIf RxCount >= RxLength And RxLength > 1 Then
 				Check = 0
 				For j = 0 To RxLength - 1
 					Check = Check Xor outarray(j)
@@ -261,9 +264,6 @@ Partial Friend Class FrmMain
 				Else
 					BadFrameCounter = BadFrameCounter + 1
 				End If
-				RxCount = 0
-			ElseIf (RxLength = 1 And RxCount = 2) Or RxCount > SerBuffer Then
-				BadFrameCounter = BadFrameCounter + 1
 				RxCount = 0
 			End If
 		Next i
@@ -290,6 +290,7 @@ Partial Friend Class FrmMain
 		Select Case Message(0)
 			Case &H81
 				InterfaceAnswer = True
+				LBV = 0
 			Case &H82, &H83, &H85
 				GPStatus = Message(0)
 			Case &HB1, &HB2
