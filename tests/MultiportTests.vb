@@ -32,4 +32,72 @@ Public Class MultiportTests
         End Try
     End Sub
 
+    <Fact>
+    Public Sub WriteThenReadGivesBackTheMaskedOutputsOnly()
+        Dim OldPortNr = ComPortNr, OldSettings = ComPortSettings, OldInterface = Com_Interface
+        Dim OldModes(8) As String
+        ' Module 81/1 has ports 1-8 as outputs, 9-16 as inputs; output 3 and input 16 start on.
+        Using Bus As New StandIn("--port", "81/1:3=1", "--port", "81/1:16=1")
+            Dim Form As FrmMain = StartTests.MainForm()
+            Try
+                ComPortNr = 1
+                ComPortSettings = 2
+                Com_Interface = 2
+                Form.Set_Comm_Port()
+                Form.InterfaceSoort()
+                Form.StartTiming()
+                ' The program's mode SVs as a read of the module gives them: ports 1-8 outputs.
+                For i = 1 To 8
+                    OldModes(i) = txtSV(i * 3).Text
+                    txtSV(i * 3).Text = "129"
+                Next
+                ' Mask ports 5-8 and 16, data ports 5, 7 and 8: bit 7 of D2, D4 and D6 goes in PXCT1 / PXCT2.
+                For Each i In {5, 6, 7, 8, 16}
+                    MPckMask(i).CheckState = CheckState.Checked
+                Next
+                For Each i In {5, 7, 8}
+                    MPckData(i).CheckState = CheckState.Checked
+                Next
+                Form.mnuMultiport.PerformClick()
+                Form.MPwrite.PerformClick()
+                Assert.True(Bus.WaitFor("module 81/1 port 8 on"), String.Join(" | ", Bus.Output()))
+                Assert.DoesNotContain(Bus.Output(), Function(Line) Line.Contains("port 3 off") Or Line.Contains("port 16 off") Or Line.Contains("port 6 on"))
+                For i = 0 To 1
+                    Data(i).Text = ""
+                Next
+                Form.MPread.PerformClick()
+                Dim Watch = Diagnostics.Stopwatch.StartNew()
+                Do While Data(1).Text = "" And Watch.ElapsedMilliseconds < 5000
+                    Application.DoEvents()
+                    Threading.Thread.Sleep(20)
+                Loop
+                ' Ports 3, 5, 7, 8 and 16 are on; bit 7 of D5 and D6 came in PXCT2.
+                Assert.Equal({"80", "D4"}, {Data(0).Text, Data(1).Text})
+                Assert.Equal("0010101100000001", String.Join("", Enumerable.Range(1, 16).Select(Function(i) MPdata(i).Text)))
+                Assert.True(MPckData(16).Checked And MPckData(3).Checked And Not MPckData(6).Checked)
+                Assert.Equal({"0", "FF"}, {Mask(0).Text, Mask(1).Text})
+                Assert.True(Form.MP5_1.Checked And Form.MP12_0.Checked)
+            Finally
+                Form.StopTiming()
+                Form.CloseCom()
+                Form.LBversion_1.Text = TL(Taal, 89)
+                ComPortNr = OldPortNr
+                ComPortSettings = OldSettings
+                Com_Interface = OldInterface
+                Form.frmMultiport.Visible = False
+                For i = 1 To 8
+                    If OldModes(i) IsNot Nothing Then txtSV(i * 3).Text = OldModes(i)
+                Next
+                For i = 0 To 16
+                    MPckMask(i).CheckState = CheckState.Unchecked
+                    MPckData(i).CheckState = CheckState.Unchecked
+                Next
+                For i = 0 To 1
+                    Data(i).Text = ""
+                    Mask(i).Text = ""
+                Next
+            End Try
+        End Using
+    End Sub
+
 End Class
