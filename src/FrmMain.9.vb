@@ -78,6 +78,8 @@ Partial Friend Class FrmMain
 		SetClearTrainNrArray()
 		SetSlotSelectArray()
 		PicVer.Text = "0"
+		' Windows' first port; Mono starts with /dev/ttyS0, from which FrmProperties reads no number.
+		SerialPort1.PortName = "COM1"
 		Language_Main()
 		LocoIO_Normal()
 		HDLversie.Text = System.Reflection.Assembly.GetExecutingAssembly().GetName().Version.ToString(3)
@@ -219,10 +221,16 @@ Partial Friend Class FrmMain
 	Public Sub ReadPort()
 		Dim Count As Integer
 		If Not ComOpen Then Exit Sub
-		Do While SerialPort1.BytesToRead > 0
-			Count = SerialPort1.Read(arr, 0, System.Math.Min(SerialPort1.BytesToRead, SerBuffer + 1))
-			Receive(arr, Count)
-		Loop
+		Try
+			Do While SerialPort1.BytesToRead > 0
+				Count = SerialPort1.Read(arr, 0, System.Math.Min(SerialPort1.BytesToRead, SerBuffer + 1))
+				Receive(arr, Count)
+			Loop
+		Catch Ex As System.IO.IOException
+			' The interface is gone: from now on the senders say it is not found.
+			CloseCom()
+			LBversion_1.Text = TL(Taal, 89)
+		End Try
 	End Sub
 
 	''' <summary>

@@ -31,4 +31,31 @@ Public Class LinkTests
         End Using
     End Sub
 
+    ''' <summary>
+    ''' Feeds bytes to the receive path as reads from the port would: a good message reaches
+    ''' Dispatch (the power state it carries), a bad checksum counts as a bad frame, two messages
+    ''' in one read and one split over two reads are both handled, and a message cut off by the
+    ''' next opcode counts as a break.
+    ''' </summary>
+    <Fact>
+    Public Sub ReceiveSplitsAndChecksMessages()
+        Dim Form As FrmMain = StartTests.MainForm()
+        Dim Bad = BadFrameCounter, Breaks = BreakCounter
+        Form.Receive(New Byte() {&H83, &H7C}, 2)
+        Assert.Equal(&H83, GPStatus)
+        Form.Receive(New Byte() {&H82, &H7C}, 2)
+        Assert.Equal(&H83, GPStatus)
+        Assert.Equal(Bad + 1, BadFrameCounter)
+        Form.Receive(New Byte() {&H82, &H7D, &H85, &H7A}, 4)
+        Assert.Equal(&H85, GPStatus)
+        Form.Receive(New Byte() {&H83}, 1)
+        Assert.Equal(&H85, GPStatus)
+        Form.Receive(New Byte() {&H7C, &HB2}, 2)
+        Assert.Equal(&H83, GPStatus)
+        Form.Receive(New Byte() {&H82, &H7D}, 2)
+        Assert.Equal(&H82, GPStatus)
+        Assert.Equal(Breaks + 1, BreakCounter)
+        Assert.Equal(Bad + 1, BadFrameCounter)
+    End Sub
+
 End Class
