@@ -1,6 +1,11 @@
-' PLACEHOLDER: the designer work replaces this file.
+Option Strict Off
+Option Explicit On
 Friend Class FrmAbout
     Inherits System.Windows.Forms.Form
-    Public ColorFrame As New GroupBox
-    Public LabelColor_0, LabelColor_1, LabelColor_2, LabelColor_3, LabelColor_4, LabelColor_5, LabelColor_6, LabelColor_7, LabelColor_8, LabelColor_9 As New Label
+
+    Private Sub FrmAbout_Load(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles MyBase.Load
+        Dim Program As System.Reflection.AssemblyName = System.Reflection.Assembly.GetExecutingAssembly().GetName()
+        LabelProgram.Text = Program.Name & " " & Program.Version.ToString(3)
+        Language_Color()
+    End Sub
 End Class
