@@ -78,6 +78,8 @@ Partial Friend Class FrmMain
 		SetClearTrainNrArray()
 		SetSlotSelectArray()
 		PicVer.Text = "0"
+		' Windows' first port; Mono starts with /dev/ttyS0, from which FrmProperties reads no number.
+		SerialPort1.PortName = "COM1"
 		Language_Main()
 		LocoIO_Normal()
 		HDLversie.Text = System.Reflection.Assembly.GetExecutingAssembly().GetName().Version.ToString(3)
@@ -219,10 +221,16 @@ Partial Friend Class FrmMain
 	Public Sub ReadPort()
 		Dim Count As Integer
 		If Not ComOpen Then Exit Sub
-		Do While SerialPort1.BytesToRead > 0
-			Count = SerialPort1.Read(arr, 0, System.Math.Min(SerialPort1.BytesToRead, SerBuffer + 1))
-			Receive(arr, Count)
-		Loop
+		Try
+			Do While SerialPort1.BytesToRead > 0
+				Count = SerialPort1.Read(arr, 0, System.Math.Min(SerialPort1.BytesToRead, SerBuffer + 1))
+				Receive(arr, Count)
+			Loop
+		Catch Ex As System.IO.IOException
+			' The interface is gone: from now on the senders say it is not found.
+			CloseCom()
+			LBversion_1.Text = TL(Taal, 89)
+		End Try
 	End Sub
 
 	''' <summary>
@@ -249,7 +257,10 @@ Partial Friend Class FrmMain
 			outarray(RxCount) = Bytes(i)
 			RxCount = RxCount + 1
 			If RxLength = 0 And RxCount = 2 Then RxLength = outarray(1)
-			If RxLength > 1 And RxCount >= RxLength Then
+			If RxCount = 2 And RxLength < 2 Then
+				BadFrameCounter = BadFrameCounter + 1
+				RxCount = 0
+			ElseIf RxCount >= RxLength And RxLength > 1 Then
 				Check = 0
 				For j = 0 To RxLength - 1
 					Check = Check Xor outarray(j)
@@ -261,9 +272,6 @@ Partial Friend Class FrmMain
 				Else
 					BadFrameCounter = BadFrameCounter + 1
 				End If
-				RxCount = 0
-			ElseIf (RxLength = 1 And RxCount = 2) Or RxCount > SerBuffer Then
-				BadFrameCounter = BadFrameCounter + 1
 				RxCount = 0
 			End If
 		Next i
@@ -290,6 +298,7 @@ Partial Friend Class FrmMain
 		Select Case Message(0)
 			Case &H81
 				InterfaceAnswer = True
+				LBV = 0
 			Case &H82, &H83, &H85
 				GPStatus = Message(0)
 			Case &HB1, &HB2
