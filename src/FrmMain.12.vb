@@ -27,8 +27,9 @@ Partial Friend Class FrmMain
 
 	''' <summary>
 	''' Fills PicVer and the SV boxes from a file SaveSVs wrote. Values 0 to 255 are painted with the
-	''' "correct from file" colour (text 70), others with "wrong from file" (text 69). A file that
-	''' is not 179 whole numbers gives a message and changes nothing.
+	''' "correct from file" colour (text 70, BackgroundColor 1), others with "wrong from file" (text
+	''' 69, BackgroundColor 6), as FrmAbout's legend shows them. A file that is not 179 whole numbers
+	''' gives a message and changes nothing.
 	''' </summary>
 	Sub LoadSVs(ByVal FileName As String)
 		Dim Values() As Integer = Nothing
@@ -41,7 +42,7 @@ Partial Friend Class FrmMain
 		Calculation = True
 		PicVer.Text = CStr(Values(0))
 		For i = 0 To 177
-			If Values(i + 1) >= 0 And Values(i + 1) <= 255 Then BackgroundColor = 6 Else BackgroundColor = 5
+			If Values(i + 1) >= 0 And Values(i + 1) <= 255 Then BackgroundColor = 1 Else BackgroundColor = 6
 			' An unchanged text raises no TextChanged, so the handler is called to paint it.
 			If txtSV(i).Text = CStr(Values(i + 1)) Then
 				TxtSV_TextChanged(txtSV(i), New System.EventArgs())

@@ -28,8 +28,8 @@ Public Class MenuTests
                 Assert.Equal(Saved(i), txtSV(i).Text)
             Next
             Assert.Equal("149", Form.PicVer.Text)
-            Assert.Equal(&HFFC0FF, System.Drawing.ColorTranslator.ToOle(txtSV(3).BackColor))
-            Assert.Equal(&HFFC0FF, System.Drawing.ColorTranslator.ToOle(txtSV(4).BackColor))
+            Assert.Equal(&H80FFFF, System.Drawing.ColorTranslator.ToOle(txtSV(3).BackColor))
+            Assert.Equal(&H80FFFF, System.Drawing.ColorTranslator.ToOle(txtSV(4).BackColor))
 
             ' A value no SV can hold is loaded with the "wrong from file" colour.
             Dim Lines() As String = System.IO.File.ReadAllLines(FileName)
@@ -37,7 +37,7 @@ Public Class MenuTests
             System.IO.File.WriteAllLines(FileName, Lines)
             Form.LoadSVs(FileName)
             Assert.Equal("300", txtSV(4).Text)
-            Assert.Equal(&H80C0FF, System.Drawing.ColorTranslator.ToOle(txtSV(4).BackColor))
+            Assert.Equal(&HFFC0FF, System.Drawing.ColorTranslator.ToOle(txtSV(4).BackColor))
 
             ' Files of another layout are refused.
             Lines(5) = "ten"
@@ -83,6 +83,8 @@ Public Class MenuTests
         Dim Print As FrmPrint = Global.BriraTra.My.MyProject.Forms.FrmPrint
         Dim Closer As New Timer With {.Interval = 1000}
         AddHandler Closer.Tick, Sub() Print.PrintPreviewDialog1.Close()
+        ' Without a printer Mono's preview stops on a modal "No printers are installed" message.
+        Assert.True(System.Drawing.Printing.PrinterSettings.InstalledPrinters.Count > 0, "no CUPS printer (README: Printing)")
         Try
             Form.PicVer.Text = "149"
             txtSV(3).Text = "15"
@@ -103,6 +105,7 @@ Public Class MenuTests
     <Fact>
     Public Sub ModeAndInterfaceChangeWhatIsShown()
         Dim Form As FrmMain = StartTests.MainForm()
+        Dim Answered As Boolean = Form.LBversion_0.Visible
         Try
             Form.mnuExpert.PerformClick()
             Assert.Equal(CByte(1), Mode)
@@ -118,14 +121,17 @@ Public Class MenuTests
             Assert.True(Form.mnuSimple.Checked)
             Assert.False(Form.mnuExpert.Checked)
 
+            Form.LBversion_0.Visible = False
+            Form.BriraTraconf()
             Assert.False(Form.mnuDebug.Enabled)
+            Assert.False(Form.mnuCentral.Enabled)
             Form.LBversion_0.Visible = True
             Form.BriraTraconf()
             Assert.True(Form.mnuDebug.Enabled)
             Assert.True(Form.mnuCentral.Enabled)
         Finally
             Mode = 0
-            Form.LBversion_0.Visible = False
+            Form.LBversion_0.Visible = Answered
             Form.BriraTraconf()
         End Try
     End Sub
