@@ -213,7 +213,7 @@ Friend Class FrmCentralSetup
                 Reg0x40.Text = CStr(CShort(CLng(Reg0x40.Text) And 240) + CDbl(Brightness.Text))
         End Select
     End Sub
-    Private Sub BDadr_KeyUp(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyEventArgs)
+    Private Sub BDadr_KeyUp(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyEventArgs) Handles BDadr.KeyUp
         Dim KeyCode As Short = eventArgs.KeyCode
         Dim Shift As Short = eventArgs.KeyData \ &H10000
         ' An empty entry, or one outside 1 to 2047, falls back to 256.

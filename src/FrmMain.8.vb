@@ -303,7 +303,7 @@ Partial Class FrmMain
     ''' the current checkboxes, so every function of the group is resent on each change. Example: F9
     ''' and F11 on gives &amp;H10 + &amp;H40 = &amp;H50.
     ''' </summary>
-    Private Sub CB_CheckF9_CheckedChanged(sender As Object, e As EventArgs)
+    Private Sub CB_CheckF9_CheckedChanged(sender As Object, e As EventArgs) Handles CB_CheckF9.CheckedChanged
         If IsInitializing = True Then
             Exit Sub
         ElseIf Calculation = False Then
@@ -327,7 +327,7 @@ Partial Class FrmMain
         Send_D4(CByte(&H20), CByte(&H7), g)
     End Sub
 
-    Private Sub CB_CheckF10_CheckedChanged(sender As Object, e As EventArgs)
+    Private Sub CB_CheckF10_CheckedChanged(sender As Object, e As EventArgs) Handles CB_CheckF10.CheckedChanged
         If IsInitializing = True Then
             Exit Sub
         ElseIf Calculation = False Then
@@ -349,7 +349,7 @@ Partial Class FrmMain
         Send_D4(CByte(&H20), CByte(&H7), g)
     End Sub
 
-    Private Sub CB_CheckF11_CheckedChanged(sender As Object, e As EventArgs)
+    Private Sub CB_CheckF11_CheckedChanged(sender As Object, e As EventArgs) Handles CB_CheckF11.CheckedChanged
         If IsInitializing = True Then
             Exit Sub
         ElseIf Calculation = False Then
@@ -375,7 +375,7 @@ Partial Class FrmMain
     ''' F12, F20 and F28 use the same &amp;H10, &amp;H20 and &amp;H40 bits as the F9 group; only Y =
     ''' &amp;H5 tells the two groups apart.
     ''' </summary>
-    Private Sub CB_CheckF12_CheckedChanged(sender As Object, e As EventArgs)
+    Private Sub CB_CheckF12_CheckedChanged(sender As Object, e As EventArgs) Handles CB_CheckF12.CheckedChanged
         If IsInitializing = True Then
             Exit Sub
         ElseIf Calculation = False Then
@@ -397,7 +397,7 @@ Partial Class FrmMain
         Send_D4(CByte(&H20), CByte(&H5), g)
     End Sub
     '---------------------------------------------------------------------------------
-    Private Sub CB_CheckF13_CheckedChanged(sender As Object, e As EventArgs)
+    Private Sub CB_CheckF13_CheckedChanged(sender As Object, e As EventArgs) Handles CB_CheckF13.CheckedChanged
         If IsInitializing = True Then
             Exit Sub
         ElseIf Calculation = False Then
@@ -433,7 +433,7 @@ Partial Class FrmMain
         Send_D4(CByte(&H20), CByte(&H8), g)
     End Sub
 
-    Private Sub CB_CheckF14_CheckedChanged(sender As Object, e As EventArgs)
+    Private Sub CB_CheckF14_CheckedChanged(sender As Object, e As EventArgs) Handles CB_CheckF14.CheckedChanged
         If IsInitializing = True Then
             Exit Sub
         ElseIf Calculation = False Then
@@ -467,7 +467,7 @@ Partial Class FrmMain
         Send_D4(CByte(&H20), CByte(&H8), g)
     End Sub
 
-    Private Sub CB_CheckF15_CheckedChanged(sender As Object, e As EventArgs)
+    Private Sub CB_CheckF15_CheckedChanged(sender As Object, e As EventArgs) Handles CB_CheckF15.CheckedChanged
         If IsInitializing = True Then
             Exit Sub
         ElseIf Calculation = False Then
@@ -501,7 +501,7 @@ Partial Class FrmMain
         Send_D4(CByte(&H20), CByte(&H8), g)
     End Sub
 
-    Private Sub CB_CheckF16_CheckedChanged(sender As Object, e As EventArgs)
+    Private Sub CB_CheckF16_CheckedChanged(sender As Object, e As EventArgs) Handles CB_CheckF16.CheckedChanged
         If IsInitializing = True Then
             Exit Sub
         ElseIf Calculation = False Then
@@ -535,7 +535,7 @@ Partial Class FrmMain
         Send_D4(CByte(&H20), CByte(&H8), g)
     End Sub
 
-    Private Sub CB_CheckF17_CheckedChanged(sender As Object, e As EventArgs)
+    Private Sub CB_CheckF17_CheckedChanged(sender As Object, e As EventArgs) Handles CB_CheckF17.CheckedChanged
         If IsInitializing = True Then
             Exit Sub
         ElseIf Calculation = False Then
@@ -569,7 +569,7 @@ Partial Class FrmMain
         Send_D4(CByte(&H20), CByte(&H8), g)
     End Sub
 
-    Private Sub CB_CheckF18_CheckedChanged(sender As Object, e As EventArgs)
+    Private Sub CB_CheckF18_CheckedChanged(sender As Object, e As EventArgs) Handles CB_CheckF18.CheckedChanged
         If IsInitializing = True Then
             Exit Sub
         ElseIf Calculation = False Then
@@ -603,7 +603,7 @@ Partial Class FrmMain
         Send_D4(CByte(&H20), CByte(&H8), g)
     End Sub
 
-    Private Sub CB_CheckF19_CheckedChanged(sender As Object, e As EventArgs)
+    Private Sub CB_CheckF19_CheckedChanged(sender As Object, e As EventArgs) Handles CB_CheckF19.CheckedChanged
         If IsInitializing = True Then
             Exit Sub
         ElseIf Calculation = False Then
@@ -638,7 +638,7 @@ Partial Class FrmMain
     End Sub
 
     '----------------------------------------------------------------------------------
-    Private Sub CB_CheckF20_CheckedChanged(sender As Object, e As EventArgs)
+    Private Sub CB_CheckF20_CheckedChanged(sender As Object, e As EventArgs) Handles CB_CheckF20.CheckedChanged
         If IsInitializing = True Then
             Exit Sub
         ElseIf Calculation = False Then
@@ -660,7 +660,7 @@ Partial Class FrmMain
         Send_D4(CByte(&H20), CByte(&H5), g)
     End Sub
 
-    Private Sub CB_CheckF21_CheckedChanged(sender As Object, e As EventArgs)
+    Private Sub CB_CheckF21_CheckedChanged(sender As Object, e As EventArgs) Handles CB_CheckF21.CheckedChanged
         If IsInitializing = True Then
             Exit Sub
         ElseIf Calculation = False Then
@@ -696,7 +696,7 @@ Partial Class FrmMain
         Send_D4(CByte(&H20), CByte(&H9), g)
     End Sub
 
-    Private Sub CB_CheckF22_CheckedChanged(sender As Object, e As EventArgs)
+    Private Sub CB_CheckF22_CheckedChanged(sender As Object, e As EventArgs) Handles CB_CheckF22.CheckedChanged
         If IsInitializing = True Then
             Exit Sub
         ElseIf Calculation = False Then
@@ -730,7 +730,7 @@ Partial Class FrmMain
         Send_D4(CByte(&H20), CByte(&H9), g)
     End Sub
 
-    Private Sub CB_CheckF23_CheckedChanged(sender As Object, e As EventArgs)
+    Private Sub CB_CheckF23_CheckedChanged(sender As Object, e As EventArgs) Handles CB_CheckF23.CheckedChanged
         If IsInitializing = True Then
             Exit Sub
         ElseIf Calculation = False Then
@@ -764,7 +764,7 @@ Partial Class FrmMain
         Send_D4(CByte(&H20), CByte(&H9), g)
     End Sub
 
-    Private Sub CB_CheckF24_CheckedChanged(sender As Object, e As EventArgs)
+    Private Sub CB_CheckF24_CheckedChanged(sender As Object, e As EventArgs) Handles CB_CheckF24.CheckedChanged
         If IsInitializing = True Then
             Exit Sub
         ElseIf Calculation = False Then
@@ -798,7 +798,7 @@ Partial Class FrmMain
         Send_D4(CByte(&H20), CByte(&H9), g)
     End Sub
 
-    Private Sub CB_CheckF25_CheckedChanged(sender As Object, e As EventArgs)
+    Private Sub CB_CheckF25_CheckedChanged(sender As Object, e As EventArgs) Handles CB_CheckF25.CheckedChanged
         If IsInitializing = True Then
             Exit Sub
         ElseIf Calculation = False Then
@@ -901,7 +901,7 @@ Partial Class FrmMain
         Send_D4(CByte(&H20), CByte(&H9), g)
     End Sub
     '-------------------------------------------------------------------
-    Private Sub CB_CheckF28_CheckedChanged(sender As Object, e As EventArgs)
+    Private Sub CB_CheckF28_CheckedChanged(sender As Object, e As EventArgs) Handles CB_CheckF28.CheckedChanged
         If IsInitializing = True Then
             Exit Sub
         ElseIf Calculation = False Then
