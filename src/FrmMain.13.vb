@@ -409,9 +409,28 @@ Partial Friend Class FrmMain
 	End Sub
 
 	''' <summary>
+	''' CB_CheckF switches function F29to32767 through Send_D4 like the F9-F28 handlers: from F29
+	''' on, each seven functions have their own Y (10 for F29-F35, 11 for F36-F42 ...) and bits
+	''' &amp;H1 to &amp;H40 in Z. Y must stay below &amp;H80, so this reaches F854.
+	''' </summary>
+	Private Sub CB_CheckF_CheckedChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles CB_CheckF.CheckedChanged
+		If IsInitializing = True Then
+			Exit Sub
+		ElseIf Calculation = False Then
+			Exit Sub
+		End If
+		Dim F As Integer = CInt(F29to32767.Text) - 29
+		Dim g As Byte = CByte(&H0)
+		If CB_CheckF.Checked = True Then
+			g = g + CByte(2 ^ (F Mod 7))
+		End If
+		Send_D4(CByte(&H20), CByte(10 + F \ 7), g)
+	End Sub
+
+	''' <summary>
 	''' The boxes are kept in range like the code's other checks: an empty, non-numeric or
 	''' out-of-range entry falls back to the lowest value (train 0-9999, CV 1-1024, data 0-255,
-	''' function 29-32767).
+	''' function 29-854, the highest that CB_CheckF's message reaches).
 	''' </summary>
 	Private Sub CV_TextChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles CVtrain.TextChanged, CVnr.TextChanged, CVdata.TextChanged, F29to32767.TextChanged
 		If IsInitializing = True Then Exit Sub
@@ -420,7 +439,7 @@ Partial Friend Class FrmMain
 		Dim Max As Integer = 255
 		If Box Is CVtrain Then Max = 9999
 		If Box Is CVnr Then Min = 1 : Max = 1024
-		If Box Is F29to32767 Then Min = 29 : Max = 32767
+		If Box Is F29to32767 Then Min = 29 : Max = 854
 		If Not IsNumeric(Box.Text) Then
 			Box.Text = CStr(Min)
 		ElseIf CDbl(Box.Text) > Max Or CDbl(Box.Text) < Min Then
