@@ -177,8 +177,9 @@ Partial Friend Class FrmMain
 	''' A module's answer: D2 the SV, D3 its version, D5-D7 the values of SV, SV+1 and SV+2 (bit 7
 	''' of each back from PXCT1/PXCT2). An answer to FrmList's broadcast read (destination 0) adds
 	''' the module's line "address sub-address version" to the list; an answer to the job's request
-	''' fills the SV boxes, painted as read (BackgroundColor 1), or as written correct (2) or wrong
-	''' (3) when the module holds another value than the one written.
+	''' fills the SV boxes, painted in FrmAbout's colours: read (BackgroundColor 2, text 64), written
+	''' correct (3, text 65) or, when the module holds another value than the one written, wrong (5,
+	''' text 66).
 	''' </summary>
 	Sub Answer_SV(ByRef Message() As Byte)
 		Dim SV As Short
@@ -199,7 +200,7 @@ Partial Friend Class FrmMain
 		PicVer.Text = CStr(Version)
 		If JobCmd = 2 Then
 			If SV = 0 Then ModuleType(Version, Value(0))
-			BackgroundColor = 1
+			BackgroundColor = 2
 			For i = 0 To 2
 				Select Case SV + i
 					Case 1, 2, 99, 100, Is > 177
@@ -208,7 +209,7 @@ Partial Friend Class FrmMain
 				End Select
 			Next i
 		Else
-			If Value(0) = JobValue(JobIndex) Then BackgroundColor = 2 Else BackgroundColor = 3
+			If Value(0) = JobValue(JobIndex) Then BackgroundColor = 3 Else BackgroundColor = 5
 			ShowSV(SV, Value(0))
 		End If
 		BackgroundColor = 0
@@ -250,10 +251,14 @@ Partial Friend Class FrmMain
 	End Sub
 
 	''' <summary>
-	''' Shows what the module's SVs say: every port, and the extra opcodes of each port.
+	''' Shows what the module's SVs say: the blink rate in the high nibble of SV 0, every port, and
+	''' the extra opcodes of each port.
 	''' </summary>
 	Private Sub ShowModule()
 		Dim Port As Short
+		Calculation = False
+		BlinkRate.Text = CStr(CLng(txtSV(0).Text) \ 16)
+		Calculation = True
 		For Port = 1 To 16
 			ShowPort(Port)
 			Calculate_Addres2(Port * 3 + 48)
@@ -306,7 +311,7 @@ Partial Friend Class FrmMain
 				Index = 18
 		End Select
 		Select Case Mode
-			Case 27, 31, 91, 95, 192, 208
+			Case 27, 31, 91, 95, 192, 208, 224
 				Addr = Addr * 2 + (High And &H20) \ &H20
 			Case 39, 47, 103, 111
 				If PushButtonCode_0.Checked Then Addr = Addr * 2 + (High And &H20) \ &H20

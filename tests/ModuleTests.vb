@@ -59,7 +59,7 @@ Public Class ModuleTests
                 Assert.True(WaitUntil(Function() PubliSVCount = 0))
                 Assert.Equal("149", Form.PicVer.Text)
                 Assert.Equal("31", txtSV(9).Text)
-                Assert.Equal(&H80FFFF, Painted(10))
+                Assert.Equal(&HC0FFC0, Painted(10))
                 Assert.True(Option3(0).Checked)
                 Assert.Equal("10", Addres1(3).Text)
                 ' The stand-in's port 1 is an output on switch address 1 with bit 5 set: function 8.
@@ -90,7 +90,7 @@ Public Class ModuleTests
                 Assert.True(Bus.WaitFor("module 81/1 SV11 = 32"))
                 Bus.Send("sv 81/1 9")
                 Assert.True(Bus.WaitFor("module 81/1 SV9 = 95"))
-                Assert.Equal(&HC0FFC0, Painted(9))
+                Assert.Equal(&HFFFFC0, Painted(9))
                 Form.ReadAll.PerformClick()
                 Assert.True(WaitUntil(Function() PubliSVCount = 0))
                 Assert.True(Option3(1).Checked)
