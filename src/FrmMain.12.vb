@@ -28,18 +28,18 @@ Partial Friend Class FrmMain
 	''' <summary>
 	''' Fills PicVer and the SV boxes from a file SaveSVs wrote. Values 0 to 255 are painted with the
 	''' "correct from file" colour (text 70, BackgroundColor 1), others with "wrong from file" (text
-	''' 69, BackgroundColor 6), as FrmAbout's legend shows them. A file that is not 179 whole numbers
-	''' gives a message and changes nothing.
+	''' 69, BackgroundColor 6), as FrmAbout's legend shows them; the ports then show them as after a
+	''' read. A file that is not 179 whole numbers gives a message and changes nothing.
 	''' </summary>
 	Sub LoadSVs(ByVal FileName As String)
 		Dim Values() As Integer = Nothing
 		Dim i As Short
-		Dim Before As Byte = BackgroundColor
 		If Not ReadSVFile(FileName, Values) Then
 			MsgBox(TL(Taal, 1) & ": " & FileName & " ???", MsgBoxStyle.Critical)
 			Exit Sub
 		End If
-		Calculation = True
+		' The module type first: LocoIO_Normal clears SV 15-38 and bit 3 of SV 0.
+		ModuleType(Values(0), Values(1) And 255)
 		PicVer.Text = CStr(Values(0))
 		For i = 0 To 177
 			If Values(i + 1) >= 0 And Values(i + 1) <= 255 Then BackgroundColor = 1 Else BackgroundColor = 6
@@ -50,12 +50,12 @@ Partial Friend Class FrmMain
 				txtSV(i).Text = CStr(Values(i + 1))
 			End If
 		Next i
-		BackgroundColor = Before
-		' TODO: show the loaded SVs in the port frames with the module-SV routine (FrmMain.11.vb) once it lands on main.
+		BackgroundColor = 0
+		ShowModule()
 	End Sub
 
 	''' <summary>
-	''' Reads a file of SaveSVs' layout into Values (PIC version first); False when it is not one.
+	''' Reads a file of SaveSVs' layout into Values (PIC version first, a byte); False when it is not one.
 	''' </summary>
 	Function ReadSVFile(ByVal FileName As String, ByRef Values() As Integer) As Boolean
 		Dim Lines() As String = System.IO.File.ReadAllLines(FileName)
@@ -65,7 +65,7 @@ Partial Friend Class FrmMain
 		For i = 0 To 178
 			If Not Integer.TryParse(Lines(i), Values(i)) Then Return False
 		Next i
-		Return True
+		Return Values(0) >= 0 And Values(0) <= 255
 	End Function
 
 	Private Sub PrintToolStripMenuItem_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles PrintToolStripMenuItem.Click
@@ -96,14 +96,10 @@ Partial Friend Class FrmMain
 		frmMultiport.Visible = False
 	End Sub
 
-	Private Sub CLose_Renamed_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles CLose_Renamed.Click
-		frmLocoCentral.Visible = False
-	End Sub
-
 	''' <summary>
 	''' Lays the window out for Mode and the interface. Simple (Mode 0) shows the three SVs of each
 	''' port and extra opcode as one colour label (LabelSimple1-3); Expert (Mode 1) shows the SV
-	''' boxes with their row labels, the module's SV 0, 125-127 and 177 and Init. Debug and Central
+	''' boxes with their row labels and the module's SV 0, 125-127 and 177. Debug and Central
 	''' need an interface that answered (LBversion_0). The menus check the chosen language and mode.
 	''' </summary>
 	Public Sub BriraTraconf()
@@ -132,7 +128,6 @@ Partial Friend Class FrmMain
 		Label2(22).Visible = Expert
 		Label2(23).Visible = Expert
 		Label2(24).Visible = Expert
-		Init.Visible = Expert
 		mnuDebug.Enabled = LBversion_0.Visible
 		mnuCentral.Enabled = LBversion_0.Visible
 		mnuEN.Checked = (Taal = 0)

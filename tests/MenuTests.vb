@@ -7,9 +7,11 @@ Public Class MenuTests
     Public Sub SaveThenLoadGivesTheSameSVs()
         Dim Form As FrmMain = StartTests.MainForm()
         Dim FileName As String = System.IO.Path.GetTempFileName()
+        Dim StartFile As String = System.IO.Path.GetTempFileName()
         Dim Saved(177) As String
         Dim Values() As Integer = Nothing
         Dim i As Short
+        Form.SaveSVs(StartFile)
         Try
             Form.PicVer.Text = "149"
             txtSV(3).Text = "15"
@@ -28,6 +30,9 @@ Public Class MenuTests
                 Assert.Equal(Saved(i), txtSV(i).Text)
             Next
             Assert.Equal("149", Form.PicVer.Text)
+            ' Port 1 shows its function (toggle switch) and address as after a read.
+            Assert.True(Option1(2).Checked)
+            Assert.Equal("11", Addres1(1).Text)
             Assert.Equal(&H80FFFF, System.Drawing.ColorTranslator.ToOle(txtSV(3).BackColor))
             Assert.Equal(&H80FFFF, System.Drawing.ColorTranslator.ToOle(txtSV(4).BackColor))
 
@@ -46,14 +51,9 @@ Public Class MenuTests
             System.IO.File.WriteAllLines(FileName, New String() {"149", "0", "81"})
             Assert.False(Form.ReadSVFile(FileName, Values))
         Finally
+            Form.LoadSVs(StartFile)
             System.IO.File.Delete(FileName)
-            Form.PicVer.Text = "0"
-            For i = 3 To 98
-                txtSV(i).Text = "0"
-            Next
-            For i = 128 To 175
-                txtSV(i).Text = "0"
-            Next
+            System.IO.File.Delete(StartFile)
         End Try
     End Sub
 
@@ -81,14 +81,23 @@ Public Class MenuTests
     Public Sub PrintPreviewShowsThePortsOfTheModule()
         Dim Form As FrmMain = StartTests.MainForm()
         Dim Print As FrmPrint = Global.BriraTra.My.MyProject.Forms.FrmPrint
+        Dim FileName As String = System.IO.Path.GetTempFileName()
+        Dim StartFile As String = System.IO.Path.GetTempFileName()
+        Dim Lines(178) As String
         Dim Closer As New Timer With {.Interval = 1000}
         AddHandler Closer.Tick, Sub() Print.PrintPreviewDialog1.Close()
         ' Without a printer Mono's preview stops on a modal "No printers are installed" message.
         Assert.True(System.Drawing.Printing.PrinterSettings.InstalledPrinters.Count > 0, "no CUPS printer (README: Printing)")
+        ' A LocoIO 149 whose port 1 is a toggle switch input with address 5, the other ports unused.
+        For i As Short = 0 To 178
+            Lines(i) = "0"
+        Next
+        Lines(0) = "149" : Lines(2) = "81" : Lines(3) = "1" : Lines(4) = "15" : Lines(5) = "4"
+        Lines(100) = "81" : Lines(101) = "1"
+        System.IO.File.WriteAllLines(FileName, Lines)
+        Form.SaveSVs(StartFile)
         Try
-            Form.PicVer.Text = "149"
-            txtSV(3).Text = "15"
-            Addres1(1).Text = "5"
+            Form.LoadSVs(FileName)
             Closer.Start()
             Form.PrintPeviewToolStripMenuItem.PerformClick()
             Assert.Equal("LocoIO", Print.PrintingTitel.Text.Trim())
@@ -96,9 +105,9 @@ Public Class MenuTests
             Assert.Contains("16 -> Port not used", Print.RichTextBox1.Text)
         Finally
             Closer.Stop()
-            Form.PicVer.Text = "0"
-            txtSV(3).Text = "0"
-            Addres1(1).Text = "1"
+            Form.LoadSVs(StartFile)
+            System.IO.File.Delete(FileName)
+            System.IO.File.Delete(StartFile)
         End Try
     End Sub
 
@@ -111,13 +120,13 @@ Public Class MenuTests
             Assert.Equal(CByte(1), Mode)
             Assert.True(txtSV(4).Visible)
             Assert.False(LabelSimple1(1).Visible)
-            Assert.True(Form.Init.Visible)
+            Assert.True(txtSV(0).Visible)
             Assert.True(Form.mnuExpert.Checked)
             Form.mnuSimple.PerformClick()
             Assert.Equal(CByte(0), Mode)
             Assert.False(txtSV(4).Visible)
             Assert.True(LabelSimple1(1).Visible)
-            Assert.False(Form.Init.Visible)
+            Assert.False(txtSV(0).Visible)
             Assert.True(Form.mnuSimple.Checked)
             Assert.False(Form.mnuExpert.Checked)
 
