@@ -193,6 +193,8 @@ Partial Friend Class FrmMain
 			Extra1B(Port).Location = Panel(Port).Location
 			Panel(Port).Visible = False
 			Extra1B(Port).Visible = False
+			Panel(Port).BringToFront()
+			Extra1B(Port).BringToFront()
 			If Shown Then ExtraSet(Port, Feedback(Port).Visible)
 		Next Port
 	End Sub
