@@ -5,14 +5,6 @@ Partial Friend Class FrmMain
 	Inherits System.Windows.Forms.Form
 
 	''' <summary>
-	''' The number after the last "_" of a control's name: "Option12_5" gives 5, "Addres1_3" gives 3.
-	''' </summary>
-	Private Function ControlIndex(ByVal eventSender As System.Object) As Short
-		Dim Name As String = CType(eventSender, System.Windows.Forms.Control).Name
-		Return VB.Mid(Name, VB.InStrRev(Name, "_") + 1)
-	End Function
-
-	''' <summary>
 	''' The function buttons of port 1 to 16: Option1 to Option16.
 	''' </summary>
 	Private Function PortOptions(ByVal Port As Short) As System.Windows.Forms.RadioButton()
