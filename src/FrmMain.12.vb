@@ -99,8 +99,9 @@ Partial Friend Class FrmMain
 	''' <summary>
 	''' Lays the window out for Mode and the interface. Simple (Mode 0) shows the three SVs of each
 	''' port and extra opcode as one colour label (LabelSimple1-3); Expert (Mode 1) shows the SV
-	''' boxes with their row labels and the module's SV 0, 125-127 and 177. Debug and Central
-	''' need an interface that answered (LBversion_0). The menus check the chosen language and mode.
+	''' boxes with their row labels, the module's SV 0, 125-127 and 177 and the module type boxes
+	''' Servo and Booster. Debug, Central and Address List need an interface that answered
+	''' (LBversion_0). The menus check the chosen language and mode.
 	''' </summary>
 	Public Sub BriraTraconf()
 		Dim Expert As Boolean = (Mode = 1)
@@ -130,6 +131,10 @@ Partial Friend Class FrmMain
 		Label2(24).Visible = Expert
 		mnuDebug.Enabled = LBversion_0.Visible
 		mnuCentral.Enabled = LBversion_0.Visible
+		' The 19200 Intellibox (interface 3) gives no address list.
+		mnuList.Enabled = LBversion_0.Visible And Com_Interface <> 3
+		Servo.Visible = Expert
+		Booster.Visible = Expert
 		mnuEN.Checked = (Taal = 0)
 		mnuNL.Checked = (Taal = 1)
 		mnuDE.Checked = (Taal = 2)

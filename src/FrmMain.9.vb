@@ -6,8 +6,8 @@ Partial Friend Class FrmMain
 
 	''' <summary>
 	''' Bytes of the LocoNet message being gathered in outarray, the length it must reach (0 while
-	''' only the opcode of a variable-length message is known), and whether the interface answered
-	''' its status request 81 7E since InterfaceSoort sent it.
+	''' only the opcode of a variable-length message is known), and whether the interface has just
+	''' answered its status request 81 7E, so that a lone data byte next is its version.
 	''' </summary>
 	Dim RxCount As Integer
 	Dim RxLength As Integer
@@ -175,30 +175,17 @@ Partial Friend Class FrmMain
 	End Sub
 
 	''' <summary>
-	''' Asks the interface for its status (81 7E) and waits up to a second for its answer. An
-	''' interface that answers makes LBversion_0 visible, which every sender checks, and is named
-	''' in LBversion_1 with the version it gave; otherwise LBversion_1 keeps "No connection".
+	''' Asks the interface for its status (81 7E). Its answer, taken by Dispatch once the link's
+	''' timer runs, makes LBversion_0 visible, which every sender checks, and names the interface
+	''' in LBversion_1; without one LBversion_1 keeps "No connection".
 	''' </summary>
 	Public Sub InterfaceSoort()
-		Dim i As Short
 		LBversion_0.Visible = False
 		LBversion_1.Text = TL(Taal, 89)
 		If Not ComOpen Then Exit Sub
-		InterfaceAnswer = False
-		LBV = 0
 		Counter = 0
 		SendChar(&H81)
 		SendChar(&H7E)
-		For i = 1 To 50
-			System.Threading.Thread.Sleep(20)
-			ReadPort()
-			If InterfaceAnswer And LBV > 0 Then Exit For
-		Next i
-		If InterfaceAnswer Then
-			LBversion_0.Visible = True
-			If Com_Interface = 3 Or Com_Interface = 4 Then LBversion_1.Text = "Intellibox" Else LBversion_1.Text = "LocoBuffer"
-			If LBV > 0 Then LBversion_1.Text = LBversion_1.Text & " " & LBV
-		End If
 	End Sub
 
 	Public Sub StartTiming()
@@ -251,7 +238,11 @@ Partial Friend Class FrmMain
 				RxLength = ((Bytes(i) And &H60) \ &H20) * 2 + 2
 				If RxLength = 8 Then RxLength = 0
 			ElseIf RxCount = 0 Then
-				If InterfaceAnswer And LBV = 0 Then LBV = Bytes(i)
+				If InterfaceAnswer Then
+					LBV = Bytes(i)
+					LBversion_1.Text = LBversion_1.Text & " " & LBV
+					InterfaceAnswer = False
+				End If
 				Continue For
 			End If
 			outarray(RxCount) = Bytes(i)
@@ -299,6 +290,9 @@ Partial Friend Class FrmMain
 			Case &H81
 				InterfaceAnswer = True
 				LBV = 0
+				LBversion_0.Visible = True
+				If Com_Interface = 3 Or Com_Interface = 4 Then LBversion_1.Text = "Intellibox" Else LBversion_1.Text = "LocoBuffer"
+				BriraTraconf()
 			Case &H82, &H83, &H85
 				GPStatus = Message(0)
 			Case &HB1, &HB2

@@ -23,5 +23,5 @@ for i in $(seq 300); do
 done
 cd "$run"
 xvfb=()
-if [ -z "$DISPLAY" ]; then xvfb=(xvfb-run -a -s "-screen 0 1600x1000x24"); fi
+if [ -z "$DISPLAY" ]; then xvfb=(xvfb-run -a -s "-screen 0 1940x1100x24"); fi
 "${xvfb[@]}" env LD_PRELOAD="$stubs/ptyshim.so" MONO_IOMAP=all mono BriraTra.exe </dev/null || true
