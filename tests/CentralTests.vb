@@ -5,26 +5,14 @@
 Public Class CentralTests
 
     ''' <summary>Connects the program to the stand-in as LinkTests does and opens the Central panel.</summary>
-    Private Shared Function OpenCentral() As FrmMain
-        Dim Form As FrmMain = StartTests.MainForm()
-        ComPortNr = 1
-        ComPortSettings = 2
-        Com_Interface = 2
-        Form.Set_Comm_Port()
-        Form.InterfaceSoort()
-        Form.StartTiming()
-        ' Nothing in the program enables the Central menu yet; a connected link should.
-        Form.mnuCentral.Enabled = True
+    Private Shared Function OpenCentral(Bus As StandIn) As FrmMain
+        Dim Form As FrmMain = Bus.Connect()
         Form.mnuCentral.PerformClick()
-        Assert.True(WaitUntil(Function() CentralType <> 0))
+        Assert.True(StandIn.WaitUntil(Function() CentralType <> 0))
         Return Form
     End Function
 
     Private Shared Sub CloseCentral(Form As FrmMain)
-        Form.StopTiming()
-        Form.CloseCom()
-        Form.LBversion_1.Text = TL(Taal, 89)
-        Form.mnuCentral.Enabled = False
         Form.frmLocoCentral.Visible = False
         CentralType = 0
         CentralVersion = 0
@@ -34,29 +22,19 @@ Public Class CentralTests
     End Sub
 
     ''' <summary>Lets the program's timer read the link until Condition holds; False after 5 s.</summary>
-    Private Shared Function WaitUntil(Condition As Func(Of Boolean)) As Boolean
-        Dim Watch = Diagnostics.Stopwatch.StartNew()
-        Do Until Condition()
-            If Watch.ElapsedMilliseconds > 5000 Then Return False
-            Application.DoEvents()
-            Threading.Thread.Sleep(20)
-        Loop
-        Return True
-    End Function
-
     <Fact>
     Public Sub TakesATrainDrivesItAndFreesItsSlot()
         Using Bus As New StandIn()
-            Dim Form As FrmMain = OpenCentral()
+            Dim Form As FrmMain = OpenCentral(Bus)
             Try
                 Assert.Equal("LocoCentral", Form.CentralLabel_0.Text)
                 Form.SlotStatusButton.PerformClick()
                 Assert.True(Bus.WaitFor("rx BB 20 00"))
-                Assert.True(WaitUntil(Function() Form.TakeTrainNr_1.Enabled))
+                Assert.True(StandIn.WaitUntil(Function() Form.TakeTrainNr_1.Enabled))
                 Form.TrainNummer_1.Text = "3"
                 Form.TakeTrainNr_1.PerformClick()
                 Assert.True(Bus.WaitFor("slot 1 addr 3 in use"))
-                Assert.True(WaitUntil(Function() Form.SlotSelect_1.Enabled And (SlotStatus(1) And &H30) = &H30))
+                Assert.True(StandIn.WaitUntil(Function() Form.SlotSelect_1.Enabled And (SlotStatus(1) And &H30) = &H30))
                 Assert.Equal("3", Form.TrainNummer_1.Text)
 
                 ' Half speed on the 28-step slider (stored as 14 * 4.7), F1 and F12.
@@ -81,7 +59,7 @@ Public Class CentralTests
 
                 Form.ClearTrainNr_1.PerformClick()
                 Assert.True(Bus.WaitFor("slot 1 addr 3 free"))
-                Assert.True(WaitUntil(Function() Form.TakeTrainNr_1.Enabled))
+                Assert.True(StandIn.WaitUntil(Function() Form.TakeTrainNr_1.Enabled))
                 Assert.False(Form.SlotSelect_1.Enabled)
                 Assert.Equal("?", Form.SlotNr.Text)
             Finally
@@ -93,7 +71,7 @@ Public Class CentralTests
     <Fact>
     Public Sub NamesTheStationAndCoversTheSlotsItLacks()
         Using Bus As New StandIn("--station", "Intellibox", "--station-version", "5", "--slots", "16")
-            Dim Form As FrmMain = OpenCentral()
+            Dim Form As FrmMain = OpenCentral(Bus)
             Try
                 Assert.Equal(2, CentralType)
                 Assert.Equal(5, CentralVersion)
@@ -110,7 +88,7 @@ Public Class CentralTests
     <Fact>
     Public Sub WritesAndReadsCVs()
         Using Bus As New StandIn()
-            Dim Form As FrmMain = OpenCentral()
+            Dim Form As FrmMain = OpenCentral(Bus)
             Try
                 ' CV 300 and value 200 need the CV's bits 7-9 and the value's bit 7 in CVH.
                 Form.CVtrain.Text = "3"
@@ -121,7 +99,7 @@ Public Class CentralTests
                 Assert.Equal(3, CVaddr)
                 Form.CVdata.Text = "0"
                 Form.CVread.PerformClick()
-                Assert.True(WaitUntil(Function() Form.CVdata.Text = "200"))
+                Assert.True(StandIn.WaitUntil(Function() Form.CVdata.Text = "200"))
 
                 ' Train 0 is the programming track (service mode).
                 Form.CVtrain.Text = "0"
@@ -143,13 +121,13 @@ Public Class CentralTests
     <Fact>
     Public Sub SetupShowsAndWritesTheStationDefaults()
         Using Bus As New StandIn()
-            Dim Form As FrmMain = OpenCentral()
+            Dim Form As FrmMain = OpenCentral(Bus)
             Try
                 Assert.True(Form.LCSetup.Visible)
                 ' The stand-in starts with 0x40 = 0x18 (GO, brightness 8), 0x41 = 0, 0x43/0x44 = 0/2.
                 Form.LCSetup.PerformClick()
                 Dim Setup As FrmCentralSetup = Global.BriraTra.My.MyProject.Forms.FrmCentralSetup
-                Assert.True(WaitUntil(Function() Setup.Visible))
+                Assert.True(StandIn.WaitUntil(Function() Setup.Visible))
                 Assert.Equal("24", Setup.Reg0x40.Text)
                 Assert.Equal("8", Setup.Brightness.Text)
                 Assert.True(Setup.StartDef_1.Checked)
@@ -164,7 +142,7 @@ Public Class CentralTests
 
                 Form.LCSetup.PerformClick()
                 Setup = Global.BriraTra.My.MyProject.Forms.FrmCentralSetup
-                Assert.True(WaitUntil(Function() Setup.Visible))
+                Assert.True(StandIn.WaitUntil(Function() Setup.Visible))
                 Assert.Equal("88", Setup.Reg0x40.Text)
                 Assert.True(Setup.SpeedDef_1.Checked)
                 Assert.Equal("300", Setup.BDadr.Text)

@@ -11,37 +11,17 @@ Public Class ModuleTests
     ''' Connects the main form to the stand-in on COM1 as FrmProperties' OK does, with the job's
     ''' pacing timer shortened so that a whole module goes by in seconds; Done undoes it.
     ''' </summary>
-    Private Shared Function Connect() As FrmMain
-        Dim Form As FrmMain = StartTests.MainForm()
-        ComPortNr = 1
-        ComPortSettings = 2
-        Com_Interface = 2
-        Form.Set_Comm_Port()
-        Form.InterfaceSoort()
-        Form.StartTiming()
+    Private Shared Function Connect(Bus As StandIn) As FrmMain
+        Dim Form As FrmMain = Bus.Connect()
         Form.Timer4.Interval = 30
         Return Form
     End Function
 
     Private Shared Sub Done(Form As FrmMain)
-        Form.StopTiming()
-        Form.CloseCom()
         Form.Timer4.Interval = 150
-        Form.LBversion_1.Text = TL(Taal, 89)
         txtSV(1).Text = "81"
         txtSV(2).Text = "1"
     End Sub
-
-    ''' <summary>Pumps the form's events until Condition holds; False after Timeout ms.</summary>
-    Private Shared Function WaitUntil(Condition As Func(Of Boolean), Optional Timeout As Integer = 30000) As Boolean
-        Dim Watch = Stopwatch.StartNew()
-        Do Until Condition()
-            If Watch.ElapsedMilliseconds > Timeout Then Return False
-            Application.DoEvents()
-            Threading.Thread.Sleep(10)
-        Loop
-        Return True
-    End Function
 
     Private Shared Function Painted(SV As Integer) As Integer
         Return Drawing.ColorTranslator.ToOle(txtSV(SV).BackColor)
@@ -51,12 +31,12 @@ Public Class ModuleTests
     Public Sub ReadAllShowsThePortsOfTheModule()
         ' Port 3 as input "block detection active low" for feedback address 10 (stored as 4 and bit 5).
         Using Bus As New StandIn("--module", "81/1:149", "--sv", "81/1:9=31", "--sv", "81/1:10=4", "--sv", "81/1:11=112")
-            Dim Form As FrmMain = Connect()
+            Dim Form As FrmMain = Connect(Bus)
             Try
                 txtSV(1).Text = "81"
                 txtSV(2).Text = "1"
                 Form.ReadAll.PerformClick()
-                Assert.True(WaitUntil(Function() PubliSVCount = 0))
+                Assert.True(StandIn.WaitUntil(Function() PubliSVCount = 0))
                 Assert.Equal("149", Form.PicVer.Text)
                 Assert.Equal("31", txtSV(9).Text)
                 Assert.Equal(&HC0FFC0, Painted(10))
@@ -75,24 +55,24 @@ Public Class ModuleTests
     <Fact>
     Public Sub WriteAllPutsTheSVsIntoTheModuleAndReadAllShowsThemAgain()
         Using Bus As New StandIn("--module", "81/1:149")
-            Dim Form As FrmMain = Connect()
+            Dim Form As FrmMain = Connect(Bus)
             Try
                 txtSV(1).Text = "81"
                 txtSV(2).Text = "1"
                 Form.ReadAll.PerformClick()
-                Assert.True(WaitUntil(Function() PubliSVCount = 0))
+                Assert.True(StandIn.WaitUntil(Function() PubliSVCount = 0))
                 ' Port 3 becomes "block detection active high" for feedback address 20.
                 txtSV(9).Text = "95"
                 txtSV(10).Text = "9"
                 txtSV(11).Text = "32"
                 Form.WriteAll.PerformClick()
-                Assert.True(WaitUntil(Function() PubliSVCount = 0))
+                Assert.True(StandIn.WaitUntil(Function() PubliSVCount = 0))
                 Assert.True(Bus.WaitFor("module 81/1 SV11 = 32"))
                 Bus.Send("sv 81/1 9")
                 Assert.True(Bus.WaitFor("module 81/1 SV9 = 95"))
                 Assert.Equal(&HFFFFC0, Painted(9))
                 Form.ReadAll.PerformClick()
-                Assert.True(WaitUntil(Function() PubliSVCount = 0))
+                Assert.True(StandIn.WaitUntil(Function() PubliSVCount = 0))
                 Assert.True(Option3(1).Checked)
                 Assert.Equal("20", Addres1(3).Text)
             Finally
@@ -104,7 +84,7 @@ Public Class ModuleTests
     <Fact>
     Public Sub ReadOfAnAddressNoModuleHasSaysSo()
         Using Bus As New StandIn("--module", "81/1:149")
-            Dim Form As FrmMain = Connect()
+            Dim Form As FrmMain = Connect(Bus)
             Dim Shown As New List(Of String)
             ' Text 83 comes in a message box; this timer closes it and keeps its text.
             Dim Closer As New Timer With {.Interval = 100}
@@ -122,7 +102,7 @@ Public Class ModuleTests
                 txtSV(2).Text = "1"
                 Form.SingleRead_0.PerformClick()
                 Assert.True(Bus.WaitFor("rx E5 10 50 63"))
-                Assert.True(WaitUntil(Function() Shown.Count > 0, 5000))
+                Assert.True(StandIn.WaitUntil(Function() Shown.Count > 0, 5000))
                 Assert.Equal(TL(Taal, 83), Shown(0))
                 Assert.Equal(0, PubliSVCount)
                 Assert.True(frmPort(1).Enabled)
@@ -136,11 +116,11 @@ Public Class ModuleTests
     <Fact>
     Public Sub AddressListShowsEveryModuleOnTheBus()
         Using Bus As New StandIn("--module", "81/1:149", "--module", "82/3:150")
-            Dim Form As FrmMain = Connect()
+            Dim Form As FrmMain = Connect(Bus)
             Dim List As FrmList = Global.BriraTra.My.MyProject.Forms.FrmList
             Try
                 List.Show()
-                Assert.True(WaitUntil(Function() List.List.Items.Count = 2, 5000))
+                Assert.True(StandIn.WaitUntil(Function() List.List.Items.Count = 2, 5000))
                 Assert.Equal("081 001 149", List.List.Items(0))
                 Assert.Equal("082 003 150", List.List.Items(1))
             Finally

@@ -34,18 +34,11 @@ Public Class MultiportTests
 
     <Fact>
     Public Sub WriteThenReadGivesBackTheMaskedOutputsOnly()
-        Dim OldPortNr = ComPortNr, OldSettings = ComPortSettings, OldInterface = Com_Interface
         Dim OldModes(8) As String
         ' Module 81/1 has ports 1-8 as outputs, 9-16 as inputs; output 3 and input 16 start on.
         Using Bus As New StandIn("--port", "81/1:3=1", "--port", "81/1:16=1")
-            Dim Form As FrmMain = StartTests.MainForm()
+            Dim Form As FrmMain = Bus.Connect()
             Try
-                ComPortNr = 1
-                ComPortSettings = 2
-                Com_Interface = 2
-                Form.Set_Comm_Port()
-                Form.InterfaceSoort()
-                Form.StartTiming()
                 ' The program's mode SVs as a read of the module gives them: ports 1-8 outputs.
                 For i = 1 To 8
                     OldModes(i) = txtSV(i * 3).Text
@@ -66,11 +59,7 @@ Public Class MultiportTests
                     Data(i).Text = ""
                 Next
                 Form.MPread.PerformClick()
-                Dim Watch = Diagnostics.Stopwatch.StartNew()
-                Do While Data(1).Text = "" And Watch.ElapsedMilliseconds < 5000
-                    Application.DoEvents()
-                    Threading.Thread.Sleep(20)
-                Loop
+                StandIn.WaitUntil(Function() Data(1).Text <> "", 5000)
                 ' Ports 3, 5, 7, 8 and 16 are on; bit 7 of D5 and D6 came in PXCT2.
                 Assert.Equal({"80", "D4"}, {Data(0).Text, Data(1).Text})
                 Assert.Equal("0010101100000001", String.Join("", Enumerable.Range(1, 16).Select(Function(i) MPdata(i).Text)))
@@ -78,12 +67,6 @@ Public Class MultiportTests
                 Assert.Equal({"0", "FF"}, {Mask(0).Text, Mask(1).Text})
                 Assert.True(Form.MP5_1.Checked And Form.MP12_0.Checked)
             Finally
-                Form.StopTiming()
-                Form.CloseCom()
-                Form.LBversion_1.Text = TL(Taal, 89)
-                ComPortNr = OldPortNr
-                ComPortSettings = OldSettings
-                Com_Interface = OldInterface
                 Form.frmMultiport.Visible = False
                 For i = 1 To 8
                     If OldModes(i) IsNot Nothing Then txtSV(i * 3).Text = OldModes(i)

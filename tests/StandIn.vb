@@ -12,6 +12,7 @@ Friend Class StandIn
 
     ReadOnly Runner As Process
     ReadOnly Printed As New List(Of String)
+    Dim Connected As FrmMain
 
     ''' <summary>Starts the stand-in with the given options (e.g. "--module", "81/1:149") and waits until it is ready.</summary>
     Sub New(ParamArray Options As String())
@@ -39,6 +40,33 @@ Friend Class StandIn
         End If
     End Sub
 
+    ''' <summary>
+    ''' Connects the program to the stand-in as FrmProperties' OK does (COM1, LocoBuffer at 57600)
+    ''' and waits until the interface's answer made the senders ready; Dispose undoes it.
+    ''' </summary>
+    Function Connect() As FrmMain
+        Connected = StartTests.MainForm()
+        ComPortNr = 1
+        ComPortSettings = 2
+        Com_Interface = 2
+        Connected.Set_Comm_Port()
+        Connected.InterfaceSoort()
+        Connected.StartTiming()
+        If Not WaitUntil(Function() Connected.LBversion_0.Visible And LBV > 0) Then Throw New InvalidOperationException("The interface did not answer.")
+        Return Connected
+    End Function
+
+    ''' <summary>Pumps the program's events until Condition holds; False after Timeout ms.</summary>
+    Shared Function WaitUntil(Condition As Func(Of Boolean), Optional Timeout As Integer = 30000) As Boolean
+        Dim Watch = Stopwatch.StartNew()
+        Do Until Condition()
+            If Watch.ElapsedMilliseconds > Timeout Then Return False
+            Application.DoEvents()
+            Threading.Thread.Sleep(10)
+        Loop
+        Return True
+    End Function
+
     ''' <summary>Types one line at the stand-in's console.</summary>
     Sub Send(Line As String)
         Runner.StandardInput.WriteLine(Line)
@@ -64,6 +92,16 @@ Friend Class StandIn
 
     ''' <summary>Stops the stand-in, its socat and script (their whole process group).</summary>
     Sub Dispose() Implements IDisposable.Dispose
+        If Connected IsNot Nothing Then
+            Connected.StopTiming()
+            Connected.CloseCom()
+            Connected.LBversion_1.Text = TL(Taal, 89)
+            Connected.BriraTraconf()
+            ComPortNr = 0
+            ComPortSettings = 0
+            Com_Interface = 0
+            Connected = Nothing
+        End If
         If Runner.HasExited Then Exit Sub
         Process.Start("kill", "-TERM -- -" & Runner.Id).WaitForExit()
         Runner.WaitForExit(10000)
