@@ -141,5 +141,19 @@ Partial Friend Class FrmMain
 		mnuFrans.Checked = (Taal = 3)
 		mnuSimple.Checked = Not Expert
 		mnuExpert.Checked = Expert
+		FitWindow(Me, New System.EventArgs())
+	End Sub
+
+	''' <summary>
+	''' Sizes the window to the ports, the module settings and the status line; the designer keeps
+	''' the hidden panels beyond them. The servo and booster frames below the status line join it
+	''' while the module type shows them.
+	''' </summary>
+	Private Sub FitWindow(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles frmServo.VisibleChanged, frmBooster.VisibleChanged, frmLocoServo.VisibleChanged
+		Dim Bottom As Integer = frmStatus1.Bottom
+		If frmServo.Visible Then Bottom = System.Math.Max(Bottom, frmServo.Bottom)
+		If frmLocoServo.Visible Then Bottom = System.Math.Max(Bottom, frmLocoServo.Bottom)
+		If frmBooster.Visible Then Bottom = System.Math.Max(Bottom, frmBooster.Bottom)
+		ClientSize = New System.Drawing.Size(frmStatus1.Right + frmStatus2.Left, Bottom + frmStatus2.Left)
 	End Sub
 End Class

@@ -5,7 +5,10 @@ Partial Friend Class FrmMain
 	Inherits System.Windows.Forms.Form
 
 	Private Sub MnuMultiport_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles mnuMultiport.Click
+		' The designer keeps the panel beside the window; it covers the ports like the Central panel.
+		frmMultiport.Location = frmPort(1).Location
 		frmMultiport.Visible = True
+		frmMultiport.BringToFront()
 	End Sub
 
 	''' <summary>
