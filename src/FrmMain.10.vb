@@ -338,20 +338,7 @@ Partial Friend Class FrmMain
 		Dim Raw As Long = CLng(Addres1(Port).Text) - 1
 		Dim Third As Long = CLng(txtSV(Port * 3 + 2).Text)
 		Dim Closed As Long = ((Third \ 16) Xor (Third \ 32) Xor CLng(txtSV(Port * 3).Text) Xor CLng(Testbutton2Modus(Port))) And 1
-		Dim Opcode As Byte = &HB0
-		Dim SW1 As Byte = Raw And 127
-		Dim SW2 As Byte = ((Raw \ 128) And 15) Or &H10 Or (Closed * 32)
-		Dim Check As Byte = Opcode Xor SW1 Xor SW2
-		If LBversion_0.Visible Then
-			Counter = 0
-			SendChar(Opcode)
-			SendChar(SW1)
-			SendChar(SW2)
-			SendChar(Not Check)
-		Else
-			Counter = 10000
-		End If
-		CounterCheck()
+		Send_Loconet(&HB0, Raw And 127, ((Raw \ 128) And 15) Or &H10 Or (Closed * 32))
 		Testbutton2Modus(Port) = Not Testbutton2Modus(Port)
 	End Sub
 

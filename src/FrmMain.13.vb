@@ -12,34 +12,6 @@ Partial Friend Class FrmMain
 	Dim TakeSelect As Boolean
 
 	''' <summary>
-	''' The number after the last "_" of the control's name, e.g. "SlotSelect_12" gives 12.
-	''' </summary>
-	Private Function ControlIndex(ByVal eventSender As System.Object) As Short
-		Dim Name As String = CType(eventSender, System.Windows.Forms.Control).Name
-		ControlIndex = CShort(VB.Mid(Name, InStrRev(Name, "_") + 1))
-	End Function
-
-	''' <summary>
-	''' Sends one LocoNet message: the bytes given, then the check byte that makes the XOR of all
-	''' of them FF (as Send_D4 does).
-	''' </summary>
-	Private Sub Send_Loconet(ByVal ParamArray Bytes() As Byte)
-		Dim i As Short
-		If LBversion_0.Visible = True Then
-			Counter = 0
-			cc = 0
-			For i = 0 To UBound(Bytes)
-				SendChar(Bytes(i))
-				cc = cc Xor Bytes(i)
-			Next i
-			SendChar(CByte(Not cc))
-		Else
-			Counter = 10000
-		End If
-		CounterCheck()
-	End Sub
-
-	''' <summary>
 	''' Asks the command station (destination 80) for its register Register and the two after it;
 	''' Answer_Central takes the answer.
 	''' </summary>

@@ -3,8 +3,9 @@ Partial Class FrmMain
 
     Private components As System.ComponentModel.IContainer
     ''' <summary>
-    ''' The receive buffer of the serial link: arr holds the bytes read, outarray the bytes sent,
-    ''' readBuffer the text of the last read. New() sizes them before InitializeComponent.
+    ''' The serial link's buffers: arr holds the bytes read, outarray the LocoNet message being gathered
+    ''' from them, readBuffer the hex text of the message being handled. New() sets them before
+    ''' InitializeComponent.
     ''' </summary>
     Private arr() As Byte
     Private outarray() As Byte

@@ -83,7 +83,6 @@ Partial Friend Class FrmMain
 		Language_Main()
 		LocoIO_Normal()
 		HDLversie.Text = System.Reflection.Assembly.GetExecutingAssembly().GetName().Version.ToString(3)
-		LBversion_1.Text = TL(Taal, 89)
 		Calculation = True
 	End Sub
 
@@ -120,29 +119,43 @@ Partial Friend Class FrmMain
 	''' GO (GPcmd_1, GPcmd_3) switches the track power on, STOP (GPcmd_0, GPcmd_2) off.
 	''' </summary>
 	Private Sub GPcmd_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles GPcmd_0.Click, GPcmd_1.Click, GPcmd_2.Click, GPcmd_3.Click
-		If CType(eventSender, System.Windows.Forms.Control).Text = "GO" Then GPON() Else GPOFF()
+		If ControlIndex(eventSender) Mod 2 = 1 Then GPON() Else GPOFF()
 	End Sub
 
 	Public Sub GPON()
-		Send_2Byte(&H83)
+		Send_Loconet(&H83)
 	End Sub
 
 	Public Sub GPOFF()
-		Send_2Byte(&H82)
+		Send_Loconet(&H82)
 	End Sub
 
 	Public Sub GPIDLE()
-		Send_2Byte(&H85)
+		Send_Loconet(&H85)
 	End Sub
 
 	''' <summary>
-	''' Sends a two-byte LocoNet message: the opcode and its check byte.
+	''' The number after the last "_" of the control's name, e.g. "SlotSelect_12" gives 12.
 	''' </summary>
-	Private Sub Send_2Byte(ByVal Opcode As Byte)
-		If LBversion_0.Visible Then
+	Private Function ControlIndex(ByVal eventSender As System.Object) As Short
+		Dim Name As String = CType(eventSender, System.Windows.Forms.Control).Name
+		ControlIndex = CShort(VB.Mid(Name, InStrRev(Name, "_") + 1))
+	End Function
+
+	''' <summary>
+	''' Sends one LocoNet message: the bytes given, then the check byte that makes the XOR of all
+	''' of them FF (as Send_D4 does).
+	''' </summary>
+	Private Sub Send_Loconet(ByVal ParamArray Bytes() As Byte)
+		Dim i As Short
+		If LBversion_0.Visible = True Then
 			Counter = 0
-			SendChar(Opcode)
-			SendChar(Not Opcode)
+			cc = 0
+			For i = 0 To UBound(Bytes)
+				SendChar(Bytes(i))
+				cc = cc Xor Bytes(i)
+			Next i
+			SendChar(CByte(Not cc))
 		Else
 			Counter = 10000
 		End If
@@ -172,6 +185,7 @@ Partial Friend Class FrmMain
 		If SerialPort1.IsOpen Then SerialPort1.Close()
 		ComOpen = False
 		LBversion_0.Visible = False
+		LBversion_1.Text = TL(Taal, 89)
 	End Sub
 
 	''' <summary>
@@ -197,8 +211,14 @@ Partial Friend Class FrmMain
 		Timer3.Enabled = False
 	End Sub
 
+	''' <summary>
+	''' The timer stops while a tick runs, so a message box shown by the code a message reaches lets
+	''' no second tick read into the buffers the first one is using.
+	''' </summary>
 	Private Sub Timer3_Tick(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Timer3.Tick
+		Timer3.Enabled = False
 		ReadPort()
+		Timer3.Enabled = ComOpen
 	End Sub
 
 	''' <summary>
@@ -216,7 +236,6 @@ Partial Friend Class FrmMain
 		Catch Ex As System.IO.IOException
 			' The interface is gone: from now on the senders say it is not found.
 			CloseCom()
-			LBversion_1.Text = TL(Taal, 89)
 		End Try
 	End Sub
 
@@ -295,6 +314,7 @@ Partial Friend Class FrmMain
 				BriraTraconf()
 			Case &H82, &H83, &H85
 				GPStatus = Message(0)
+				Answer_GP()
 			Case &HB1, &HB2
 				Answer_Feedback(Message)
 			Case &HB4

@@ -95,7 +95,6 @@ Friend Class StandIn
         If Connected IsNot Nothing Then
             Connected.StopTiming()
             Connected.CloseCom()
-            Connected.LBversion_1.Text = TL(Taal, 89)
             Connected.BriraTraconf()
             ComPortNr = 0
             ComPortSettings = 0
