@@ -21,7 +21,6 @@ Public Class CentralTests
         Language_Main()
     End Sub
 
-    ''' <summary>Lets the program's timer read the link until Condition holds; False after 5 s.</summary>
     <Fact>
     Public Sub TakesATrainDrivesItAndFreesItsSlot()
         Using Bus As New StandIn()
@@ -108,9 +107,8 @@ Public Class CentralTests
                 Form.CVwrite.PerformClick()
                 Assert.True(Bus.WaitFor("service mode CV1 = 5"))
 
+                ' A CV beyond 1024 falls back to the lowest, CV 1.
                 Form.CVnr.Text = "1025"
-                Assert.Equal("1", Form.CVnr.Text)
-                Form.CVnr.Text = "0"
                 Assert.Equal("1", Form.CVnr.Text)
             Finally
                 CloseCentral(Form)

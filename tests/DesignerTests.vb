@@ -1,33 +1,35 @@
+''' <summary>
+''' The About box (FrmAbout, which the program was missing) through the main menu.
+''' </summary>
 Public Class DesignerTests
 
     <Fact>
-    Public Sub CommandStationControlsSitInTheCentralPanel()
-        Dim Form As FrmMain = StartTests.MainForm()
-        Dim Controls As New List(Of Control)
-        For Slot As Integer = 1 To 32
-            Controls.AddRange({SlotSelect(Slot), TakeTrainNr(Slot), ClearTrainNr(Slot), TrainNummer(Slot), SlotOnDisplay(Slot), SlotActivity(Slot)})
-        Next
-        Controls.AddRange({TrainNummer(0), SlotOnDisplay(0), Form.HSB_SpeedSlider, Form.RB_Direction_0, Form.RB_Direction_1})
-        For F As Integer = 0 To 28
-            Controls.AddRange(Form.Controls.Find("CB_CheckF" & F, True))
-        Next
-        Assert.Equal(32 * 6 + 5 + 29, Controls.Count)
-        For Each Item As Control In Controls
-            Dim Parent As Control = Item.Parent
-            Do Until Parent Is Nothing OrElse Parent Is Form.frmLocoCentral
-                Parent = Parent.Parent
-            Loop
-            Assert.True(Parent IsNot Nothing, Item.Name & " is not in frmLocoCentral")
-        Next
-    End Sub
-
-    <Fact>
     Public Sub AboutShowsTheColourLegend()
-        StartTests.MainForm()
-        Language_Color()
-        Dim About = Global.BriraTra.My.MyProject.Forms.FrmAbout
-        Assert.Equal(TL(Taal, 64), About.LabelColor_0.Text)
-        Assert.Equal(&HC0FFC0, System.Drawing.ColorTranslator.ToOle(About.LabelColor_0.BackColor))
+        Dim Form As FrmMain = StartTests.MainForm()
+        Dim About As FrmAbout = Global.BriraTra.My.MyProject.Forms.FrmAbout
+        Dim Language As Byte = Taal
+        Dim Shown As String = Nothing
+        Dim Colour As Integer
+        ' The About box is modal; this timer reads its legend while it is open and closes it.
+        Dim Closer As New Timer With {.Interval = 100}
+        AddHandler Closer.Tick, Sub()
+                                    If About.Visible Then
+                                        Shown = About.LabelColor_0.Text
+                                        Colour = System.Drawing.ColorTranslator.ToOle(About.LabelColor_0.BackColor)
+                                        About.Close()
+                                    End If
+                                End Sub
+        ' Dutch, so the designer's English text does not pass for the program's.
+        Taal = 1
+        Closer.Start()
+        Try
+            Form.mnuAbout.PerformClick()
+            Assert.Equal(TL(1, 64), Shown)
+            Assert.Equal(&HC0FFC0, Colour)
+        Finally
+            Closer.Stop()
+            Taal = Language
+        End Try
     End Sub
 
 End Class

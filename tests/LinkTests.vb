@@ -19,11 +19,12 @@ Public Class LinkTests
     ''' Feeds bytes to the receive path as reads from the port would: a good message reaches
     ''' Dispatch (the power state it carries), a bad checksum counts as a bad frame, two messages
     ''' in one read and one split over two reads are both handled, and a message cut off by the
-    ''' next opcode counts as a break.
+    ''' next opcode counts as a break. The first message ends any message an earlier test left unfinished.
     ''' </summary>
     <Fact>
     Public Sub ReceiveSplitsAndChecksMessages()
         Dim Form As FrmMain = StartTests.MainForm()
+        Form.Receive(New Byte() {&H85, &H7A}, 2)
         Dim Bad = BadFrameCounter, Breaks = BreakCounter
         Form.Receive(New Byte() {&H83, &H7C}, 2)
         Assert.Equal(&H83, GPStatus)

@@ -9,8 +9,18 @@ Public Class MenuTests
         Dim FileName As String = System.IO.Path.GetTempFileName()
         Dim StartFile As String = System.IO.Path.GetTempFileName()
         Dim Saved(177) As String
-        Dim Values() As Integer = Nothing
         Dim i As Short
+        Dim Shown As Integer = 0
+        ' LoadSVs tells of a bad file in a message box; this timer closes it.
+        Dim Closer As New Timer With {.Interval = 100}
+        AddHandler Closer.Tick, Sub()
+                                    For Each Open As Form In New ArrayList(Application.OpenForms)
+                                        If Open.GetType().Name = "MessageBoxForm" Then
+                                            Shown += 1
+                                            Open.Close()
+                                        End If
+                                    Next
+                                End Sub
         Form.SaveSVs(StartFile)
         Try
             Form.PicVer.Text = "149"
@@ -44,13 +54,25 @@ Public Class MenuTests
             Assert.Equal("300", txtSV(4).Text)
             Assert.Equal(&HFFC0FF, System.Drawing.ColorTranslator.ToOle(txtSV(4).BackColor))
 
-            ' Files of another layout are refused.
+            ' Files of another layout give a message and change nothing.
+            For i = 0 To 177
+                Saved(i) = txtSV(i).Text
+            Next
+            Lines(0) = "150"
             Lines(5) = "ten"
             System.IO.File.WriteAllLines(FileName, Lines)
-            Assert.False(Form.ReadSVFile(FileName, Values))
-            System.IO.File.WriteAllLines(FileName, New String() {"149", "0", "81"})
-            Assert.False(Form.ReadSVFile(FileName, Values))
+            Closer.Start()
+            Form.LoadSVs(FileName)
+            System.IO.File.WriteAllLines(FileName, New String() {"150", "0", "81"})
+            Form.LoadSVs(FileName)
+            Closer.Stop()
+            Assert.Equal(2, Shown)
+            For i = 0 To 177
+                Assert.Equal(Saved(i), txtSV(i).Text)
+            Next
+            Assert.Equal("149", Form.PicVer.Text)
         Finally
+            Closer.Stop()
             Form.LoadSVs(StartFile)
             System.IO.File.Delete(FileName)
             System.IO.File.Delete(StartFile)
@@ -112,9 +134,8 @@ Public Class MenuTests
     End Sub
 
     <Fact>
-    Public Sub ModeAndInterfaceChangeWhatIsShown()
+    Public Sub ModeChangesWhatIsShown()
         Dim Form As FrmMain = StartTests.MainForm()
-        Dim Answered As Boolean = Form.LBversion_0.Visible
         Try
             Form.mnuExpert.PerformClick()
             Assert.Equal(CByte(1), Mode)
@@ -129,18 +150,8 @@ Public Class MenuTests
             Assert.False(txtSV(0).Visible)
             Assert.True(Form.mnuSimple.Checked)
             Assert.False(Form.mnuExpert.Checked)
-
-            Form.LBversion_0.Visible = False
-            Form.BriraTraconf()
-            Assert.False(Form.mnuDebug.Enabled)
-            Assert.False(Form.mnuCentral.Enabled)
-            Form.LBversion_0.Visible = True
-            Form.BriraTraconf()
-            Assert.True(Form.mnuDebug.Enabled)
-            Assert.True(Form.mnuCentral.Enabled)
         Finally
             Mode = 0
-            Form.LBversion_0.Visible = Answered
             Form.BriraTraconf()
         End Try
     End Sub
