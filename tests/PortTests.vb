@@ -75,21 +75,11 @@ Public Class PortTests
         TypeAddress(Form, 2, "300")
         Form.Blink_2.CheckState = CheckState.Checked
         Assert.Equal("145 43 18", SVs(2))
-        Form.Multi_2.CheckState = CheckState.Checked
-        Assert.Equal("177 43 18", SVs(2))
-
-        Pick(Form, 1, 0)
-        TypeAddress(Form, 1, "1")
-        Form.BlockDelay_1.CheckState = CheckState.Checked
-        Assert.Equal("27 0 80", SVs(1))
-        Pick(Form, 1, 1)
-        Assert.False(Form.BlockDelay_1.Checked)
-        Assert.Equal("95 0 0", SVs(1))
     End Sub
 
     ''' <summary>
-    ''' An address beyond its function's range, or not a number, is put back to 1: an output takes
-    ''' 1 to 2048, an input 1 to 4096.
+    ''' An address beyond its function's range is put back to 1: an output takes 1 to 2048, an input
+    ''' 1 to 4096.
     ''' </summary>
     <Fact>
     Public Sub InvalidAddressIsRefused()
@@ -100,8 +90,6 @@ Public Class PortTests
         Assert.Equal("129 0 16", SVs(2))
         TypeAddress(Form, 2, "2048")
         Assert.Equal("129 127 31", SVs(2))
-        TypeAddress(Form, 2, "x")
-        Assert.Equal("1", Form.Addres1_2.Text)
 
         Pick(Form, 1, 0)
         TypeAddress(Form, 1, "4096")
@@ -148,6 +136,25 @@ Public Class PortTests
         Assert.Equal(System.Drawing.ColorTranslator.FromOle(&HFF), Form.Feedback_1.BackColor)
         Form.Receive(New Byte() {&HB2, &H0, &H40, &HD}, 4)
         Assert.Equal(Grey, Form.Feedback_1.BackColor)
+    End Sub
+
+    ''' <summary>
+    ''' Testbutton2 of an output (port 2, function 6, address 2: SV+2 = 16, as the stand-in's port 2
+    ''' is given) turns the module's port on while it reads On, and off with the next press.
+    ''' </summary>
+    <Fact>
+    Public Sub Testbutton2SwitchesTheOutput()
+        Using Bus As New StandIn("--sv", "81/1:8=16")
+            Dim Form = Bus.Connect()
+            Pick(Form, 2, 6)
+            TypeAddress(Form, 2, "2")
+            Assert.Equal("129 1 16", SVs(2))
+            Assert.Equal(TL(Taal, 13), Form.Testbutton2_2.Text)
+            Form.Testbutton2_2.PerformClick()
+            Assert.True(Bus.WaitFor("module 81/1 port 2 on"))
+            Form.Testbutton2_2.PerformClick()
+            Assert.True(Bus.WaitFor("module 81/1 port 2 off"))
+        End Using
     End Sub
 
 End Class

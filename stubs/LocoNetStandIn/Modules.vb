@@ -16,11 +16,12 @@
 '   Answer to both: SRC = address, DST = 50, DSTH = 1, D1 = cmd, D2 = 0, D3 = version, D4 = 0,
 '                   D5 = states of ports 1-8, D6 = states of ports 9-16, D7 = D8 = 0.
 ' Port N's SVs: 3N = configuration (bit 7 set = output), 3N+1 = address bits 0-6, 3N+2 = address
-' bits 7-10 in bits 0-3, bit 5 = the direction an output answers to (1 = closed) or an input's I bit.
+' bits 7-10 in bits 0-3, bit 5 = an input's I bit; an output answers to closed when bits 4 and 5
+' differ and to thrown when they agree (the program's ToolTipText: push button 2A or 2A - 1).
 ' An output's switch address is that address + 1; it goes on by a switch request B0 for it in its
 ' direction with the on bit, off by one in its direction without the on bit or in the other
 ' direction with it. An input's sensor address (as OPC_INPUT_REP carries it) is address * 2 + I + 1.
-' A new module has ports 1-8 as outputs on switch addresses 1-8 (closed) and ports 9-16 as inputs
+' A new module has ports 1-8 as outputs on switch addresses 1-8 (thrown) and ports 9-16 as inputs
 ' on sensor addresses 1-8; all ports start off.
 Public Class SvModule
     Public SV(177) As Integer
@@ -70,7 +71,7 @@ Public Class SvModule
     Sub Switch(Address As Integer, Closed As Boolean, Active As Boolean)
         For Port = 1 To 16
             If IsOutput(Port) AndAlso PortAddress(Port) + 1 = Address Then
-                If Closed = ((SV(Port * 3 + 2) And &H20) <> 0) Then
+                If Closed = (((SV(Port * 3 + 2) >> 4 Xor SV(Port * 3 + 2) >> 5) And 1) = 1) Then
                     SetPort(Port, Active)
                 ElseIf Active Then
                     SetPort(Port, False)
