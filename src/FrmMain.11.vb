@@ -34,26 +34,33 @@ Partial Friend Class FrmMain
 	''' SingleRead_N reads the three SVs of port N, SingleRead_0 SV 0+1+2.
 	''' </summary>
 	Public Sub SingleRead_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles SingleRead_0.Click, SingleRead_1.Click, SingleRead_2.Click, SingleRead_3.Click, SingleRead_4.Click, SingleRead_5.Click, SingleRead_6.Click, SingleRead_7.Click, SingleRead_8.Click, SingleRead_9.Click, SingleRead_10.Click, SingleRead_11.Click, SingleRead_12.Click, SingleRead_13.Click, SingleRead_14.Click, SingleRead_15.Click, SingleRead_16.Click
-		' "SingleRead_" has 11 characters, so the port number starts at character 12.
-		Dim Port As Short = CShort(VB.Mid(CType(eventSender, System.Windows.Forms.Control).Name, 12))
+		Dim Port As Short = ControlIndex(eventSender)
 		JobSV(0) = Port * 3
 		PubliSVCount = 1
 		StartJob(2, Port)
 	End Sub
 
+	''' <summary>
+	''' A box whose text is no value 0 to 255 stops the write before anything is sent, and the
+	''' error is shown as Loconet_Send_E5 shows its own.
+	''' </summary>
 	Private Sub WriteAll_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles WriteAll.Click
+		On Error Resume Next
 		PubliSVCount = 0
 		AllSVs(False)
-		StartJob(1, 17)
+		If Err.Number = 0 Then StartJob(1, 17) Else PubliSVCount = 0
+		If Err.Number <> 0 Then MsgBox(ErrorToString(), MsgBoxStyle.Exclamation, "RENVETO11")
 	End Sub
 
 	''' <summary>
 	''' SingleWrite_N writes the three SVs of port N; SingleWrite_0 writes the new address of the
 	''' boxes beside it (txtSV 99 and 100) into SV 1 and 2 of the module at txtSV(1)/txtSV(2).
+	''' A box whose text is no value 0 to 255 stops the write as in Write All.
 	''' </summary>
 	Private Sub SingleWrite_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles SingleWrite_0.Click, SingleWrite_1.Click, SingleWrite_2.Click, SingleWrite_3.Click, SingleWrite_4.Click, SingleWrite_5.Click, SingleWrite_6.Click, SingleWrite_7.Click, SingleWrite_8.Click, SingleWrite_9.Click, SingleWrite_10.Click, SingleWrite_11.Click, SingleWrite_12.Click, SingleWrite_13.Click, SingleWrite_14.Click, SingleWrite_15.Click, SingleWrite_16.Click
-		Dim Port As Short = CShort(VB.Mid(CType(eventSender, System.Windows.Forms.Control).Name, 13))
+		Dim Port As Short = ControlIndex(eventSender)
 		Dim i As Short
+		On Error Resume Next
 		If Port = 0 Then
 			JobSV(0) = 1
 			JobValue(0) = CByte(txtSV(99).Text)
@@ -67,7 +74,8 @@ Partial Friend Class FrmMain
 			Next i
 			PubliSVCount = 3
 		End If
-		StartJob(1, Port)
+		If Err.Number = 0 Then StartJob(1, Port) Else PubliSVCount = 0
+		If Err.Number <> 0 Then MsgBox(ErrorToString(), MsgBoxStyle.Exclamation, "RENVETO12")
 	End Sub
 
 	Private Sub Clear_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Clear.Click
@@ -85,8 +93,9 @@ Partial Friend Class FrmMain
 	End Sub
 
 	''' <summary>
-	''' Gives the module the address 81/1 it starts with (text 97), SV 2 first so that the write of
-	''' SV 1 still reaches it, and then clears every other SV as Clear does.
+	''' Gives the module the address 81/1 it starts with (text 97) and then clears every other SV as
+	''' Clear does. The answer to the write of SV 1 or 2 puts the module's new value into txtSV(1)
+	''' or txtSV(2) (ShowSV), so the requests after it go to its new address, in either order.
 	''' </summary>
 	Private Sub Init_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Init.Click
 		If MsgBox(TL(Taal, 59), MsgBoxStyle.YesNo Or MsgBoxStyle.Exclamation) <> MsgBoxResult.Yes Then Exit Sub
@@ -247,6 +256,8 @@ Partial Friend Class FrmMain
 		ElseIf Booster.CheckState = System.Windows.Forms.CheckState.Checked Or Servo.CheckState = System.Windows.Forms.CheckState.Checked Then
 			LocoIO_Normal()
 		End If
+		' LocoRCD2 (from 210 on, CalculateSVs' TrainInf and RCDbox band) has the RCD panels.
+		LocoRCD(Version >= 210)
 		Calculation = True
 	End Sub
 
@@ -275,7 +286,6 @@ Partial Friend Class FrmMain
 	''' that CalculateSVs never writes leaves the function radio as it is.
 	''' </summary>
 	Private Sub ShowPort(ByVal Port As Short)
-		Dim Options()() As System.Windows.Forms.RadioButton = {Option1, Option2, Option3, Option4, Option5, Option6, Option7, Option8, Option9, Option10, Option11, Option12, Option13, Option14, Option15, Option16}
 		Dim Mode As Short = CShort(txtSV(Port * 3).Text)
 		Dim High As Short = CShort(txtSV(Port * 3 + 2).Text)
 		Dim Addr As Short = (High And 15) * 128 + (CShort(txtSV(Port * 3 + 1).Text) And 127)
@@ -291,7 +301,7 @@ Partial Friend Class FrmMain
 				Index = 3
 			Case 103, 111
 				Index = 4
-			Case 192, 208
+			Case 192, 208, 224
 				Index = 5
 			Case 129, 145, 161, 177
 				If (High And &H20) = 0 Then Index = 6 Else Index = 8
@@ -318,7 +328,7 @@ Partial Friend Class FrmMain
 		End Select
 		Calculation = False
 		' Only the even ports have radio 18 (Loadsense).
-		If Index >= 0 And Index <= UBound(Options(Port - 1)) Then Options(Port - 1)(Index).Checked = True
+		If Index >= 0 And Index <= UBound(PortOptions(Port)) Then PortOptions(Port)(Index).Checked = True
 		Addres1(Port).Text = CStr(Addr + 1)
 		Addres1(Port).Enabled = Index < 17
 		Feedback(Port).Visible = Index >= 0 And Index <= 4 Or Index >= 14 And Index <= 16
@@ -330,6 +340,11 @@ Partial Friend Class FrmMain
 		Blink(Port).Checked = Index >= 5 And Index <= 9 And (Mode And 16) = 16
 		Multi(Port).Enabled = Index >= 6 And Index <= 9
 		Multi(Port).Checked = Index >= 6 And Index <= 9 And (Mode And 32) = 32
+		' LocoView (224) is function 5 with bit 5 set; CalculateSVs offers the box with 0, 153 and 154.
+		If Port = 1 Or Port = 5 Or Port = 9 Or Port = 13 Then
+			BlockDisplay(Port).Enabled = Index = 5 And (PicVer.Text = 0 Or PicVer.Text = 153 Or PicVer.Text = 154)
+			BlockDisplay(Port).Checked = Mode = 224
+		End If
 		Calculation = True
 		ToolTipText(Port)
 		Output_Testbutton2(Port)

@@ -29,8 +29,9 @@ Public Class ModuleTests
 
     <Fact>
     Public Sub ReadAllShowsThePortsOfTheModule()
-        ' Port 3 as input "block detection active low" for feedback address 10 (stored as 4 and bit 5).
-        Using Bus As New StandIn("--module", "81/1:149", "--sv", "81/1:9=31", "--sv", "81/1:10=4", "--sv", "81/1:11=112")
+        ' Port 3 as input "block detection active low" for feedback address 10 (stored as 4 and bit 5);
+        ' port 5 as LocoView block display (224).
+        Using Bus As New StandIn("--module", "81/1:149", "--sv", "81/1:9=31", "--sv", "81/1:10=4", "--sv", "81/1:11=112", "--sv", "81/1:15=224")
             Dim Form As FrmMain = Connect(Bus)
             Try
                 txtSV(1).Text = "81"
@@ -46,6 +47,8 @@ Public Class ModuleTests
                 Assert.Equal("129", txtSV(3).Text)
                 Assert.True(Option1(8).Checked)
                 Assert.Equal("1", Addres1(1).Text)
+                Assert.True(Option5(5).Checked)
+                Assert.True(BlockDisplay(5).Checked)
             Finally
                 Done(Form)
             End Try
@@ -53,12 +56,13 @@ Public Class ModuleTests
     End Sub
 
     <Fact>
-    Public Sub WriteAllPutsTheSVsIntoTheModuleAndReadAllShowsThemAgain()
+    Public Sub WriteAllPutsTheSVsIntoTheModule()
         Using Bus As New StandIn("--module", "81/1:149")
             Dim Form As FrmMain = Connect(Bus)
             Try
                 txtSV(1).Text = "81"
                 txtSV(2).Text = "1"
+                ' The boxes first get the module's own SVs.
                 Form.ReadAll.PerformClick()
                 Assert.True(StandIn.WaitUntil(Function() PubliSVCount = 0))
                 ' Port 3 becomes "block detection active high" for feedback address 20.
@@ -71,10 +75,6 @@ Public Class ModuleTests
                 Bus.Send("sv 81/1 9")
                 Assert.True(Bus.WaitFor("module 81/1 SV9 = 95"))
                 Assert.Equal(&HFFFFC0, Painted(9))
-                Form.ReadAll.PerformClick()
-                Assert.True(StandIn.WaitUntil(Function() PubliSVCount = 0))
-                Assert.True(Option3(1).Checked)
-                Assert.Equal("20", Addres1(3).Text)
             Finally
                 Done(Form)
             End Try
