@@ -4,8 +4,8 @@ Friend Class FrmAbout
     Inherits System.Windows.Forms.Form
 
     Private Sub FrmAbout_Load(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles MyBase.Load
-        Dim Program As System.Reflection.AssemblyName = System.Reflection.Assembly.GetExecutingAssembly().GetName()
-        LabelProgram.Text = Program.Name & " " & Program.Version.ToString(3)
+        ' The main window's status line already shows the program's version.
+        LabelProgram.Text = System.Reflection.Assembly.GetExecutingAssembly().GetName().Name & " " & FrmMain.HDLversie.Text
         Language_Color()
     End Sub
 End Class

@@ -38,7 +38,7 @@ Partial Friend Class FrmMain
 	''' </summary>
 	Private Sub MPck_CheckStateChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles MPckMask_0.CheckStateChanged, MPckMask_1.CheckStateChanged, MPckMask_2.CheckStateChanged, MPckMask_3.CheckStateChanged, MPckMask_4.CheckStateChanged, MPckMask_5.CheckStateChanged, MPckMask_6.CheckStateChanged, MPckMask_7.CheckStateChanged, MPckMask_8.CheckStateChanged, MPckMask_9.CheckStateChanged, MPckMask_10.CheckStateChanged, MPckMask_11.CheckStateChanged, MPckMask_12.CheckStateChanged, MPckMask_13.CheckStateChanged, MPckMask_14.CheckStateChanged, MPckMask_15.CheckStateChanged, MPckMask_16.CheckStateChanged, MPckData_0.CheckStateChanged, MPckData_1.CheckStateChanged, MPckData_2.CheckStateChanged, MPckData_3.CheckStateChanged, MPckData_4.CheckStateChanged, MPckData_5.CheckStateChanged, MPckData_6.CheckStateChanged, MPckData_7.CheckStateChanged, MPckData_8.CheckStateChanged, MPckData_9.CheckStateChanged, MPckData_10.CheckStateChanged, MPckData_11.CheckStateChanged, MPckData_12.CheckStateChanged, MPckData_13.CheckStateChanged, MPckData_14.CheckStateChanged, MPckData_15.CheckStateChanged, MPckData_16.CheckStateChanged
 		Dim Name As String = CType(eventSender, System.Windows.Forms.Control).Name
-		Dim Index As Short = CShort(VB.Mid(Name, 10))
+		Dim Index As Short = ControlIndex(eventSender)
 		Dim Ck() As System.Windows.Forms.CheckBox = If(VB.Left(Name, 8) = "MPckMask", MPckMask, MPckData)
 		Dim Box() As System.Windows.Forms.TextBox = If(VB.Left(Name, 8) = "MPckMask", Mask, Data)
 		Dim Value As Integer
