@@ -391,6 +391,7 @@ Partial Friend Class FrmMain
 		ElseIf Calculation = False Then
 			Exit Sub
 		End If
+		CV_TextChanged(F29to32767, eventArgs)
 		Dim F As Integer = CInt(F29to32767.Text) - 29
 		Dim g As Byte = CByte(&H0)
 		If CB_CheckF.Checked = True Then
@@ -402,14 +403,15 @@ Partial Friend Class FrmMain
 	''' <summary>
 	''' The boxes are kept in range like the code's other checks: an empty, non-numeric or
 	''' out-of-range entry falls back to the lowest value (train 0-9999, CV 1-1024, data 0-255,
-	''' function 29-854, the highest that CB_CheckF's message reaches).
+	''' function 29-854, the highest that CB_CheckF's message reaches). The function box is checked
+	''' once its entry is finished (left, or F ticked), so that it can be typed into.
 	''' </summary>
-	Private Sub CV_TextChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles CVtrain.TextChanged, CVnr.TextChanged, CVdata.TextChanged, F29to32767.TextChanged
+	Private Sub CV_TextChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles CVtrain.TextChanged, CVnr.TextChanged, CVdata.TextChanged, F29to32767.Leave, TrainNummer_0.TextChanged, TrainNummer_1.TextChanged, TrainNummer_2.TextChanged, TrainNummer_3.TextChanged, TrainNummer_4.TextChanged, TrainNummer_5.TextChanged, TrainNummer_6.TextChanged, TrainNummer_7.TextChanged, TrainNummer_8.TextChanged, TrainNummer_9.TextChanged, TrainNummer_10.TextChanged, TrainNummer_11.TextChanged, TrainNummer_12.TextChanged, TrainNummer_13.TextChanged, TrainNummer_14.TextChanged, TrainNummer_15.TextChanged, TrainNummer_16.TextChanged, TrainNummer_17.TextChanged, TrainNummer_18.TextChanged, TrainNummer_19.TextChanged, TrainNummer_20.TextChanged, TrainNummer_21.TextChanged, TrainNummer_22.TextChanged, TrainNummer_23.TextChanged, TrainNummer_24.TextChanged, TrainNummer_25.TextChanged, TrainNummer_26.TextChanged, TrainNummer_27.TextChanged, TrainNummer_28.TextChanged, TrainNummer_29.TextChanged, TrainNummer_30.TextChanged, TrainNummer_31.TextChanged, TrainNummer_32.TextChanged
 		If IsInitializing = True Then Exit Sub
 		Dim Box As TextBox = eventSender
 		Dim Min As Integer = 0
 		Dim Max As Integer = 255
-		If Box Is CVtrain Then Max = 9999
+		If Box Is CVtrain Or Array.IndexOf(TrainNummer, Box) >= 0 Then Max = 9999
 		If Box Is CVnr Then Min = 1 : Max = 1024
 		If Box Is F29to32767 Then Min = 29 : Max = 854
 		If Not IsNumeric(Box.Text) Then

@@ -46,6 +46,14 @@ Public Class CentralTests
                 Bus.Send("slot 1")
                 Assert.True(Bus.WaitFor("slot 1 addr 3 in use, stat1 48, speed 66, forward F1 F12"))
 
+                ' F35 typed key by key into the F29-up box (checked once F is ticked).
+                Form.F29to32767.SelectAll()
+                Form.F29to32767.SelectedText = "3"
+                Form.F29to32767.SelectedText = "5"
+                Form.CB_CheckF.Checked = True
+                Assert.True(Bus.WaitFor("rx D4 20 01 0A 40"))
+                Assert.True(Bus.WaitFor("slot 1 addr 3 F35 on"))
+
                 ' Another slot in the throttle and back: the stored state shows again.
                 Form.ClearSlot.PerformClick()
                 Assert.False(Form.CB_CheckF1.Enabled)
@@ -110,6 +118,9 @@ Public Class CentralTests
                 ' A CV beyond 1024 falls back to the lowest, CV 1.
                 Form.CVnr.Text = "1025"
                 Assert.Equal("1", Form.CVnr.Text)
+                ' So does a train number beyond 9999, which OPC_LOCO_ADR can't carry.
+                Form.TrainNummer_1.Text = "40000"
+                Assert.Equal("0", Form.TrainNummer_1.Text)
             Finally
                 CloseCentral(Form)
             End Try
