@@ -393,7 +393,15 @@ Partial Friend Class FrmMain
 		If Not Calculation Then Exit Sub
 		If Not IsNumeric(BlinkRate.Text) OrElse CDbl(BlinkRate.Text) < 0 OrElse CDbl(BlinkRate.Text) > 15 Then BlinkRate.Text = "0" : Exit Sub
 		txtSV(0).Text = CStr((CLng(txtSV(0).Text) And 15) Or (CLng(BlinkRate.Text) * 16))
-		If VScroll1.Maximum - CLng(BlinkRate.Text) >= VScroll1.Minimum Then VScroll1.Value = VScroll1.Maximum - CLng(BlinkRate.Text)
+		ShowBar(VScroll1, CLng(BlinkRate.Text))
+	End Sub
+
+	''' <summary>
+	''' Puts a bar that runs from its highest value at the top on Value, where its range holds it
+	''' (a loaded file's bad value may be negative).
+	''' </summary>
+	Private Sub ShowBar(ByVal Bar As System.Windows.Forms.ScrollBar, ByVal Value As Long)
+		If Value >= 0 And Bar.Maximum - Value >= Bar.Minimum Then Bar.Value = Bar.Maximum - Value
 	End Sub
 
 	''' <summary>

@@ -263,17 +263,25 @@ Partial Friend Class FrmMain
 
 	''' <summary>
 	''' Shows what the module's SVs say: the blink rate in the high nibble of SV 0, every port, and
-	''' the extra opcodes of each port.
+	''' the extra opcodes of each port; the bars of the blink rate, the block-off delay (SV 126) and
+	''' the servos start from what they show.
 	''' </summary>
 	Private Sub ShowModule()
 		Dim Port As Short
 		Calculation = False
 		BlinkRate.Text = CStr(CLng(txtSV(0).Text) \ 16)
+		ShowBar(VScroll1, CLng(BlinkRate.Text))
+		ShowBar(VScroll5, CLng(txtSV(126).Text))
 		Calculation = True
 		For Port = 1 To 16
 			ShowPort(Port)
 			Calculate_Addres2(Port * 3 + 48)
 			Calculate_Addres3(Port * 3 + 125)
+		Next Port
+		For Port = 5 To 12
+			ShowBar(VScroll2(Port), CLng(txtSV(Port * 3 + 86).Text))
+			ShowBar(VScroll3(Port), CLng(txtSV(Port * 3 + 87).Text))
+			ShowBar(VScroll4(Port), CLng(txtSV(Port * 3 + 88).Text))
 		Next Port
 	End Sub
 

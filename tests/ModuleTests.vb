@@ -81,6 +81,34 @@ Public Class ModuleTests
         End Using
     End Sub
 
+    ''' <summary>One click on a bar's lower arrow, as the bar reports it (bars run from their highest value at the top).</summary>
+    Private Shared Sub StepDown(Bar As ScrollBar)
+        Dim Args As New ScrollEventArgs(ScrollEventType.SmallIncrement, Bar.Value, Bar.Value + 1)
+        GetType(ScrollBar).GetMethod("OnScroll", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(Bar, {Args})
+    End Sub
+
+    <Fact>
+    Public Sub BarsStepFromTheValuesJustRead()
+        ' A servo module: blink rate 2 (SV0 = 40 with the servo bit 3), port 5's first position 60, block-off delay 10.
+        Using Bus As New StandIn("--module", "83/1:104", "--sv", "83/1:0=40", "--sv", "83/1:101=60", "--sv", "83/1:126=10")
+            Dim Form As FrmMain = Connect(Bus)
+            Try
+                txtSV(1).Text = "83"
+                txtSV(2).Text = "1"
+                Form.ReadAll.PerformClick()
+                Assert.True(StandIn.WaitUntil(Function() PubliSVCount = 0))
+                StepDown(VScroll2(5))
+                Assert.Equal("59", txtSV(101).Text)
+                StepDown(Form.VScroll1)
+                Assert.Equal("24", txtSV(0).Text)
+                StepDown(Form.VScroll5)
+                Assert.Equal("9", txtSV(126).Text)
+            Finally
+                Done(Form)
+            End Try
+        End Using
+    End Sub
+
     <Fact>
     Public Sub ReadOfAnAddressNoModuleHasSaysSo()
         Using Bus As New StandIn("--module", "81/1:149")
