@@ -147,13 +147,14 @@ Partial Friend Class FrmMain
 	''' <summary>
 	''' Sizes the window to the ports, the module settings and the status line; the designer keeps
 	''' the hidden panels beyond them. The servo and booster frames below the status line join it
-	''' while the module type shows them.
+	''' while the module type shows them, and the window is at least as wide as the menu bar's
+	''' items in the chosen language.
 	''' </summary>
 	Private Sub FitWindow(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles frmServo.VisibleChanged, frmBooster.VisibleChanged, frmLocoServo.VisibleChanged
 		Dim Bottom As Integer = frmStatus1.Bottom
 		If frmServo.Visible Then Bottom = System.Math.Max(Bottom, frmServo.Bottom)
 		If frmLocoServo.Visible Then Bottom = System.Math.Max(Bottom, frmLocoServo.Bottom)
 		If frmBooster.Visible Then Bottom = System.Math.Max(Bottom, frmBooster.Bottom)
-		ClientSize = New System.Drawing.Size(frmStatus1.Right + frmStatus2.Left, Bottom + frmStatus2.Left)
+		ClientSize = New System.Drawing.Size(System.Math.Max(frmStatus1.Right + frmStatus2.Left, MainMenu1.GetPreferredSize(System.Drawing.Size.Empty).Width), Bottom + frmStatus2.Left)
 	End Sub
 End Class

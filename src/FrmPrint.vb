@@ -223,7 +223,10 @@ Partial Friend Class FrmPrint
     Sub PrintPreview()
 
         PrintContent()
+        ' Mono's preview keeps a status-dialog controller that PrintDialog2 left, and leaves its own.
+        PrintDocument1.PrintController = New System.Drawing.Printing.StandardPrintController
         PrintPreviewDialog1.ShowDialog()
+        PrintDocument1.PrintController = New System.Drawing.Printing.StandardPrintController
 
     End Sub
 

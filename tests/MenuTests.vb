@@ -1,5 +1,7 @@
+Imports System.Collections.Generic
+
 ''' <summary>
-''' The main menu's own jobs: Save/Load SV's, Print preview, Language and Mode.
+''' The main menu's own jobs: Save/Load SV's, Print and Print preview, Language and Mode.
 ''' </summary>
 Public Class MenuTests
 
@@ -100,14 +102,46 @@ Public Class MenuTests
     End Sub
 
     <Fact>
-    Public Sub PrintPreviewShowsThePortsOfTheModule()
+    Public Sub EveryMenuFitsTheWindowInEveryLanguageAndMode()
+        Dim Form As FrmMain = StartTests.MainForm()
+        Try
+            For Each Language As ToolStripMenuItem In {Form.mnuEN, Form.mnuNL, Form.mnuDE, Form.mnuFrans}
+                Language.PerformClick()
+                For Each ModeItem As ToolStripMenuItem In {Form.mnuSimple, Form.mnuExpert}
+                    ModeItem.PerformClick()
+                    Application.DoEvents()
+                    For Each Item As ToolStripItem In Form.MainMenu1.Items
+                        Assert.True(Item.Placement = ToolStripItemPlacement.Main And Item.Bounds.Right <= Form.MainMenu1.Width, Item.Text & " in " & Language.Text)
+                    Next
+                Next
+            Next
+        Finally
+            Taal = 0
+            Mode = 0
+            Language_Main()
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub PrintAndPrintPreviewShowThePortsOfTheModuleInEitherOrder()
         Dim Form As FrmMain = StartTests.MainForm()
         Dim Print As FrmPrint = Global.BriraTra.My.MyProject.Forms.FrmPrint
         Dim FileName As String = System.IO.Path.GetTempFileName()
         Dim StartFile As String = System.IO.Path.GetTempFileName()
         Dim Lines(178) As String
+        ' cups-pdf writes each print-out to ~/PDF (README: Printing).
+        Dim PDFs As String = System.IO.Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.UserProfile), "PDF")
+        Dim Printed As Func(Of Integer) = Function() If(System.IO.Directory.Exists(PDFs), System.IO.Directory.GetFiles(PDFs, "*.pdf").Length, 0)
+        Dim Pages As New List(Of Boolean)
         Dim Closer As New Timer With {.Interval = 1000}
-        AddHandler Closer.Tick, Sub() Print.PrintPreviewDialog1.Close()
+        ' Closes the preview, and takes the printer PrintDialog2 offers.
+        AddHandler Closer.Tick, Sub()
+                                    If Print.PrintPreviewDialog1.Visible Then Print.PrintPreviewDialog1.Close()
+                                    For Each Open As Form In New ArrayList(Application.OpenForms)
+                                        If Open.GetType().Name = "DialogForm" Then Open.AcceptButton.PerformClick()
+                                    Next
+                                End Sub
+        AddHandler Print.PrintDocument1.PrintPage, Sub(Sender, e) Pages.Add(Print.PrintDocument1.PrintController.IsPreview)
         ' Without a printer Mono's preview stops on a modal "No printers are installed" message.
         Assert.True(System.Drawing.Printing.PrinterSettings.InstalledPrinters.Count > 0, "no CUPS printer (README: Printing)")
         ' A LocoIO 149 whose port 1 is a toggle switch input with address 5, the other ports unused.
@@ -125,6 +159,12 @@ Public Class MenuTests
             Assert.Equal("LocoIO", Print.PrintingTitel.Text.Trim())
             Assert.Contains("01 -> Input - Toggle Switch - Address: 05 - Direct - Code", Print.RichTextBox1.Text)
             Assert.Contains("16 -> Port not used", Print.RichTextBox1.Text)
+            ' Print after the preview goes to the printer, and a preview after it shows the page again.
+            Dim Before As Integer = Printed()
+            Form.PrintToolStripMenuItem.PerformClick()
+            Assert.True(StandIn.WaitUntil(Function() Printed() > Before), "no PDF in " & PDFs)
+            Form.PrintPeviewToolStripMenuItem.PerformClick()
+            Assert.Equal({True, False, True}, Pages.ToArray())
         Finally
             Closer.Stop()
             Form.LoadSVs(StartFile)
