@@ -138,8 +138,9 @@ Friend Class FrmCentralSetup
         End If
     End Sub
     Public Sub WriteDefault_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles WriteDefault.Click
-        ' A failing step, such as CByte on text above 255, does not stop the remaining sends. The
-        ' form still closes at the end.
+        ' A failing step, such as CByte on text above 255, does not stop the remaining sends, but
+        ' the address registers are sent only while no step has failed. The form still closes at
+        ' the end.
         On Error Resume Next
         If FrmMain.LBversion_0.Visible Then
             CheckCentral = True
@@ -178,7 +179,7 @@ Friend Class FrmCentralSetup
             Data6 = 0
             Data7 = 0
             Data8 = 0
-            FrmMain.Loconet_Send_E5()
+            If Err.Number = 0 Then FrmMain.Loconet_Send_E5()
 
             destl = 80
             cmd = 1
@@ -188,7 +189,7 @@ Friend Class FrmCentralSetup
             Data6 = 0
             Data7 = 0
             Data8 = 0
-            FrmMain.Loconet_Send_E5()
+            If Err.Number = 0 Then FrmMain.Loconet_Send_E5()
 
         Else
             ' When the station is not connected, nothing is sent and the connection check runs

@@ -155,6 +155,22 @@ Public Class CentralTests
                 Assert.Equal("88", Setup.Reg0x40.Text)
                 Assert.True(Setup.SpeedDef_1.Checked)
                 Assert.Equal("300", Setup.BDadr.Text)
+
+                ' An address that is no number leaves the station's address as it was.
+                Dim Closer As New Timer With {.Interval = 100}
+                AddHandler Closer.Tick, Sub()
+                                            For Each Open As Form In New ArrayList(Application.OpenForms)
+                                                If Open.GetType().Name = "MessageBoxForm" Then Open.Close()
+                                            Next
+                                        End Sub
+                Closer.Start()
+                Setup.BDadr.Text = ""
+                Setup.WriteDefault.PerformClick()
+                Closer.Stop()
+                Form.LCSetup.PerformClick()
+                Setup = Global.BriraTra.My.MyProject.Forms.FrmCentralSetup
+                Assert.True(StandIn.WaitUntil(Function() Setup.Visible))
+                Assert.Equal("300", Setup.BDadr.Text)
                 Setup.Close()
             Finally
                 CloseCentral(Form)
