@@ -239,10 +239,12 @@ Partial Friend Class FrmPrint
         Dim MyFont As New Font("Arial", 24, FontStyle.Bold)
 
         e.Graphics.DrawString(PrintingTitel.Text, MyFont, Brushes.Red, 50, 15)
+        MyFont.Dispose()
         MyFont = New Font("Arial", 11, FontStyle.Regular)
         ' The body is drawn 40 units below the title in Arial 11, whatever font RichTextBox1
         ' shows.
         e.Graphics.DrawString(RichTextBox1.Text, MyFont, Brushes.Black, 55, 55)
+        MyFont.Dispose()
 
     End Sub
 
@@ -253,8 +255,9 @@ Partial Friend Class FrmPrint
     Sub LocoModulePrint()
 
         PrintContent()
-        PrintDialog2.ShowDialog()
-        PrintDocument1.Print()
+        If PrintDialog2.ShowDialog() = DialogResult.OK Then
+            PrintDocument1.Print()
+        End If
 
     End Sub
 

@@ -134,11 +134,12 @@ Public Class MenuTests
         Dim Printed As Func(Of Integer) = Function() If(System.IO.Directory.Exists(PDFs), System.IO.Directory.GetFiles(PDFs, "*.pdf").Length, 0)
         Dim Pages As New List(Of Boolean)
         Dim Closer As New Timer With {.Interval = 1000}
-        ' Closes the preview, and takes the printer PrintDialog2 offers.
+        Dim Cancel As Boolean = False
+        ' Closes the preview, and takes the printer PrintDialog2 offers or cancels it.
         AddHandler Closer.Tick, Sub()
                                     If Print.PrintPreviewDialog1.Visible Then Print.PrintPreviewDialog1.Close()
                                     For Each Open As Form In New ArrayList(Application.OpenForms)
-                                        If Open.GetType().Name = "DialogForm" Then Open.AcceptButton.PerformClick()
+                                        If Open.GetType().Name = "DialogForm" Then Call If(Cancel, Open.CancelButton, Open.AcceptButton).PerformClick()
                                     Next
                                 End Sub
         AddHandler Print.PrintDocument1.PrintPage, Sub(Sender, e) Pages.Add(Print.PrintDocument1.PrintController.IsPreview)
@@ -165,6 +166,10 @@ Public Class MenuTests
             Assert.True(StandIn.WaitUntil(Function() Printed() > Before), "no PDF in " & PDFs)
             Form.PrintPeviewToolStripMenuItem.PerformClick()
             Assert.Equal({True, False, True}, Pages.ToArray())
+            ' A cancelled print dialog prints nothing.
+            Cancel = True
+            Form.PrintToolStripMenuItem.PerformClick()
+            Assert.Equal(3, Pages.Count)
         Finally
             Closer.Stop()
             Form.LoadSVs(StartFile)
