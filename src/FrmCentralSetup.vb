@@ -217,8 +217,8 @@ Friend Class FrmCentralSetup
     Private Sub BDadr_KeyUp(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyEventArgs) Handles BDadr.KeyUp
         Dim KeyCode As Short = eventArgs.KeyCode
         Dim Shift As Short = eventArgs.KeyData \ &H10000
-        ' An empty entry, or one outside 1 to 2047, falls back to 256.
-        If BDadr.Text = "" Then
+        ' An entry that is no number, or one outside 1 to 2047, falls back to 256.
+        If Not IsNumeric(BDadr.Text) Then
             BDadr.Text = CStr(256)
         ElseIf CDbl(BDadr.Text) > 2047 Or CDbl(BDadr.Text) < 1 Then
             BDadr.Text = CStr(256)

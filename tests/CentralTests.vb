@@ -156,6 +156,10 @@ Public Class CentralTests
                 Assert.True(Setup.SpeedDef_1.Checked)
                 Assert.Equal("300", Setup.BDadr.Text)
 
+                ' A letter typed in the address box falls back to 256, as an empty box does.
+                Setup.BDadr.Text = "x"
+                GetType(Control).GetMethod("OnKeyUp", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(Setup.BDadr, {New KeyEventArgs(Keys.X)})
+                Assert.Equal("256", Setup.BDadr.Text)
                 ' An address that is no number leaves the station's address as it was.
                 Dim Closer As New Timer With {.Interval = 100}
                 AddHandler Closer.Tick, Sub()
