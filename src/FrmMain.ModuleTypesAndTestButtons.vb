@@ -8,8 +8,8 @@ Partial Friend Class FrmMain
     Dim SendSecurity As Boolean
 
     Sub LocoIO_Booster()
-        Servo.CheckState = 0
-        Booster.CheckState = 1
+        Servo.CheckState = CheckState.Unchecked
+        Booster.CheckState = CheckState.Checked
         frmBooster.Visible = True
         frmServo.Visible = False
         Dim a As Byte
@@ -58,11 +58,11 @@ Partial Friend Class FrmMain
         Option7(17).Visible = False
         mnuMultiport.Enabled = False
         OptionVisibleFalse(18)
-        If ExtraOpcode1.CheckState = 1 Then
+        If ExtraOpcode1.CheckState = CheckState.Checked Then
             Extra1A(7).Visible = False
             Extra1B(7).Visible = True
         End If
-        If ExtraOpcode2.CheckState = 1 Then
+        If ExtraOpcode2.CheckState = CheckState.Checked Then
             Extra2A(7).Visible = False
             Extra1B(7).Visible = True
         End If
@@ -73,8 +73,8 @@ Partial Friend Class FrmMain
         Addres1_KeyUp(Addres1(6), New KeyEventArgs(Keys.Shift))
     End Sub
     Sub LocoIO_Normal()
-        Servo.CheckState = 0
-        Booster.CheckState = 0
+        Servo.CheckState = CheckState.Unchecked
+        Booster.CheckState = CheckState.Unchecked
         frmServo.Visible = False
         frmBooster.Visible = False
         BlockDisplay(1).Visible = True
@@ -152,8 +152,8 @@ Partial Friend Class FrmMain
         ' Calculation stays False while the fields are rewritten and is set True only at the end.
         ' The method has no early exit.
         Calculation = False
-        Servo.CheckState = 1
-        Booster.CheckState = 0
+        Servo.CheckState = CheckState.Checked
+        Booster.CheckState = CheckState.Unchecked
         frmServo.Visible = True
         frmBooster.Visible = False
         frmServo.Visible = True
@@ -186,9 +186,9 @@ Partial Friend Class FrmMain
         Next a
         For a = 5 To 12
             Multi(a).Visible = False
-            Multi(a).CheckState = 0
+            Multi(a).CheckState = CheckState.Unchecked
             Blink(a).Visible = False
-            Blink(a).CheckState = 0
+            Blink(a).CheckState = CheckState.Unchecked
         Next a
         For a = 5 To 13
             Option5(a).Visible = False
@@ -226,7 +226,7 @@ Partial Friend Class FrmMain
         ' Version 100 clears the four-way setting when converting a normal board.
         If PicVer.Text = 100 Then
             'Conversion from Normal LocoIO to LocoIO Servo
-            Servo4way.CheckState = 0
+            Servo4way.CheckState = CheckState.Unchecked
         End If
         ' Versions 100-107 show the servo panel when SV 177 is below 128. Otherwise only version
         ' 104 shows the second panel.
@@ -242,11 +242,11 @@ Partial Friend Class FrmMain
                 End If
             End If
         End If
-        If ExtraOpcode1.CheckState = 1 Then
+        If ExtraOpcode1.CheckState = CheckState.Checked Then
             For a = 5 To 12
                 Extra1B(a).Visible = True
             Next a
-        ElseIf ExtraOpcode2.CheckState = 1 Then
+        ElseIf ExtraOpcode2.CheckState = CheckState.Checked Then
             For a = 5 To 12
                 Extra1B(a).Visible = True
             Next a
@@ -289,7 +289,7 @@ Partial Friend Class FrmMain
                 End If
             Case 128, 129, 136, 140, 144, 145, 160, 161, 176, 177
                 ' Ports 5-11 in servo mode show both numbers, so address 3 shows 5+6.
-                If Port < 12 And Port > 4 And Servo.CheckState = 1 Then
+                If Port < 12 And Port > 4 And Servo.CheckState = CheckState.Checked Then
                     ToolTip1.SetToolTip(Addres1(Port), TL(Taal, 79) & "->" & Str(Addres1(Port).Text * 2 - 1) & "+" & Str(Addres1(Port).Text * 2))
                 Else
                     ' Mask 48 keeps bits 4-5. Both clear (0) or both set (48) give the odd number
@@ -412,7 +412,7 @@ Partial Friend Class FrmMain
                 End If
                 ' When Multi is set on Port, this sits outside the address test, so every other
                 ' port is forced back to label 53, shared address or not.
-                If Multi(Port).CheckState = 1 Then
+                If Multi(Port).CheckState = CheckState.Checked Then
                     Testbutton2Modus(a) = False
                     Testbutton2(a).Text = TL(Taal, 53)
                 End If

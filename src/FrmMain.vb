@@ -8,9 +8,9 @@ Partial Class FrmMain
     ''' </summary>
     <System.Diagnostics.DebuggerNonUserCode()> Public Sub New()
         MyBase.New()
-        ' VB array bounds are inclusive, so New Byte(3000) holds 3001 bytes, indices 0 to 3000.
-        arr = New Byte(3000) {}
-        outarray = New Byte(3000) {}
+        ' VB array bounds are inclusive, so New Byte(SerBuffer) holds SerBuffer + 1 bytes (3001).
+        arr = New Byte(SerBuffer) {}
+        outarray = New Byte(SerBuffer) {}
         readBuffer = String.Empty
         ' This stays True for all of InitializeComponent and is cleared only after it returns, so
         ' code that reads it can tell designer setup apart from later changes.
