@@ -219,9 +219,9 @@ Friend Class FrmCentralSetup
         Dim Shift As Short = eventArgs.KeyData \ &H10000
         ' An entry that is no number, or one outside 1 to 2047, falls back to 256.
         If Not IsNumeric(BDadr.Text) Then
-            BDadr.Text = CStr(256)
+            BDadr.Text = "256"
         ElseIf CDbl(BDadr.Text) > 2047 Or CDbl(BDadr.Text) < 1 Then
-            BDadr.Text = CStr(256)
+            BDadr.Text = "256"
         ElseIf KeyCode > 0 And KeyCode < 8 Or KeyCode > 8 And KeyCode < 48 Or KeyCode > 57 Then
 
         End If

@@ -14,7 +14,7 @@ Friend Class FrmDebug
 	
 	
 	Private Sub CmdDebug_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cmdDebug.Click
-		Dim index, lgst As Integer
+		Dim index As Integer
 		Dim Bytes(0) As Byte
 		Dim Stringbuf As String
 		
@@ -23,11 +23,9 @@ Friend Class FrmDebug
 		Stringbuf = txtDebug.Text
 		
 		If FrmMain.LBversion_0.Visible = True Then
-			lgst = Len(Stringbuf)
-			
 			' Each pair of characters forms one byte, high digit first: "7C" gives 7*16 + 12 =
 			' 124.
-			For index = 1 To lgst Step 2
+			For index = 1 To Len(Stringbuf) Step 2
 				Counter = 0
 				inasc = Mid(Stringbuf, index, 1)
 				Asc2hex()

@@ -322,7 +322,7 @@ Partial Friend Class FrmMain
 			Exit Sub
 		End If
 		Dim Slot As Short = CInt(SlotNr.Text)
-		Dim g As Byte = CByte(&H0)
+		Dim g As Byte = 0
 		Direction(Slot) = RB_Direction_1.Checked
 		If RB_Direction_1.Checked = True Then
 			g = g + CByte(&H20)
@@ -360,7 +360,7 @@ Partial Friend Class FrmMain
 			Exit Sub
 		End If
 		Dim Slot As Short = CInt(SlotNr.Text)
-		Dim g As Byte = CByte(&H0)
+		Dim g As Byte = 0
 		CheckF5(Slot) = CB_CheckF5.Checked
 		If CB_CheckF5.Checked = True Then
 			g = g + CByte(&H1)
@@ -393,11 +393,11 @@ Partial Friend Class FrmMain
 		End If
 		CV_TextChanged(F29to32767, eventArgs)
 		Dim F As Integer = CInt(F29to32767.Text) - 29
-		Dim g As Byte = CByte(&H0)
+		Dim g As Byte = 0
 		If CB_CheckF.Checked = True Then
 			g = g + CByte(2 ^ (F Mod 7))
 		End If
-		Send_D4(CByte(&H20), CByte(10 + F \ 7), g)
+		Send_D4(&H20, CByte(10 + F \ 7), g)
 	End Sub
 
 	''' <summary>

@@ -14,9 +14,8 @@ Partial Friend Class FrmMain
 		Calculation = False
 		
 		Dim Index As Short = (SV - 48) \ 3
-		Dim Datatemp As Short = txtSV(SV + 2).Text
 
-		Addr = Datatemp And 15
+		Addr = CShort(txtSV(SV + 2).Text) And 15
 		' The shown address is one above the raw value. SV+2 = 18 and SV+1 = 5 give 2*128+5 = 261,
 		' shown as 262.
 		Addr = Addr * 128
@@ -84,9 +83,8 @@ Partial Friend Class FrmMain
 		Calculation = False
 		
 		Dim Index As Short = (SV - 125) \ 3
-		Dim Datatemp As Short = txtSV(SV + 2).Text
 
-		Addr = Datatemp And 15
+		Addr = CShort(txtSV(SV + 2).Text) And 15
 		Addr = Addr * 128
 		Addr = Addr + (CLng(txtSV(SV + 1).Text) And 127)
 		

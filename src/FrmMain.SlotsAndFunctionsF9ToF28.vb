@@ -56,10 +56,9 @@ Partial Class FrmMain
     ''' </summary>
     Private Sub LoadSlot()
         Calculation = False
-        Dim Sts As Boolean = True
         ' This must run before the speed-step check below, because it re-enables the step buttons
         ' that the check may need to disable again.
-        SlotState(Sts)
+        SlotState(True)
 
         ' The speed-step mode can only be changed while the stored speed of the slot is 0.
         If SpeedActueel(CInt(SlotNr.Text)) = 0 Then
@@ -80,14 +79,14 @@ Partial Class FrmMain
             TB_SpeedActueel.Text = CStr(Snelheid)
             ' The slider runs inverted: its Value is Maximum minus the speed. So speed 20 on the
             ' 27 scale sets Value 7, and speed 0 sets Value to the maximum.
-            HSB_SpeedSlider.Value = HSB_SpeedSlider.Maximum - CStr(Snelheid)
+            HSB_SpeedSlider.Value = HSB_SpeedSlider.Maximum - Snelheid
         Else
             RB_SpeedStep_1.Checked = True
             ' In this mode the stored speed is shown unscaled on a 0 to 127 slider, inverted in
             ' the same way.
             HSB_SpeedSlider.Maximum = 127
             TB_SpeedActueel.Text = CStr(SpeedActueel(CInt(SlotNr.Text)))
-            HSB_SpeedSlider.Value = HSB_SpeedSlider.Maximum - CStr(SpeedActueel(CInt(SlotNr.Text)))
+            HSB_SpeedSlider.Value = HSB_SpeedSlider.Maximum - SpeedActueel(CInt(SlotNr.Text))
         End If
         LoadSlot1()
         LoadSlot2()
@@ -311,7 +310,7 @@ Partial Class FrmMain
         End If
         ' Each bit is added at most once, so the total is at most &H70 and the Byte sum cannot
         ' overflow.
-        Dim g As Byte = CByte(&H0)
+        Dim g As Byte = 0
         If CB_CheckF9.Checked = True Then
             g = g + CByte(&H10)
             CheckF9(CInt(SlotNr.Text)) = True
@@ -324,7 +323,7 @@ Partial Class FrmMain
         If CB_CheckF11.Checked = True Then
             g = g + CByte(&H40)
         End If
-        Send_D4(CByte(&H20), CByte(&H7), g)
+        Send_D4(&H20, &H7, g)
     End Sub
 
     Private Sub CB_CheckF10_CheckedChanged(sender As Object, e As EventArgs) Handles CB_CheckF10.CheckedChanged
@@ -333,7 +332,7 @@ Partial Class FrmMain
         ElseIf Calculation = False Then
             Exit Sub
         End If
-        Dim g As Byte = CByte(&H0)
+        Dim g As Byte = 0
         If CB_CheckF9.Checked = True Then
             g = g + CByte(&H10)
         End If
@@ -346,7 +345,7 @@ Partial Class FrmMain
         If CB_CheckF11.Checked = True Then
             g = g + CByte(&H40)
         End If
-        Send_D4(CByte(&H20), CByte(&H7), g)
+        Send_D4(&H20, &H7, g)
     End Sub
 
     Private Sub CB_CheckF11_CheckedChanged(sender As Object, e As EventArgs) Handles CB_CheckF11.CheckedChanged
@@ -355,7 +354,7 @@ Partial Class FrmMain
         ElseIf Calculation = False Then
             Exit Sub
         End If
-        Dim g As Byte = CByte(&H0)
+        Dim g As Byte = 0
         If CB_CheckF9.Checked = True Then
             g = g + CByte(&H10)
         End If
@@ -368,7 +367,7 @@ Partial Class FrmMain
         Else
             CheckF11(CInt(SlotNr.Text)) = False
         End If
-        Send_D4(CByte(&H20), CByte(&H7), g)
+        Send_D4(&H20, &H7, g)
     End Sub
 
     ''' <summary>
@@ -381,7 +380,7 @@ Partial Class FrmMain
         ElseIf Calculation = False Then
             Exit Sub
         End If
-        Dim g As Byte = CByte(&H0)
+        Dim g As Byte = 0
         If CB_CheckF12.Checked = True Then
             g = g + CByte(&H10)
             CheckF12(CInt(SlotNr.Text)) = True
@@ -394,7 +393,7 @@ Partial Class FrmMain
         If CB_CheckF28.Checked = True Then
             g = g + CByte(&H40)
         End If
-        Send_D4(CByte(&H20), CByte(&H5), g)
+        Send_D4(&H20, &H5, g)
     End Sub
     '---------------------------------------------------------------------------------
     Private Sub CB_CheckF13_CheckedChanged(sender As Object, e As EventArgs) Handles CB_CheckF13.CheckedChanged
@@ -405,7 +404,7 @@ Partial Class FrmMain
         End If
         ' F13 to F19 fill the low seven bits, from F13 = &H1 up to F19 = &H40. All seven on gives
         ' &H7F, so bit 7 is never set.
-        Dim g As Byte = CByte(&H0)
+        Dim g As Byte = 0
         If CB_CheckF13.Checked = True Then
             g = g + CByte(&H1)
             CheckF13(CInt(SlotNr.Text)) = True
@@ -430,7 +429,7 @@ Partial Class FrmMain
         If CB_CheckF19.Checked = True Then
             g = g + CByte(&H40)
         End If
-        Send_D4(CByte(&H20), CByte(&H8), g)
+        Send_D4(&H20, &H8, g)
     End Sub
 
     Private Sub CB_CheckF14_CheckedChanged(sender As Object, e As EventArgs) Handles CB_CheckF14.CheckedChanged
@@ -439,7 +438,7 @@ Partial Class FrmMain
         ElseIf Calculation = False Then
             Exit Sub
         End If
-        Dim g As Byte = CByte(&H0)
+        Dim g As Byte = 0
         If CB_CheckF13.Checked = True Then
             g = g + CByte(&H1)
         End If
@@ -464,7 +463,7 @@ Partial Class FrmMain
         If CB_CheckF19.Checked = True Then
             g = g + CByte(&H40)
         End If
-        Send_D4(CByte(&H20), CByte(&H8), g)
+        Send_D4(&H20, &H8, g)
     End Sub
 
     Private Sub CB_CheckF15_CheckedChanged(sender As Object, e As EventArgs) Handles CB_CheckF15.CheckedChanged
@@ -473,7 +472,7 @@ Partial Class FrmMain
         ElseIf Calculation = False Then
             Exit Sub
         End If
-        Dim g As Byte = CByte(&H0)
+        Dim g As Byte = 0
         If CB_CheckF13.Checked = True Then
             g = g + CByte(&H1)
         End If
@@ -498,7 +497,7 @@ Partial Class FrmMain
         If CB_CheckF19.Checked = True Then
             g = g + CByte(&H40)
         End If
-        Send_D4(CByte(&H20), CByte(&H8), g)
+        Send_D4(&H20, &H8, g)
     End Sub
 
     Private Sub CB_CheckF16_CheckedChanged(sender As Object, e As EventArgs) Handles CB_CheckF16.CheckedChanged
@@ -507,7 +506,7 @@ Partial Class FrmMain
         ElseIf Calculation = False Then
             Exit Sub
         End If
-        Dim g As Byte = CByte(&H0)
+        Dim g As Byte = 0
         If CB_CheckF13.Checked = True Then
             g = g + CByte(&H1)
         End If
@@ -532,7 +531,7 @@ Partial Class FrmMain
         If CB_CheckF19.Checked = True Then
             g = g + CByte(&H40)
         End If
-        Send_D4(CByte(&H20), CByte(&H8), g)
+        Send_D4(&H20, &H8, g)
     End Sub
 
     Private Sub CB_CheckF17_CheckedChanged(sender As Object, e As EventArgs) Handles CB_CheckF17.CheckedChanged
@@ -541,7 +540,7 @@ Partial Class FrmMain
         ElseIf Calculation = False Then
             Exit Sub
         End If
-        Dim g As Byte = CByte(&H0)
+        Dim g As Byte = 0
         If CB_CheckF13.Checked = True Then
             g = g + CByte(&H1)
         End If
@@ -566,7 +565,7 @@ Partial Class FrmMain
         If CB_CheckF19.Checked = True Then
             g = g + CByte(&H40)
         End If
-        Send_D4(CByte(&H20), CByte(&H8), g)
+        Send_D4(&H20, &H8, g)
     End Sub
 
     Private Sub CB_CheckF18_CheckedChanged(sender As Object, e As EventArgs) Handles CB_CheckF18.CheckedChanged
@@ -575,7 +574,7 @@ Partial Class FrmMain
         ElseIf Calculation = False Then
             Exit Sub
         End If
-        Dim g As Byte = CByte(&H0)
+        Dim g As Byte = 0
         If CB_CheckF13.Checked = True Then
             g = g + CByte(&H1)
         End If
@@ -600,7 +599,7 @@ Partial Class FrmMain
         If CB_CheckF19.Checked = True Then
             g = g + CByte(&H40)
         End If
-        Send_D4(CByte(&H20), CByte(&H8), g)
+        Send_D4(&H20, &H8, g)
     End Sub
 
     Private Sub CB_CheckF19_CheckedChanged(sender As Object, e As EventArgs) Handles CB_CheckF19.CheckedChanged
@@ -609,7 +608,7 @@ Partial Class FrmMain
         ElseIf Calculation = False Then
             Exit Sub
         End If
-        Dim g As Byte = CByte(&H0)
+        Dim g As Byte = 0
         If CB_CheckF13.Checked = True Then
             g = g + CByte(&H1)
         End If
@@ -634,7 +633,7 @@ Partial Class FrmMain
         Else
             CheckF19(CInt(SlotNr.Text)) = False
         End If
-        Send_D4(CByte(&H20), CByte(&H8), g)
+        Send_D4(&H20, &H8, g)
     End Sub
 
     '----------------------------------------------------------------------------------
@@ -644,7 +643,7 @@ Partial Class FrmMain
         ElseIf Calculation = False Then
             Exit Sub
         End If
-        Dim g As Byte = CByte(&H0)
+        Dim g As Byte = 0
         If CB_CheckF12.Checked = True Then
             g = g + CByte(&H10)
         End If
@@ -657,7 +656,7 @@ Partial Class FrmMain
         If CB_CheckF28.Checked = True Then
             g = g + CByte(&H40)
         End If
-        Send_D4(CByte(&H20), CByte(&H5), g)
+        Send_D4(&H20, &H5, g)
     End Sub
 
     Private Sub CB_CheckF21_CheckedChanged(sender As Object, e As EventArgs) Handles CB_CheckF21.CheckedChanged
@@ -668,7 +667,7 @@ Partial Class FrmMain
         End If
         ' This uses the same bit layout as the F13 group, from F21 = &H1 up to F27 = &H40, sent
         ' with Y = &H9.
-        Dim g As Byte = CByte(&H0)
+        Dim g As Byte = 0
         If CB_CheckF21.Checked = True Then
             g = g + CByte(&H1)
             CheckF21(CInt(SlotNr.Text)) = True
@@ -693,7 +692,7 @@ Partial Class FrmMain
         If CB_CheckF27.Checked = True Then
             g = g + CByte(&H40)
         End If
-        Send_D4(CByte(&H20), CByte(&H9), g)
+        Send_D4(&H20, &H9, g)
     End Sub
 
     Private Sub CB_CheckF22_CheckedChanged(sender As Object, e As EventArgs) Handles CB_CheckF22.CheckedChanged
@@ -702,7 +701,7 @@ Partial Class FrmMain
         ElseIf Calculation = False Then
             Exit Sub
         End If
-        Dim g As Byte = CByte(&H0)
+        Dim g As Byte = 0
         If CB_CheckF21.Checked = True Then
             g = g + CByte(&H1)
         End If
@@ -727,7 +726,7 @@ Partial Class FrmMain
         If CB_CheckF27.Checked = True Then
             g = g + CByte(&H40)
         End If
-        Send_D4(CByte(&H20), CByte(&H9), g)
+        Send_D4(&H20, &H9, g)
     End Sub
 
     Private Sub CB_CheckF23_CheckedChanged(sender As Object, e As EventArgs) Handles CB_CheckF23.CheckedChanged
@@ -736,7 +735,7 @@ Partial Class FrmMain
         ElseIf Calculation = False Then
             Exit Sub
         End If
-        Dim g As Byte = CByte(&H0)
+        Dim g As Byte = 0
         If CB_CheckF21.Checked = True Then
             g = g + CByte(&H1)
         End If
@@ -761,7 +760,7 @@ Partial Class FrmMain
         If CB_CheckF27.Checked = True Then
             g = g + CByte(&H40)
         End If
-        Send_D4(CByte(&H20), CByte(&H9), g)
+        Send_D4(&H20, &H9, g)
     End Sub
 
     Private Sub CB_CheckF24_CheckedChanged(sender As Object, e As EventArgs) Handles CB_CheckF24.CheckedChanged
@@ -770,7 +769,7 @@ Partial Class FrmMain
         ElseIf Calculation = False Then
             Exit Sub
         End If
-        Dim g As Byte = CByte(&H0)
+        Dim g As Byte = 0
         If CB_CheckF21.Checked = True Then
             g = g + CByte(&H1)
         End If
@@ -795,7 +794,7 @@ Partial Class FrmMain
         If CB_CheckF27.Checked = True Then
             g = g + CByte(&H40)
         End If
-        Send_D4(CByte(&H20), CByte(&H9), g)
+        Send_D4(&H20, &H9, g)
     End Sub
 
     Private Sub CB_CheckF25_CheckedChanged(sender As Object, e As EventArgs) Handles CB_CheckF25.CheckedChanged
@@ -804,7 +803,7 @@ Partial Class FrmMain
         ElseIf Calculation = False Then
             Exit Sub
         End If
-        Dim g As Byte = CByte(&H0)
+        Dim g As Byte = 0
         If CB_CheckF21.Checked = True Then
             g = g + CByte(&H1)
         End If
@@ -829,7 +828,7 @@ Partial Class FrmMain
         If CB_CheckF27.Checked = True Then
             g = g + CByte(&H40)
         End If
-        Send_D4(CByte(&H20), CByte(&H9), g)
+        Send_D4(&H20, &H9, g)
     End Sub
 
 
@@ -839,7 +838,7 @@ Partial Class FrmMain
         ElseIf Calculation = False Then
             Exit Sub
         End If
-        Dim g As Byte = CByte(&H0)
+        Dim g As Byte = 0
         If CB_CheckF21.Checked = True Then
             g = g + CByte(&H1)
         End If
@@ -864,7 +863,7 @@ Partial Class FrmMain
         If CB_CheckF27.Checked = True Then
             g = g + CByte(&H40)
         End If
-        Send_D4(CByte(&H20), CByte(&H9), g)
+        Send_D4(&H20, &H9, g)
     End Sub
 
     Private Sub CB_CheckF27_CheckedChanged(sender As Object, e As EventArgs) Handles CB_CheckF27.CheckedChanged
@@ -873,7 +872,7 @@ Partial Class FrmMain
         ElseIf Calculation = False Then
             Exit Sub
         End If
-        Dim g As Byte = CByte(&H0)
+        Dim g As Byte = 0
         If CB_CheckF21.Checked = True Then
             g = g + CByte(&H1)
         End If
@@ -898,7 +897,7 @@ Partial Class FrmMain
         Else
             CheckF27(CInt(SlotNr.Text)) = False
         End If
-        Send_D4(CByte(&H20), CByte(&H9), g)
+        Send_D4(&H20, &H9, g)
     End Sub
     '-------------------------------------------------------------------
     Private Sub CB_CheckF28_CheckedChanged(sender As Object, e As EventArgs) Handles CB_CheckF28.CheckedChanged
@@ -907,7 +906,7 @@ Partial Class FrmMain
         ElseIf Calculation = False Then
             Exit Sub
         End If
-        Dim g As Byte = CByte(&H0)
+        Dim g As Byte = 0
         If CB_CheckF12.Checked = True Then
             g = g + CByte(&H10)
         End If
@@ -920,7 +919,7 @@ Partial Class FrmMain
         Else
             CheckF28(CInt(SlotNr.Text)) = False
         End If
-        Send_D4(CByte(&H20), CByte(&H5), g)
+        Send_D4(&H20, &H5, g)
     End Sub
 
     ''' <summary>
@@ -950,7 +949,7 @@ Partial Class FrmMain
                 ' gives &HD4 Xor &H20 Xor 3 Xor &H7 Xor &H10 = &HE0, sent as &H1F. The slot number
                 ' must be 0 to 255 for CByte to succeed.
                 cc = CByte(&HD4 Xor X Xor CLng(SlotNr.Text) Xor Y Xor Z)    'Of 212
-                SendChar(CByte(Not cc))
+                SendChar(Not cc)
                 If ServiceMode = True Then
                     DebugTest = True
                 End If
