@@ -3,12 +3,12 @@ Partial Class FrmMain
 
     Private components As System.ComponentModel.IContainer
     ''' <summary>
-    ''' The serial link's buffers: arr holds the bytes read, outarray the LocoNet message being gathered
-    ''' from them, readBuffer the hex text of the message being handled. New() sets them before
-    ''' InitializeComponent.
+    ''' The serial link's buffers: PortBytes holds the bytes read, RxBytes the LocoNet message being
+    ''' gathered from them, readBuffer the hex text of the message being handled. New() sets them
+    ''' before InitializeComponent.
     ''' </summary>
-    Private arr() As Byte
-    Private outarray() As Byte
+    Private PortBytes() As Byte
+    Private RxBytes() As Byte
     Private readBuffer As String
 
     Public WithEvents CB_CheckF As System.Windows.Forms.CheckBox

@@ -305,7 +305,7 @@ Partial Friend Class FrmMain
         End Select
     End Sub
 
-    Sub SendChar(ByRef Char_Renamed As Byte)
+    Sub SendChar(ByRef Value As Byte)
         Dim Buffer(0) As Byte
         ' Counter is shared and not reset here. Once it reaches 10000, every later call returns
         ' without sending until it is reset.
@@ -316,7 +316,7 @@ Partial Friend Class FrmMain
                 Exit Sub
             End If
         End While
-        Buffer(0) = Char_Renamed
+        Buffer(0) = Value
         SerialPort1.Write(Buffer, 0, 1)
     End Sub
     ''' <summary>

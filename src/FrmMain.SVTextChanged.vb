@@ -10,13 +10,13 @@ Partial Friend Class FrmMain
 		Dim Index As Short
 		Dim SvIndex As Integer
 		Dim i As Byte
-		Dim SubFunctioN As String
+		Dim IndexText As String
 		' Control names are "txtSV_" plus a number, so the text from character 7 on is the index,
 		' e.g. "txtSV_130" gives "130".
-		SubFunctioN = VB.Mid(CType(eventSender, System.Windows.Forms.Control).Name, 7, VB.Len(CType(eventSender, System.Windows.Forms.Control).Name) - 6)
+		IndexText = VB.Mid(CType(eventSender, System.Windows.Forms.Control).Name, 7, VB.Len(CType(eventSender, System.Windows.Forms.Control).Name) - 6)
 		SvIndex = 0
 		' A name without a number leaves SvIndex at 0, which takes the Case 0 branch.
-		Integer.TryParse(SubFunctioN, SvIndex)
+		Integer.TryParse(IndexText, SvIndex)
 		Index = SvIndex
 		If Calculation Then
 			' CDbl raises an error on empty or non-numeric text; processing goes on and the last

@@ -5,7 +5,7 @@ Partial Friend Class FrmMain
 	Inherits System.Windows.Forms.Form
 
 	''' <summary>
-	''' Bytes of the LocoNet message being gathered in outarray, the length it must reach (0 while
+	''' Bytes of the LocoNet message being gathered in RxBytes, the length it must reach (0 while
 	''' only the opcode of a variable-length message is known), and whether the interface has just
 	''' answered its status request 81 7E, so that a lone data byte next is its version.
 	''' </summary>
@@ -222,16 +222,16 @@ Partial Friend Class FrmMain
 	End Sub
 
 	''' <summary>
-	''' Reads what the port holds into arr and gathers it into LocoNet messages. Mono never raises
-	''' DataReceived, so Timer3 polls this.
+	''' Reads what the port holds into PortBytes and gathers it into LocoNet messages. Mono never
+	''' raises DataReceived, so Timer3 polls this.
 	''' </summary>
 	Public Sub ReadPort()
 		Dim Count As Integer
 		If Not ComOpen Then Exit Sub
 		Try
 			Do While SerialPort1.BytesToRead > 0
-				Count = SerialPort1.Read(arr, 0, System.Math.Min(SerialPort1.BytesToRead, SerBuffer + 1))
-				Receive(arr, Count)
+				Count = SerialPort1.Read(PortBytes, 0, System.Math.Min(SerialPort1.BytesToRead, SerBuffer + 1))
+				Receive(PortBytes, Count)
 			Loop
 		Catch Ex As System.IO.IOException
 			' The interface is gone: from now on the senders say it is not found.
@@ -264,20 +264,20 @@ Partial Friend Class FrmMain
 				End If
 				Continue For
 			End If
-			outarray(RxCount) = Bytes(i)
+			RxBytes(RxCount) = Bytes(i)
 			RxCount = RxCount + 1
-			If RxLength = 0 And RxCount = 2 Then RxLength = outarray(1)
+			If RxLength = 0 And RxCount = 2 Then RxLength = RxBytes(1)
 			If RxCount = 2 And RxLength < 2 Then
 				BadFrameCounter = BadFrameCounter + 1
 				RxCount = 0
 			ElseIf RxCount >= RxLength And RxLength > 1 Then
 				Check = 0
 				For j = 0 To RxLength - 1
-					Check = Check Xor outarray(j)
+					Check = Check Xor RxBytes(j)
 				Next j
 				If Check = &HFF Then
 					ReDim Message(RxLength - 1)
-					System.Array.Copy(outarray, Message, RxLength)
+					System.Array.Copy(RxBytes, Message, RxLength)
 					Dispatch(Message)
 				Else
 					BadFrameCounter = BadFrameCounter + 1

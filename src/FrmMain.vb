@@ -9,8 +9,8 @@ Partial Class FrmMain
     <System.Diagnostics.DebuggerNonUserCode()> Public Sub New()
         MyBase.New()
         ' VB array bounds are inclusive, so New Byte(SerBuffer) holds SerBuffer + 1 bytes (3001).
-        arr = New Byte(SerBuffer) {}
-        outarray = New Byte(SerBuffer) {}
+        PortBytes = New Byte(SerBuffer) {}
+        RxBytes = New Byte(SerBuffer) {}
         readBuffer = String.Empty
         ' This stays True for all of InitializeComponent and is cleared only after it returns, so
         ' code that reads it can tell designer setup apart from later changes.

@@ -8,7 +8,7 @@ Partial Friend Class FrmPrint
     Sub PortSettings(ByRef Port As Short)
 
         ' Two-digit port label, so port 3 gives "03".
-        Dim Mode As String = Port.ToString("00")
+        Dim PortLabel As String = Port.ToString("00")
 
         ' The mode text is compared with numeric Case values, so it is converted to a number
         ' first. An empty or non-numeric SV box raises a cast error here.
@@ -23,133 +23,133 @@ Partial Friend Class FrmPrint
                         ' Ports 2 to 4 follow port 1, whose mode sits at SV 3. Mode 224 there
                         ' gives them the LocoView label.
                         Case 2 To 4 'Servo 0 And 1
-                            If txtSV(3).Text = 224 Then RichTextBox1.Text = RichTextBox1.Text & Mode & " -> LocoView" & vbLf Else RichTextBox1.Text = RichTextBox1.Text & Mode & " -> " & TL(Taal, 87) & vbLf
+                            If txtSV(3).Text = 224 Then RichTextBox1.Text = RichTextBox1.Text & PortLabel & " -> LocoView" & vbLf Else RichTextBox1.Text = RichTextBox1.Text & PortLabel & " -> " & TL(Taal, 87) & vbLf
                         ' Same rule for the group led by port 5, whose mode is at SV 15 (5*3).
                         Case 6 To 8 'Servo 2 And 3
-                            If txtSV(15).Text = 224 Then RichTextBox1.Text = RichTextBox1.Text & Mode & " -> LocoView" & vbLf Else RichTextBox1.Text = RichTextBox1.Text & Mode & " -> " & TL(Taal, 87) & vbLf
+                            If txtSV(15).Text = 224 Then RichTextBox1.Text = RichTextBox1.Text & PortLabel & " -> LocoView" & vbLf Else RichTextBox1.Text = RichTextBox1.Text & PortLabel & " -> " & TL(Taal, 87) & vbLf
                         ' Same rule for the group led by port 9, whose mode is at SV 27.
                         Case 10 To 12 'Servo 4 And 5
-                            If txtSV(27).Text = 224 Then RichTextBox1.Text = RichTextBox1.Text & Mode & " -> LocoView" & vbLf Else RichTextBox1.Text = RichTextBox1.Text & Mode & " -> " & TL(Taal, 87) & vbLf
+                            If txtSV(27).Text = 224 Then RichTextBox1.Text = RichTextBox1.Text & PortLabel & " -> LocoView" & vbLf Else RichTextBox1.Text = RichTextBox1.Text & PortLabel & " -> " & TL(Taal, 87) & vbLf
                         ' Same rule for the group led by port 13, whose mode is at SV 39.
                         Case 14 To 16 'Servo 6 And 7
-                            If txtSV(39).Text = 224 Then RichTextBox1.Text = RichTextBox1.Text & Mode & " -> LocoView" & vbLf Else RichTextBox1.Text = RichTextBox1.Text & Mode & " -> " & TL(Taal, 87) & vbLf
+                            If txtSV(39).Text = 224 Then RichTextBox1.Text = RichTextBox1.Text & PortLabel & " -> LocoView" & vbLf Else RichTextBox1.Text = RichTextBox1.Text & PortLabel & " -> " & TL(Taal, 87) & vbLf
                         ' Ports 1, 5, 9 and 13 themselves land here.
                         Case Else
-                            RichTextBox1.Text = RichTextBox1.Text & Mode & " -> " & TL(Taal, 87) & vbLf
+                            RichTextBox1.Text = RichTextBox1.Text & PortLabel & " -> " & TL(Taal, 87) & vbLf
                     End Select
-                Else : RichTextBox1.Text = RichTextBox1.Text & Mode & " -> " & TL(Taal, 71) & vbLf
+                Else : RichTextBox1.Text = RichTextBox1.Text & PortLabel & " -> " & TL(Taal, 71) & vbLf
                 End If
 
             Case 7 'Input with Event
                 If (FrmMain.PicVer.Text > 0 And FrmMain.PicVer.Text < 10) Or (FrmMain.PicVer.Text >= 100 And FrmMain.PicVer.Text <= 107) Or FrmMain.PicVer.Text > 142 Then
-                    RichTextBox1.Text = RichTextBox1.Text & Mode & " -> " & TL(Taal, 10) & " - " & TL(Taal, 17) & " - " & TL(Taal, 34) & ": " & Val(Addres1(Port).Text).ToString("00") & " - " & TL(Taal, 75) & " - " & TL(Taal, 76) & vbLf
-                Else : RichTextBox1.Text = RichTextBox1.Text & Mode & " -> " & TL(Taal, 71) & vbLf
+                    RichTextBox1.Text = RichTextBox1.Text & PortLabel & " -> " & TL(Taal, 10) & " - " & TL(Taal, 17) & " - " & TL(Taal, 34) & ": " & Val(Addres1(Port).Text).ToString("00") & " - " & TL(Taal, 75) & " - " & TL(Taal, 76) & vbLf
+                Else : RichTextBox1.Text = RichTextBox1.Text & PortLabel & " -> " & TL(Taal, 71) & vbLf
                 End If
 
             Case 15 'output
-                RichTextBox1.Text = RichTextBox1.Text & Mode & " -> " & TL(Taal, 10) & " - " & TL(Taal, 17) & " - " & TL(Taal, 34) & ": " & Val(Addres1(Port).Text).ToString("00") & " - " & TL(Taal, 16) & " - " & TL(Taal, 76) & vbLf
+                RichTextBox1.Text = RichTextBox1.Text & PortLabel & " -> " & TL(Taal, 10) & " - " & TL(Taal, 17) & " - " & TL(Taal, 34) & ": " & Val(Addres1(Port).Text).ToString("00") & " - " & TL(Taal, 16) & " - " & TL(Taal, 76) & vbLf
 
             Case 23 ' Servo
                 If (FrmMain.PicVer.Text > 0 And FrmMain.PicVer.Text < 10) Or (FrmMain.PicVer.Text >= 100 And FrmMain.PicVer.Text <= 107) Or FrmMain.PicVer.Text > 143 Then
-                    RichTextBox1.Text = RichTextBox1.Text & Mode & " -> " & TL(Taal, 10) & " - " & TL(Taal, 20) & " - " & TL(Taal, 34) & ": " & Val(Addres1(Port).Text).ToString("00") & vbLf
-                Else : RichTextBox1.Text = RichTextBox1.Text & Mode & " -> " & TL(Taal, 71) & vbLf
+                    RichTextBox1.Text = RichTextBox1.Text & PortLabel & " -> " & TL(Taal, 10) & " - " & TL(Taal, 20) & " - " & TL(Taal, 34) & ": " & Val(Addres1(Port).Text).ToString("00") & vbLf
+                Else : RichTextBox1.Text = RichTextBox1.Text & PortLabel & " -> " & TL(Taal, 71) & vbLf
                 End If
 
             Case 27 'max Servo + steps Position
                 If (FrmMain.PicVer.Text >= 2 And FrmMain.PicVer.Text < 10) Or (FrmMain.PicVer.Text >= 102 And FrmMain.PicVer.Text <= 107) Or FrmMain.PicVer.Text > 147 Then
-                    RichTextBox1.Text = RichTextBox1.Text & Mode & " -> " & TL(Taal, 10) & " - " & TL(Taal, 11) & " - " & TL(Taal, 34) & ": " & Val(Addres1(Port).Text).ToString("00") & " (A=" & Str(Int((Addres1(Port).Text - 1) / 16) + 1) & " - I=" & Str(Addres1(Port).Text - ((Int((Addres1(Port).Text - 1) / 16) + 1 - 1) * 16)) & ") + " & TL(Taal, 86) & vbLf
-                Else : RichTextBox1.Text = RichTextBox1.Text & Mode & " -> " & TL(Taal, 71) & vbLf
+                    RichTextBox1.Text = RichTextBox1.Text & PortLabel & " -> " & TL(Taal, 10) & " - " & TL(Taal, 11) & " - " & TL(Taal, 34) & ": " & Val(Addres1(Port).Text).ToString("00") & " (A=" & Str(Int((Addres1(Port).Text - 1) / 16) + 1) & " - I=" & Str(Addres1(Port).Text - ((Int((Addres1(Port).Text - 1) / 16) + 1 - 1) * 16)) & ") + " & TL(Taal, 86) & vbLf
+                Else : RichTextBox1.Text = RichTextBox1.Text & PortLabel & " -> " & TL(Taal, 71) & vbLf
                 End If
 
             Case 31 'steps Servo
-                RichTextBox1.Text = RichTextBox1.Text & Mode & " -> " & TL(Taal, 10) & " - " & TL(Taal, 11) & " - " & TL(Taal, 34) & ": " & Val(Addres1(Port).Text).ToString("00") & " (A=" & Str(Int((Addres1(Port).Text - 1) / 16) + 1) & " - I=" & Str(Addres1(Port).Text - ((Int((Addres1(Port).Text - 1) / 16) + 1 - 1) * 16)) & ")" & vbLf
+                RichTextBox1.Text = RichTextBox1.Text & PortLabel & " -> " & TL(Taal, 10) & " - " & TL(Taal, 11) & " - " & TL(Taal, 34) & ": " & Val(Addres1(Port).Text).ToString("00") & " (A=" & Str(Int((Addres1(Port).Text - 1) / 16) + 1) & " - I=" & Str(Addres1(Port).Text - ((Int((Addres1(Port).Text - 1) / 16) + 1 - 1) * 16)) & ")" & vbLf
 
             Case 39 'Max Servo + PWM or Digital
                 If (FrmMain.PicVer.Text > 0 And FrmMain.PicVer.Text < 10) Or (FrmMain.PicVer.Text >= 100 And FrmMain.PicVer.Text <= 107) Or FrmMain.PicVer.Text > 142 Then
-                    RichTextBox1.Text = RichTextBox1.Text & Mode & " -> " & TL(Taal, 10) & " - " & TL(Taal, 18) & " - " & TL(Taal, 34) & ": " & Val(Addres1(Port).Text).ToString("00") & " - " & TL(Taal, 75) & " - " & TL(Taal, 76) & vbLf
-                Else : RichTextBox1.Text = RichTextBox1.Text & Mode & " -> " & TL(Taal, 71) & vbLf
+                    RichTextBox1.Text = RichTextBox1.Text & PortLabel & " -> " & TL(Taal, 10) & " - " & TL(Taal, 18) & " - " & TL(Taal, 34) & ": " & Val(Addres1(Port).Text).ToString("00") & " - " & TL(Taal, 75) & " - " & TL(Taal, 76) & vbLf
+                Else : RichTextBox1.Text = RichTextBox1.Text & PortLabel & " -> " & TL(Taal, 71) & vbLf
                 End If
 
             Case 44 'Idle
                 If (FrmMain.PicVer.Text >= 4 And FrmMain.PicVer.Text < 10) Or (FrmMain.PicVer.Text >= 103 And FrmMain.PicVer.Text <= 107) Or FrmMain.PicVer.Text > 148 Then
-                    RichTextBox1.Text = RichTextBox1.Text & Mode & " -> " & TL(Taal, 10) & " - " & TL(Taal, 18) & " - IDLE" & vbLf
-                Else : RichTextBox1.Text = RichTextBox1.Text & Mode & " -> " & TL(Taal, 71) & vbLf
+                    RichTextBox1.Text = RichTextBox1.Text & PortLabel & " -> " & TL(Taal, 10) & " - " & TL(Taal, 18) & " - IDLE" & vbLf
+                Else : RichTextBox1.Text = RichTextBox1.Text & PortLabel & " -> " & TL(Taal, 71) & vbLf
                 End If
 
             Case 45 'Go
                 If (FrmMain.PicVer.Text >= 4 And FrmMain.PicVer.Text < 10) Or (FrmMain.PicVer.Text >= 103 And FrmMain.PicVer.Text <= 107) Or FrmMain.PicVer.Text > 148 Then
-                    RichTextBox1.Text = RichTextBox1.Text & Mode & " -> " & TL(Taal, 10) & " - " & TL(Taal, 18) & " - GO" & vbLf
-                Else : RichTextBox1.Text = RichTextBox1.Text & Mode & " -> " & TL(Taal, 71) & vbLf
+                    RichTextBox1.Text = RichTextBox1.Text & PortLabel & " -> " & TL(Taal, 10) & " - " & TL(Taal, 18) & " - GO" & vbLf
+                Else : RichTextBox1.Text = RichTextBox1.Text & PortLabel & " -> " & TL(Taal, 71) & vbLf
                 End If
 
             Case 46 'Stop
                 If (FrmMain.PicVer.Text >= 4 And FrmMain.PicVer.Text < 10) Or (FrmMain.PicVer.Text >= 103 And FrmMain.PicVer.Text <= 107) Or FrmMain.PicVer.Text > 148 Then
-                    RichTextBox1.Text = RichTextBox1.Text & Mode & " -> " & TL(Taal, 10) & " - " & TL(Taal, 18) & " - STOP" & vbLf
-                Else : RichTextBox1.Text = RichTextBox1.Text & Mode & " -> " & TL(Taal, 71) & vbLf
+                    RichTextBox1.Text = RichTextBox1.Text & PortLabel & " -> " & TL(Taal, 10) & " - " & TL(Taal, 18) & " - STOP" & vbLf
+                Else : RichTextBox1.Text = RichTextBox1.Text & PortLabel & " -> " & TL(Taal, 71) & vbLf
                 End If
 
             Case 47 'Start Stop
-                RichTextBox1.Text = RichTextBox1.Text & Mode & " -> " & TL(Taal, 10) & " - " & TL(Taal, 18) & " - " & TL(Taal, 34) & ": " & Val(Addres1(Port).Text).ToString("00") & " - " & TL(Taal, 16) & " - " & TL(Taal, 76) & vbLf
+                RichTextBox1.Text = RichTextBox1.Text & PortLabel & " -> " & TL(Taal, 10) & " - " & TL(Taal, 18) & " - " & TL(Taal, 34) & ": " & Val(Addres1(Port).Text).ToString("00") & " - " & TL(Taal, 16) & " - " & TL(Taal, 76) & vbLf
 
             Case 55 'PWM
                 If (FrmMain.PicVer.Text > 0 And FrmMain.PicVer.Text < 10) Or (FrmMain.PicVer.Text >= 100 And FrmMain.PicVer.Text <= 107) Or FrmMain.PicVer.Text > 144 Then
                     ' A third SV byte (Port*3+2) above 111 selects the servo wording, otherwise
                     ' the digital wording.
                     If txtSV(Port * 3 + 2).Text > 111 Then
-                        RichTextBox1.Text = RichTextBox1.Text & Mode & " -> " & TL(Taal, 10) & " - " & TL(Taal, 21) & " - " & TL(Taal, 34) & ": " & Val(Addres1(Port).Text).ToString("00") & vbLf 'Servo Mode
-                    Else : RichTextBox1.Text = RichTextBox1.Text & Mode & " -> " & TL(Taal, 10) & " - " & TL(Taal, 22) & " - " & TL(Taal, 34) & ": " & Val(Addres1(Port).Text).ToString("00") & vbLf 'digital Mode
+                        RichTextBox1.Text = RichTextBox1.Text & PortLabel & " -> " & TL(Taal, 10) & " - " & TL(Taal, 21) & " - " & TL(Taal, 34) & ": " & Val(Addres1(Port).Text).ToString("00") & vbLf 'Servo Mode
+                    Else : RichTextBox1.Text = RichTextBox1.Text & PortLabel & " -> " & TL(Taal, 10) & " - " & TL(Taal, 22) & " - " & TL(Taal, 34) & ": " & Val(Addres1(Port).Text).ToString("00") & vbLf 'digital Mode
                     End If
-                Else : RichTextBox1.Text = RichTextBox1.Text & Mode & " -> " & TL(Taal, 71) & vbLf
+                Else : RichTextBox1.Text = RichTextBox1.Text & PortLabel & " -> " & TL(Taal, 71) & vbLf
                 End If
 
             Case 63 'Booster Config
                 If FrmMain.PicVer.Text > 149 Then
-                    RichTextBox1.Text = RichTextBox1.Text & Mode & " -> " & TL(Taal, 10) & " - " & TL(Taal, 88) & vbLf
-                Else : RichTextBox1.Text = RichTextBox1.Text & Mode & " -> " & TL(Taal, 71) & vbLf
+                    RichTextBox1.Text = RichTextBox1.Text & PortLabel & " -> " & TL(Taal, 10) & " - " & TL(Taal, 88) & vbLf
+                Else : RichTextBox1.Text = RichTextBox1.Text & PortLabel & " -> " & TL(Taal, 71) & vbLf
                 End If
 
             Case 91 ' Veldlengte
                 If (FrmMain.PicVer.Text >= 2 And FrmMain.PicVer.Text < 10) Or (FrmMain.PicVer.Text >= 102 And FrmMain.PicVer.Text <= 107) Or FrmMain.PicVer.Text > 147 Then
-                    RichTextBox1.Text = RichTextBox1.Text & Mode & " -> " & TL(Taal, 10) & " - " & TL(Taal, 12) & " - " & TL(Taal, 34) & ": " & Val(Addres1(Port).Text).ToString("00") & " (A=" & Str(Int((Addres1(Port).Text - 1) / 16) + 1) & " - I=" & Str(Addres1(Port).Text - ((Int((Addres1(Port).Text - 1) / 16) + 1 - 1) * 16)) & ") + " & TL(Taal, 86) & vbLf
-                Else : RichTextBox1.Text = RichTextBox1.Text & Mode & " -> " & TL(Taal, 71) & vbLf
+                    RichTextBox1.Text = RichTextBox1.Text & PortLabel & " -> " & TL(Taal, 10) & " - " & TL(Taal, 12) & " - " & TL(Taal, 34) & ": " & Val(Addres1(Port).Text).ToString("00") & " (A=" & Str(Int((Addres1(Port).Text - 1) / 16) + 1) & " - I=" & Str(Addres1(Port).Text - ((Int((Addres1(Port).Text - 1) / 16) + 1 - 1) * 16)) & ") + " & TL(Taal, 86) & vbLf
+                Else : RichTextBox1.Text = RichTextBox1.Text & PortLabel & " -> " & TL(Taal, 71) & vbLf
                 End If
 
             Case 95 'Lengte
-                RichTextBox1.Text = RichTextBox1.Text & Mode & " -> " & TL(Taal, 10) & " - " & TL(Taal, 12) & " - " & TL(Taal, 34) & ": " & Val(Addres1(Port).Text).ToString("00") & " (A=" & Str(Int((Addres1(Port).Text - 1) / 16) + 1) & " - I=" & Str(Addres1(Port).Text - ((Int((Addres1(Port).Text - 1) / 16) + 1 - 1) * 16)) & ")" & vbLf
+                RichTextBox1.Text = RichTextBox1.Text & PortLabel & " -> " & TL(Taal, 10) & " - " & TL(Taal, 12) & " - " & TL(Taal, 34) & ": " & Val(Addres1(Port).Text).ToString("00") & " (A=" & Str(Int((Addres1(Port).Text - 1) / 16) + 1) & " - I=" & Str(Addres1(Port).Text - ((Int((Addres1(Port).Text - 1) / 16) + 1 - 1) * 16)) & ")" & vbLf
 
             Case 103 ' W-Puls
                 If (FrmMain.PicVer.Text > 0 And FrmMain.PicVer.Text < 10) Or (FrmMain.PicVer.Text >= 100 And FrmMain.PicVer.Text <= 107) Or FrmMain.PicVer.Text > 142 Then
-                    RichTextBox1.Text = RichTextBox1.Text & Mode & " -> " & TL(Taal, 10) & " - " & TL(Taal, 19) & " - " & TL(Taal, 34) & ": " & Val(Addres1(Port).Text).ToString("00") & " - " & TL(Taal, 75) & " - " & TL(Taal, 76) & vbLf
-                Else : RichTextBox1.Text = RichTextBox1.Text & Mode & " -> " & TL(Taal, 71) & vbLf
+                    RichTextBox1.Text = RichTextBox1.Text & PortLabel & " -> " & TL(Taal, 10) & " - " & TL(Taal, 19) & " - " & TL(Taal, 34) & ": " & Val(Addres1(Port).Text).ToString("00") & " - " & TL(Taal, 75) & " - " & TL(Taal, 76) & vbLf
+                Else : RichTextBox1.Text = RichTextBox1.Text & PortLabel & " -> " & TL(Taal, 71) & vbLf
                 End If
 
             Case 111 'Slow down
-                RichTextBox1.Text = RichTextBox1.Text & Mode & " -> " & TL(Taal, 10) & " - " & TL(Taal, 19) & " - " & TL(Taal, 34) & ": " & Val(Addres1(Port).Text).ToString("00") & " - " & TL(Taal, 16) & " - " & TL(Taal, 76) & vbLf
+                RichTextBox1.Text = RichTextBox1.Text & PortLabel & " -> " & TL(Taal, 10) & " - " & TL(Taal, 19) & " - " & TL(Taal, 34) & ": " & Val(Addres1(Port).Text).ToString("00") & " - " & TL(Taal, 16) & " - " & TL(Taal, 76) & vbLf
 
             Case 128 ' Max Servo 0
                 ' A third SV byte above 47 labels the port servo 2, otherwise servo 1. The same
                 ' split is used for every mode through 177.
                 If txtSV(Port * 3 + 2).Text > 47 Then
-                    RichTextBox1.Text = RichTextBox1.Text & Mode & " -> " & TL(Taal, 23) & " - " & TL(Taal, 32) & " 2 - " & TL(Taal, 28) & " - " & TL(Taal, 34) & ": " & Val(Addres1(Port).Text).ToString("00") & vbLf
-                Else : RichTextBox1.Text = RichTextBox1.Text & Mode & " -> " & TL(Taal, 23) & " - " & TL(Taal, 32) & " 1 - " & TL(Taal, 28) & " - " & TL(Taal, 34) & ": " & Val(Addres1(Port).Text).ToString("00") & vbLf
+                    RichTextBox1.Text = RichTextBox1.Text & PortLabel & " -> " & TL(Taal, 23) & " - " & TL(Taal, 32) & " 2 - " & TL(Taal, 28) & " - " & TL(Taal, 34) & ": " & Val(Addres1(Port).Text).ToString("00") & vbLf
+                Else : RichTextBox1.Text = RichTextBox1.Text & PortLabel & " -> " & TL(Taal, 23) & " - " & TL(Taal, 32) & " 1 - " & TL(Taal, 28) & " - " & TL(Taal, 34) & ": " & Val(Addres1(Port).Text).ToString("00") & vbLf
                 End If
 
             Case 129 ' Min Servo 0
                 If txtSV(Port * 3 + 2).Text > 47 Then
-                    RichTextBox1.Text = RichTextBox1.Text & Mode & " -> " & TL(Taal, 23) & " - " & TL(Taal, 32) & " 2 - " & TL(Taal, 27) & " - " & TL(Taal, 34) & ": " & Val(Addres1(Port).Text).ToString("00") & vbLf
-                Else : RichTextBox1.Text = RichTextBox1.Text & Mode & " -> " & TL(Taal, 23) & " - " & TL(Taal, 32) & " 1 - " & TL(Taal, 27) & " - " & TL(Taal, 34) & ": " & Val(Addres1(Port).Text).ToString("00") & vbLf
+                    RichTextBox1.Text = RichTextBox1.Text & PortLabel & " -> " & TL(Taal, 23) & " - " & TL(Taal, 32) & " 2 - " & TL(Taal, 27) & " - " & TL(Taal, 34) & ": " & Val(Addres1(Port).Text).ToString("00") & vbLf
+                Else : RichTextBox1.Text = RichTextBox1.Text & PortLabel & " -> " & TL(Taal, 23) & " - " & TL(Taal, 32) & " 1 - " & TL(Taal, 27) & " - " & TL(Taal, 34) & ": " & Val(Addres1(Port).Text).ToString("00") & vbLf
                 End If
 
             ' Select Case matches exact values, so listing 194 before 136 does not change which
             ' branch runs.
             Case 194 'Servo Go/Stop Booster
-                RichTextBox1.Text = RichTextBox1.Text & Mode & " -> " & TL(Taal, 23) & " - GO/STOP" & vbLf
+                RichTextBox1.Text = RichTextBox1.Text & PortLabel & " -> " & TL(Taal, 23) & " - GO/STOP" & vbLf
 
             Case 136 ' Servo Reset Hard/soft
                 ' Here the threshold is 31, and a value above it prints "1".
                 If txtSV(Port * 3 + 2).Text > 31 Then
-                    RichTextBox1.Text = RichTextBox1.Text & Mode & " -> " & TL(Taal, 23) & " - " & TL(Taal, 33) & " 1 Soft Reset - " & TL(Taal, 34) & ": " & Val(Addres1(Port).Text).ToString("00") & vbLf
-                Else : RichTextBox1.Text = RichTextBox1.Text & Mode & " -> " & TL(Taal, 23) & " - " & TL(Taal, 33) & " 2 Soft Reset - " & TL(Taal, 34) & ": " & Val(Addres1(Port).Text).ToString("00") & vbLf
+                    RichTextBox1.Text = RichTextBox1.Text & PortLabel & " -> " & TL(Taal, 23) & " - " & TL(Taal, 33) & " 1 Soft Reset - " & TL(Taal, 34) & ": " & Val(Addres1(Port).Text).ToString("00") & vbLf
+                Else : RichTextBox1.Text = RichTextBox1.Text & PortLabel & " -> " & TL(Taal, 23) & " - " & TL(Taal, 33) & " 2 Soft Reset - " & TL(Taal, 34) & ": " & Val(Addres1(Port).Text).ToString("00") & vbLf
                 End If
 
             Case 140 ' Hard Reset Servo 0
@@ -157,60 +157,60 @@ Partial Friend Class FrmPrint
                 ' band.
                 If (FrmMain.PicVer.Text > 0 And FrmMain.PicVer.Text < 10) Or (FrmMain.PicVer.Text >= 100 And FrmMain.PicVer.Text <= 107) Or FrmMain.PicVer.Text > 141 Then
                     If txtSV(Port * 3 + 2).Text > 31 Then
-                        RichTextBox1.Text = RichTextBox1.Text & Mode & " -> " & TL(Taal, 23) & " - " & TL(Taal, 33) & " 1 Hard Reset - " & TL(Taal, 34) & ": " & Val(Addres1(Port).Text).ToString("00") & vbLf
-                    Else : RichTextBox1.Text = RichTextBox1.Text & Mode & " -> " & TL(Taal, 23) & " - " & TL(Taal, 33) & " 2 Hard Reset - " & TL(Taal, 34) & ": " & Val(Addres1(Port).Text).ToString("00") & vbLf
+                        RichTextBox1.Text = RichTextBox1.Text & PortLabel & " -> " & TL(Taal, 23) & " - " & TL(Taal, 33) & " 1 Hard Reset - " & TL(Taal, 34) & ": " & Val(Addres1(Port).Text).ToString("00") & vbLf
+                    Else : RichTextBox1.Text = RichTextBox1.Text & PortLabel & " -> " & TL(Taal, 23) & " - " & TL(Taal, 33) & " 2 Hard Reset - " & TL(Taal, 34) & ": " & Val(Addres1(Port).Text).ToString("00") & vbLf
                     End If
-                Else : RichTextBox1.Text = RichTextBox1.Text & Mode & " -> " & TL(Taal, 71) & vbLf
+                Else : RichTextBox1.Text = RichTextBox1.Text & PortLabel & " -> " & TL(Taal, 71) & vbLf
                 End If
 
             Case 144 ' Servo Up 1
                 If txtSV(Port * 3 + 2).Text > 47 Then
-                    RichTextBox1.Text = RichTextBox1.Text & Mode & " -> " & TL(Taal, 23) & " - " & TL(Taal, 32) & " 2 - " & TL(Taal, 28) & " - " & TL(Taal, 34) & ": " & Val(Addres1(Port).Text).ToString("00") & " - " & TL(Taal, 25) & vbLf
-                Else : RichTextBox1.Text = RichTextBox1.Text & Mode & " -> " & TL(Taal, 23) & " - " & TL(Taal, 32) & " 1 - " & TL(Taal, 28) & " - " & TL(Taal, 34) & ": " & Val(Addres1(Port).Text).ToString("00") & " - " & TL(Taal, 25) & vbLf
+                    RichTextBox1.Text = RichTextBox1.Text & PortLabel & " -> " & TL(Taal, 23) & " - " & TL(Taal, 32) & " 2 - " & TL(Taal, 28) & " - " & TL(Taal, 34) & ": " & Val(Addres1(Port).Text).ToString("00") & " - " & TL(Taal, 25) & vbLf
+                Else : RichTextBox1.Text = RichTextBox1.Text & PortLabel & " -> " & TL(Taal, 23) & " - " & TL(Taal, 32) & " 1 - " & TL(Taal, 28) & " - " & TL(Taal, 34) & ": " & Val(Addres1(Port).Text).ToString("00") & " - " & TL(Taal, 25) & vbLf
                 End If
 
             Case 145 ' Servo Down 1
                 If txtSV(Port * 3 + 2).Text > 47 Then
-                    RichTextBox1.Text = RichTextBox1.Text & Mode & " -> " & TL(Taal, 23) & " - " & TL(Taal, 32) & " 2 - " & TL(Taal, 27) & " - " & TL(Taal, 34) & ": " & Val(Addres1(Port).Text).ToString("00") & " - " & TL(Taal, 25) & vbLf
-                Else : RichTextBox1.Text = RichTextBox1.Text & Mode & " -> " & TL(Taal, 23) & " - " & TL(Taal, 32) & " 1 - " & TL(Taal, 27) & " - " & TL(Taal, 34) & ": " & Val(Addres1(Port).Text).ToString("00") & " - " & TL(Taal, 25) & vbLf
+                    RichTextBox1.Text = RichTextBox1.Text & PortLabel & " -> " & TL(Taal, 23) & " - " & TL(Taal, 32) & " 2 - " & TL(Taal, 27) & " - " & TL(Taal, 34) & ": " & Val(Addres1(Port).Text).ToString("00") & " - " & TL(Taal, 25) & vbLf
+                Else : RichTextBox1.Text = RichTextBox1.Text & PortLabel & " -> " & TL(Taal, 23) & " - " & TL(Taal, 32) & " 1 - " & TL(Taal, 27) & " - " & TL(Taal, 34) & ": " & Val(Addres1(Port).Text).ToString("00") & " - " & TL(Taal, 25) & vbLf
                 End If
 
             Case 160 ' Servo Up 2 (F0-17)
                 If txtSV(Port * 3 + 2).Text > 47 Then
-                    RichTextBox1.Text = RichTextBox1.Text & Mode & " -> " & TL(Taal, 23) & " - " & TL(Taal, 32) & " 2 - " & TL(Taal, 28) & " - " & TL(Taal, 34) & ": " & Val(Addres1(Port).Text).ToString("00") & " - " & TL(Taal, 31) & vbLf
-                Else : RichTextBox1.Text = RichTextBox1.Text & Mode & " -> " & TL(Taal, 23) & " - " & TL(Taal, 32) & " 1 - " & TL(Taal, 28) & " - " & TL(Taal, 34) & ": " & Val(Addres1(Port).Text).ToString("00") & " - " & TL(Taal, 31) & vbLf
+                    RichTextBox1.Text = RichTextBox1.Text & PortLabel & " -> " & TL(Taal, 23) & " - " & TL(Taal, 32) & " 2 - " & TL(Taal, 28) & " - " & TL(Taal, 34) & ": " & Val(Addres1(Port).Text).ToString("00") & " - " & TL(Taal, 31) & vbLf
+                Else : RichTextBox1.Text = RichTextBox1.Text & PortLabel & " -> " & TL(Taal, 23) & " - " & TL(Taal, 32) & " 1 - " & TL(Taal, 28) & " - " & TL(Taal, 34) & ": " & Val(Addres1(Port).Text).ToString("00") & " - " & TL(Taal, 31) & vbLf
                 End If
 
             Case 161 ' Servo Down 2 (F0-18)
                 If txtSV(Port * 3 + 2).Text > 47 Then
-                    RichTextBox1.Text = RichTextBox1.Text & Mode & " -> " & TL(Taal, 23) & " - " & TL(Taal, 32) & " 2 - " & TL(Taal, 27) & " - " & TL(Taal, 34) & ": " & Val(Addres1(Port).Text).ToString("00") & " - " & TL(Taal, 31) & vbLf
-                Else : RichTextBox1.Text = RichTextBox1.Text & Mode & " -> " & TL(Taal, 23) & " - " & TL(Taal, 32) & " 1 - " & TL(Taal, 27) & " - " & TL(Taal, 34) & ": " & Val(Addres1(Port).Text).ToString("00") & " - " & TL(Taal, 31) & vbLf
+                    RichTextBox1.Text = RichTextBox1.Text & PortLabel & " -> " & TL(Taal, 23) & " - " & TL(Taal, 32) & " 2 - " & TL(Taal, 27) & " - " & TL(Taal, 34) & ": " & Val(Addres1(Port).Text).ToString("00") & " - " & TL(Taal, 31) & vbLf
+                Else : RichTextBox1.Text = RichTextBox1.Text & PortLabel & " -> " & TL(Taal, 23) & " - " & TL(Taal, 32) & " 1 - " & TL(Taal, 27) & " - " & TL(Taal, 34) & ": " & Val(Addres1(Port).Text).ToString("00") & " - " & TL(Taal, 31) & vbLf
                 End If
 
             Case 176 ' Up & Down 1
                 If txtSV(Port * 3 + 2).Text > 47 Then
-                    RichTextBox1.Text = RichTextBox1.Text & Mode & " -> " & TL(Taal, 23) & " - " & TL(Taal, 32) & " 2 - " & TL(Taal, 28) & " - " & TL(Taal, 34) & ": " & Val(Addres1(Port).Text).ToString("00") & " - " & TL(Taal, 25) & " - " & TL(Taal, 31) & vbLf
-                Else : RichTextBox1.Text = RichTextBox1.Text & Mode & " -> " & TL(Taal, 23) & " - " & TL(Taal, 32) & " 1 - " & TL(Taal, 28) & " - " & TL(Taal, 34) & ": " & Val(Addres1(Port).Text).ToString("00") & " - " & TL(Taal, 25) & " - " & TL(Taal, 31) & vbLf
+                    RichTextBox1.Text = RichTextBox1.Text & PortLabel & " -> " & TL(Taal, 23) & " - " & TL(Taal, 32) & " 2 - " & TL(Taal, 28) & " - " & TL(Taal, 34) & ": " & Val(Addres1(Port).Text).ToString("00") & " - " & TL(Taal, 25) & " - " & TL(Taal, 31) & vbLf
+                Else : RichTextBox1.Text = RichTextBox1.Text & PortLabel & " -> " & TL(Taal, 23) & " - " & TL(Taal, 32) & " 1 - " & TL(Taal, 28) & " - " & TL(Taal, 34) & ": " & Val(Addres1(Port).Text).ToString("00") & " - " & TL(Taal, 25) & " - " & TL(Taal, 31) & vbLf
                 End If
 
             Case 177 ' Up & Down 2
                 If txtSV(Port * 3 + 2).Text > 47 Then
-                    RichTextBox1.Text = RichTextBox1.Text & Mode & " -> " & TL(Taal, 32) & " 2 - " & TL(Taal, 27) & " - " & TL(Taal, 34) & ": " & Val(Addres1(Port).Text).ToString("00") & " - " & TL(Taal, 25) & " - " & TL(Taal, 31) & vbLf
-                Else : RichTextBox1.Text = RichTextBox1.Text & Mode & " -> " & TL(Taal, 32) & " 1 - " & TL(Taal, 27) & " - " & TL(Taal, 34) & ": " & Val(Addres1(Port).Text).ToString("00") & " - " & TL(Taal, 25) & " - " & TL(Taal, 31) & vbLf
+                    RichTextBox1.Text = RichTextBox1.Text & PortLabel & " -> " & TL(Taal, 32) & " 2 - " & TL(Taal, 27) & " - " & TL(Taal, 34) & ": " & Val(Addres1(Port).Text).ToString("00") & " - " & TL(Taal, 25) & " - " & TL(Taal, 31) & vbLf
+                Else : RichTextBox1.Text = RichTextBox1.Text & PortLabel & " -> " & TL(Taal, 32) & " 1 - " & TL(Taal, 27) & " - " & TL(Taal, 34) & ": " & Val(Addres1(Port).Text).ToString("00") & " - " & TL(Taal, 25) & " - " & TL(Taal, 31) & vbLf
                 End If
 
             Case 192 ' W-Puls
-                RichTextBox1.Text = RichTextBox1.Text & Mode & " -> " & TL(Taal, 23) & " - " & TL(Taal, 24) & " - " & TL(Taal, 34) & ": " & Val(Addres1(Port).Text).ToString("00") & " (A=" & Str(Int((Addres1(Port).Text - 1) / 16) + 1) & " - I=" & Str(Addres1(Port).Text - ((Int((Addres1(Port).Text - 1) / 16) + 1 - 1) * 16)) & ")" & vbLf
+                RichTextBox1.Text = RichTextBox1.Text & PortLabel & " -> " & TL(Taal, 23) & " - " & TL(Taal, 24) & " - " & TL(Taal, 34) & ": " & Val(Addres1(Port).Text).ToString("00") & " (A=" & Str(Int((Addres1(Port).Text - 1) / 16) + 1) & " - I=" & Str(Addres1(Port).Text - ((Int((Addres1(Port).Text - 1) / 16) + 1 - 1) * 16)) & ")" & vbLf
 
             Case 208 ' W-Puls
-                RichTextBox1.Text = RichTextBox1.Text & Mode & " -> " & TL(Taal, 23) & " - " & TL(Taal, 24) & " - " & TL(Taal, 34) & ": " & Val(Addres1(Port).Text).ToString("00") & " (A=" & Str(Int((Addres1(Port).Text - 1) / 16) + 1) & " - I=" & Str(Addres1(Port).Text - ((Int((Addres1(Port).Text - 1) / 16) + 1 - 1) * 16)) & ") - " & TL(Taal, 25) & vbLf
+                RichTextBox1.Text = RichTextBox1.Text & PortLabel & " -> " & TL(Taal, 23) & " - " & TL(Taal, 24) & " - " & TL(Taal, 34) & ": " & Val(Addres1(Port).Text).ToString("00") & " (A=" & Str(Int((Addres1(Port).Text - 1) / 16) + 1) & " - I=" & Str(Addres1(Port).Text - ((Int((Addres1(Port).Text - 1) / 16) + 1 - 1) * 16)) & ") - " & TL(Taal, 25) & vbLf
 
             Case 224 'locoView
-                RichTextBox1.Text = RichTextBox1.Text & Mode & " -> " & TL(Taal, 23) & " - LocoView - " & TL(Taal, 34) & ": " & Val(Addres1(Port).Text).ToString("00") & " (A=" & Str(Int((Addres1(Port).Text - 1) / 16) + 1) & " - I=" & Str(Addres1(Port).Text - ((Int((Addres1(Port).Text - 1) / 16) + 1 - 1) * 16)) & ")" & vbLf
+                RichTextBox1.Text = RichTextBox1.Text & PortLabel & " -> " & TL(Taal, 23) & " - LocoView - " & TL(Taal, 34) & ": " & Val(Addres1(Port).Text).ToString("00") & " (A=" & Str(Int((Addres1(Port).Text - 1) / 16) + 1) & " - I=" & Str(Addres1(Port).Text - ((Int((Addres1(Port).Text - 1) / 16) + 1 - 1) * 16)) & ")" & vbLf
 
             Case Else
                 ' Unlisted modes get the same TL(Taal, 71) line that unsupported versions get.
-                RichTextBox1.Text = RichTextBox1.Text & Mode & " -> " & TL(Taal, 71) & vbLf
+                RichTextBox1.Text = RichTextBox1.Text & PortLabel & " -> " & TL(Taal, 71) & vbLf
 
         End Select
 
