@@ -1,7 +1,7 @@
 ''' <summary>
-''' The About box (FrmAbout, which the program was missing) through the main menu.
+''' The About box (FrmAbout) through the main menu.
 ''' </summary>
-Public Class DesignerTests
+Public Class AboutTests
 
     <Fact>
     Public Sub AboutShowsTheColourLegend()
