@@ -18,7 +18,7 @@ Friend Class FrmDebug
 		Dim Bytes(0) As Byte
 		Dim Stringbuf As String
 		
-		cc = 0
+		CheckByte = 0
 		
 		Stringbuf = txtDebug.Text
 		
@@ -34,7 +34,7 @@ Friend Class FrmDebug
 				Asc2hex()
 				Bytes(0) = CByte(Bytes(0) + outhex)
 				
-				cc = cc Xor Bytes(0)
+				CheckByte = CheckByte Xor Bytes(0)
 				
 				Counter = 0
 				FrmMain.SendChar(Bytes(0))
@@ -44,7 +44,7 @@ Friend Class FrmDebug
 			Counter = 0
 			' The last byte sent is the inverted XOR of all bytes sent before it. For a single
 			' byte &H83, &H7C follows.
-			Bytes(0) = Not cc
+			Bytes(0) = Not CheckByte
 			
 			FrmMain.SendChar(Bytes(0))
 			FrmMain.CounterCheck()

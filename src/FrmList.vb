@@ -30,8 +30,8 @@ Friend Class FrmList
         ' gives 3 and does not read.
         Dim Button As Short = eventArgs.Button \ &H100000
         Dim Shift As Short = System.Windows.Forms.Control.ModifierKeys \ &H10000
-        Dim LIndex As Short = Shift And &H7s
-        If LIndex = 2 Then 'read !
+        Dim Modifiers As Short = Shift And &H7s
+        If Modifiers = 2 Then 'read !
             ' Val parses up to the first non-digit, so "012 034" gives 12 and 34. Text with no
             ' leading digits gives 0.
             txtSV(1).Text = CStr(Val(Microsoft.VisualBasic.Left(List.Text, 3)))

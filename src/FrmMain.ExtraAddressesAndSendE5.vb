@@ -245,8 +245,8 @@ Partial Friend Class FrmMain
 
             ' The checksum byte is the inverse of the XOR of every byte before it. &HF5 is the
             ' opcode E5 XORed with the length 10, so those two bytes are not in the list.
-            cc = &HF5 Xor srcl Xor destl Xor desth Xor pxct1 Xor cmd Xor Data2 Xor Data3 Xor Data4 Xor pxct2 Xor Data5 Xor Data6 Xor Data7 Xor Data8
-            Data = Not cc
+            CheckByte = &HF5 Xor srcl Xor destl Xor desth Xor pxct1 Xor cmd Xor Data2 Xor Data3 Xor Data4 Xor pxct2 Xor Data5 Xor Data6 Xor Data7 Xor Data8
+            Data = Not CheckByte
             SendChar(Data)
             If ServiceMode = True Then DebugTest = True
             CounterCheck()

@@ -948,8 +948,8 @@ Partial Class FrmMain
                 ' XOR of all six bytes sent is &HFF. Example: X = &H20, slot 3, Y = &H7, Z = &H10
                 ' gives &HD4 Xor &H20 Xor 3 Xor &H7 Xor &H10 = &HE0, sent as &H1F. The slot number
                 ' must be 0 to 255 for CByte to succeed.
-                cc = CByte(&HD4 Xor X Xor CLng(SlotNr.Text) Xor Y Xor Z)    'Of 212
-                SendChar(Not cc)
+                CheckByte = CByte(&HD4 Xor X Xor CLng(SlotNr.Text) Xor Y Xor Z)    'Of 212
+                SendChar(Not CheckByte)
                 If ServiceMode = True Then
                     DebugTest = True
                 End If

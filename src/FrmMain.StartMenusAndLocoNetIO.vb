@@ -150,12 +150,12 @@ Partial Friend Class FrmMain
 		Dim i As Short
 		If LBversion_0.Visible = True Then
 			Counter = 0
-			cc = 0
+			CheckByte = 0
 			For i = 0 To UBound(Bytes)
 				SendChar(Bytes(i))
-				cc = cc Xor Bytes(i)
+				CheckByte = CheckByte Xor Bytes(i)
 			Next i
-			SendChar(CByte(Not cc))
+			SendChar(Not CheckByte)
 		Else
 			Counter = 10000
 		End If

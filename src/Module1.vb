@@ -138,7 +138,7 @@ Friend Module Module1
     Public CentralSSI As Boolean
     Public CentralBDA As Boolean
 
-    Public cc As Byte
+    Public CheckByte As Byte
     Public srcl As Byte
     Public desth As Byte
     Public destl As Byte
