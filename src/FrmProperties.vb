@@ -6,6 +6,9 @@ Friend Class FrmProperties
     Inherits System.Windows.Forms.Form
 
     Private ReadOnly IsInitializing As Boolean
+    ' Whether the port was open when the dialog opened, and the connection's text then.
+    Private WasOpen As Boolean
+    Private ComText As String
 
     <System.Diagnostics.DebuggerNonUserCode()> Public Sub New()
         MyBase.New()
@@ -93,8 +96,10 @@ Friend Class FrmProperties
             Baudrate_3.Checked = True
         End If
 
-        ' The current port is closed and timing stopped as soon as the dialog opens. Only OK
-        ' reopens it through Set_Comm_Port, so Cancel leaves the connection closed.
+        ' The current port is closed and timing stopped as soon as the dialog opens. OK opens the
+        ' chosen port through Set_Comm_Port; Cancel reopens this one as it was.
+        WasOpen = ComOpen
+        ComText = FrmMain.InterfaceComm.Text
         FrmMain.CloseCom()
         FrmMain.InterfaceComm.Text = "Com"
         FrmMain.StopTiming()
@@ -104,6 +109,8 @@ Friend Class FrmProperties
         ' Each failing step is skipped and the rest still run. Err keeps only the most recent
         ' error, which is shown after the dialog closes.
         On Error Resume Next
+        ' A port name typed into the box counts as one picked from the list.
+        CboComPort_SelectedIndexChanged(cboComPort, EventArgs.Empty)
         ' Only interfaces 4 and 5 take the speed from the combo: "57600" gives ComPortSettings 2
         ' and any other text, such as "115200", gives 3. The other interfaces keep what their
         ' radio handler set.
@@ -130,11 +137,25 @@ Friend Class FrmProperties
     End Sub
 
     Private Sub CmdCancel_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cmdCancel.Click
+        ' The port keeps its name and speed, whatever was picked in the dialog. Should it no longer
+        ' open, the connection stays closed and the error is shown, as OK does.
+        On Error Resume Next
+        If WasOpen Then FrmMain.SerialPort1.Open()
+        If FrmMain.SerialPort1.IsOpen Then
+            ComOpen = True
+            FrmMain.InterfaceComm.Text = ComText
+            FrmMain.InterfaceSoort()
+            FrmMain.StartTiming()
+        End If
         Me.Close()
+        If Err.Number Then
+            MsgBox(ErrorToString(), MsgBoxStyle.Exclamation, "RENVETO01")
+        End If
     End Sub
 
     Private Sub CboComPort_SelectedIndexChanged(sender As Object, e As EventArgs) Handles cboComPort.SelectedIndexChanged
-        ComPortNr = CByte(Microsoft.VisualBasic.Right(cboComPort.Text, Len(cboComPort.Text) - 3))
+        ' A listed name with no number after its third character, such as /dev/ttyS0, gives 0.
+        ComPortNr = CByte(Val(Microsoft.VisualBasic.Right(cboComPort.Text, Len(cboComPort.Text) - 3)))
     End Sub
 
     ''' <summary>

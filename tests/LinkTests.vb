@@ -12,6 +12,34 @@ Public Class LinkTests
             Assert.True(Form.mnuList.Enabled)
             Form.GPON()
             Assert.True(Bus.WaitFor("power on"))
+
+            ' Cancel in the Comm port dialog leaves the link as it was.
+            Dim Properties As FrmProperties = Global.BriraTra.My.MyProject.Forms.FrmProperties
+            Dim Answer As Action = Sub() Properties.cmdCancel.PerformClick()
+            Dim Closer As New Timer With {.Interval = 100}
+            AddHandler Closer.Tick, Sub()
+                                        For Each Open As Form In New ArrayList(Application.OpenForms)
+                                            If Open.GetType().Name = "MessageBoxForm" Then Open.Close()
+                                        Next
+                                        If Properties.Visible Then Properties.BeginInvoke(Answer)
+                                    End Sub
+            Closer.Start()
+            Form.mnuComm.PerformClick()
+            Assert.True(StandIn.WaitUntil(Function() Form.LBversion_0.Visible))
+            Form.GPOFF()
+            Assert.True(Bus.WaitFor("power off"))
+            ' Mono lists device names such as /dev/ttyS0, which hold no port number; COM1 typed
+            ' over one is the port OK opens.
+            Properties.cboComPort.SelectedIndex = Properties.cboComPort.Items.Add("/dev/ttyS0")
+            Assert.Equal(0, ComPortNr)
+            Answer = Sub()
+                         Properties.cboComPort.SelectedIndex = Properties.cboComPort.Items.Add("/dev/ttyS0")
+                         Properties.cboComPort.Text = "COM1"
+                         Properties.cmdOK.PerformClick()
+                     End Sub
+            Form.mnuComm.PerformClick()
+            Closer.Stop()
+            Assert.True(StandIn.WaitUntil(Function() Form.LBversion_0.Visible))
         End Using
     End Sub
 
